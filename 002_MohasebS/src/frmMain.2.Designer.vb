@@ -1,0 +1,66 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MAIN1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MAIN2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MAIN3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MAIN4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents MENU1002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1003 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1004 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1005 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1006 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1011 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1012 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1013 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1016 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1017 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1018 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1019 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1008 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1009 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TBUTTON2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TBUTTON3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TBUTTON4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TBUTTON1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSL1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSL2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSL3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSL4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSL5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TSL6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents NEWEVENTS As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TBUTTON5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents MENU1001 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MENU1014 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MENU1015 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+
+End Class
