@@ -2,7 +2,6 @@ Option Explicit On
 Imports System.Data
 Imports System.Data.Sql
 Imports System.Data.SqlClient
-Imports System.Data.SqlDbType
 Public Class frmAccounts2
     Private WithEvents BS As New BindingSource
     Private rpt As New rptAccounts2

@@ -125,7 +125,7 @@ Public Class frmCustomers5
         On Error Resume Next
 
         ' The result is saved as SLS22.
-        TEXT20.Text = HANY(CDec(Val(TEXT19.Text)), "EGYPT")
+        TEXT20.Text = CALSATRO(CDec(Val(TEXT19.Text)), "EGYPT")
     End Sub
 
     Private Sub RecordCount()

@@ -7,6 +7,7 @@ Partial Public Class frmMain
 
     Private WithEvents BS As New BindingSource
     Private HCal As New Globalization.HijriCalendar
+    Private sec, min, hr, btm As Integer
 
     Public Sub New()
         InitializeComponent()

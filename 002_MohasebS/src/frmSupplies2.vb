@@ -135,7 +135,7 @@ Public Class frmSupplies2
         On Error Resume Next
 
 
-        TEXT20.Text = HANY(Val(TEXT19.Text), "EGYPT")
+        TEXT20.Text = CALSATRO(Val(TEXT19.Text), "EGYPT")
     End Sub
 
     ''' <summary>
