@@ -1,8 +1,9 @@
 Imports System.Data.SqlClient
 ''' <summary>
 ''' The sign-in screen: the name and password are checked against USERS (USR2, USR3); the user's
-''' rights USR5 to USR12 set the menus M1 to M8 and USR13 to USR16 the buttons BUTTON1 to BUTTON4,
-''' then frmMain opens.
+''' rights USR5 to USR12 (frmUsers' menu boxes: file, sales, purchases, cash, general accounts,
+''' assets, stocks, employees) set the menus M1 to M8 (MAIN1 file, MAIN2 stocks, MAIN3 sales, …)
+''' and USR13 to USR16 the buttons BUTTON1 to BUTTON4, then frmMain opens.
 ''' </summary>
 Public Class frmLogin
     Inherits System.Windows.Forms.Form
@@ -84,12 +85,12 @@ Public Class frmLogin
             USERNAME = .Item("USR2").ToString()
             PASSWORD = .Item("USR3").ToString()
             M1 = CInt(.Item("USR5")) <> 0
-            M2 = CInt(.Item("USR6")) <> 0
-            M3 = CInt(.Item("USR7")) <> 0
-            M4 = CInt(.Item("USR8")) <> 0
-            M5 = CInt(.Item("USR9")) <> 0
-            M6 = CInt(.Item("USR10")) <> 0
-            M7 = CInt(.Item("USR11")) <> 0
+            M2 = CInt(.Item("USR11")) <> 0
+            M3 = CInt(.Item("USR6")) <> 0
+            M4 = CInt(.Item("USR7")) <> 0
+            M5 = CInt(.Item("USR8")) <> 0
+            M6 = CInt(.Item("USR9")) <> 0
+            M7 = CInt(.Item("USR10")) <> 0
             M8 = CInt(.Item("USR12")) <> 0
             BUTTON1 = CInt(.Item("USR13")) <> 0
             BUTTON2 = CInt(.Item("USR14")) <> 0
