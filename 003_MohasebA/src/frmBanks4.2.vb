@@ -62,7 +62,7 @@ Partial Public Class frmBanks4
         OleDbConnection1.Close()
     End Sub
 
-    Private Sub frmBanks4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmBanks4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' These managers stay valid across reloads because LoadDataSet clears and merges into this
         ' same EgyDataset5 instead of replacing it.
@@ -91,7 +91,7 @@ Partial Public Class frmBanks4
         RecordCount()
     End Sub
 
-    Private Sub editSUBTOTAL_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub editSUBTOTAL_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles editSUBTOTAL.TextChanged, editLOCCURRENCYRATE.TextChanged, editLOCCHARGEBANK.TextChanged, editLOCCHARGECUSTOMS.TextChanged, editLOCCHARGESENDDOCUMENTS.TextChanged, editLOCCHARGETRANSPORT.TextChanged, editLOCENVIRONMENT.TextChanged
         On Error Resume Next
         calculation()
 
@@ -143,7 +143,7 @@ Partial Public Class frmBanks4
         btnLast.Enabled = bNext
     End Sub
 
-    Private Sub bmp_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub bmp_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bmp.PositionChanged
         On Error Resume Next
         RecordCount()
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class frmBanks4
         mAdapt3.Dispose()
     End Sub
 
-    Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim c As Double
         ' The count is read before AddNew, so the new row is not included. Seven records give the
         ' new row code 8.
@@ -205,7 +205,7 @@ Partial Public Class frmBanks4
         editCODE.Focus()
     End Sub
 
-    Private Sub btnUpdate_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnUpdate_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         ' The position is saved because LoadDataSet refills the dataset and the binding can move
         ' off the current record.
         Static RecPosition As Integer
@@ -225,19 +225,19 @@ Partial Public Class frmBanks4
 
     End Sub
 
-    Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         On Error Resume Next
         bmp.CancelCurrentEdit()
         RecordCount()
     End Sub
 
-    Private Sub btnCancelAll_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnCancelAll_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancelAll.Click
         On Error Resume Next
         EgyDataset5.RejectChanges()
         RecordCount()
     End Sub
 
-    Private Sub btnDelete_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDelete_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         On Error Resume Next
         If bmp.Count > 0 Then
             Dim custom As Integer
@@ -256,25 +256,25 @@ Partial Public Class frmBanks4
         End If
     End Sub
 
-    Private Sub btnNavFirst_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNavFirst_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click
         On Error Resume Next
         bmp.Position = 0
         RecordCount()
     End Sub
 
-    Private Sub btnNavPrev_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNavPrev_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNavPrev.Click
         On Error Resume Next
         bmp.Position -= 1
         RecordCount()
     End Sub
 
-    Private Sub btnNavNext_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnNavNext_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNavNext.Click
         On Error Resume Next
         bmp.Position += 1
         RecordCount()
     End Sub
 
-    Private Sub btnLast_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnLast_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLast.Click
         On Error Resume Next
         bmp.Position = bmp.Count - 1
         RecordCount()
@@ -283,7 +283,7 @@ Partial Public Class frmBanks4
     ''' <summary>
     ''' Leaving the number field saves right away.
     ''' </summary>
-    Private Sub editLOCNUMBER_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub editLOCNUMBER_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles editLOCNUMBER.LostFocus
         On Error Resume Next
         Save()
     End Sub
@@ -312,7 +312,7 @@ Partial Public Class frmBanks4
         myOleDbConnection.Close()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         On Error Resume Next
         FILLDATAGRID()
     End Sub
@@ -333,7 +333,7 @@ Partial Public Class frmBanks4
     End Sub
 
 
-    Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REVIEWERBUTTON.Click
         On Error Resume Next
         TextBox8.Text = USERNAME
         ' The date is stored as text, with a two-digit day and month followed by a four-digit
