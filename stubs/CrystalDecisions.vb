@@ -149,11 +149,17 @@ Namespace CrystalDecisions.Windows.Forms
         Private ReadOnly page As New System.Windows.Forms.TextBox
         Private zoomPercent As Integer = 100
 
+        ''' <summary>
+        ''' The page reads left to right even on a right-to-left form: its lines are "label: value" with
+        ''' formulas in Crystal's own syntax, and an Arabic value still runs right to left inside its
+        ''' line. Long formulas wrap, so each line is seen whole from its start.
+        ''' </summary>
         Public Sub New()
             page.Multiline = True
             page.ReadOnly = True
-            page.WordWrap = False
-            page.ScrollBars = System.Windows.Forms.ScrollBars.Both
+            page.RightToLeft = System.Windows.Forms.RightToLeft.No
+            page.WordWrap = True
+            page.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
             page.Dock = System.Windows.Forms.DockStyle.Fill
             Controls.Add(page)
         End Sub

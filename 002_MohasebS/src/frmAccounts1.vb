@@ -126,9 +126,9 @@ Public Class frmAccounts1
         On Error Resume Next
 
         If RadioButton1.Checked = True Then
-            If Len(ComboBox2.Text) = 0 Then
+            If Len(ComboBox5.Text) = 0 Then
                 MessageBox.Show("من فضلك ادخل اسم الحساب  الذى تبحث عنه", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
-                ComboBox2.Focus()
+                ComboBox5.Focus()
                 Exit Sub
             End If
             Call GETSERVERNAMEANDDATABASENAME(rpt, "AQSA", "", "")

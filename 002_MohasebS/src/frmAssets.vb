@@ -146,7 +146,7 @@ Public Class frmAssets
                                MessageBoxOptions.RtlReading)
                 ComboBox2.Focus()
                 Exit Sub
-            ElseIf DateTimePicker1.Checked = False And DateTimePicker2.Checked = False Then
+            ElseIf DateTimePicker3.Checked = False And DateTimePicker2.Checked = False Then
                 MessageBox.Show("من فضلك ادخل التاريخ  فى خانة من - الى", _
                                 "بحث وطباعه", _
                                 MessageBoxButtons.OK, _
@@ -169,7 +169,7 @@ Public Class frmAssets
                 frm.Show()
             End If
         ElseIf RadioButton2.Checked = True Then
-            If DateTimePicker1.Checked = False And DateTimePicker2.Checked = False Then
+            If DateTimePicker3.Checked = False And DateTimePicker2.Checked = False Then
                 MessageBox.Show("من فضلك ادخل التاريخ  فى خانة من - الى", _
                                 "بحث وطباعه", _
                                 MessageBoxButtons.OK, _
