@@ -201,7 +201,7 @@ Public Class frmAccounts1
         On Error Resume Next
         ' find new record position
         CURRENTPOSITION = BS.Count
-        Call SEARCHUSERS()
+        If SEARCHUSERS() Then Exit Sub
         Call SAVERECORD()
         ' The reload rebuilds the list, tree and combos, and it resets the position. So the
         ' position must be set after it.
@@ -241,7 +241,7 @@ Public Class frmAccounts1
         SqlConnection1.Close()
 
     End Sub
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
 
         Dim con As New SqlConnection(constring)
@@ -259,13 +259,14 @@ Public Class frmAccounts1
             MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
             TEXT2.Focus()
             FOUND = True
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         Else
             da.Dispose()
             con.Close()
         End If
 
-    End Sub
+    End Function
 
     Private Sub DISPLAYRECORD()
         On Error Resume Next

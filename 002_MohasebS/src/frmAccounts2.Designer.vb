@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmAccounts2
     Inherits System.Windows.Forms.Form
 

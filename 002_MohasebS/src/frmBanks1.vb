@@ -211,7 +211,7 @@ Public Class frmBanks1
             ' The previous balance is recomputed before saving so that TEXT3, and TEXT6 through
             ' its TextChanged handler, hold fresh values when written.
             SEARCHBALANCEBANKS()
-            SAVEBUTTON_Click(sender, e)
+            EDITBUTTON_Click(sender, e)
         Next
         FIRSTBUTTON_Click(sender, e)
         ProgressBar1.Visible = False

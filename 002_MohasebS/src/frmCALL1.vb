@@ -225,7 +225,7 @@ Public Class frmCall1
         On Error Resume Next
         w = BS.Count ' HOT FIX MAXRECORDS
 
-        SEARCHUSERS() 'RUN SEARCH
+        If SEARCHUSERS() Then Exit Sub 'RUN SEARCH
         SAVERECORD() 'COMMIT SAVE 
         ' Reloading is what makes the new row appear in BS and the other views.
         frmCall1_Load(sender, e)
@@ -263,7 +263,7 @@ Public Class frmCall1
         SqlConnection1.Close()
     End Sub
 
-    Private Sub SEARCHUSERS()
+    Private Function SEARCHUSERS() As Boolean
         On Error Resume Next
         Dim mycon As SqlConnection
         mycon = New SqlConnection(constring)
@@ -285,11 +285,12 @@ Public Class frmCall1
             MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
             TEXT2.Focus()
             Y = True
-            Exit Sub
+            SEARCHUSERS = True
+            Exit Function
         End If
         myad.Dispose()
         mycon.Close()
-    End Sub
+    End Function
 
 #End Region
 

@@ -212,7 +212,7 @@ Public Class frmCustomers3
 		On Error Resume Next
 		' This is the row count before the reload. The reload reorders rows by SEMP1.
 		ab = BS.Count
-		SEARCHUSERS()
+		If SEARCHUSERS() Then Exit Sub
 		Call SAVERECORD()
 		Call frmCustomers3_Load(sender, e)
 		BS.Position = ab + 1
@@ -247,7 +247,7 @@ Public Class frmCustomers3
 	''' Matches rows whose SEMP2 equals TEXT2 as typed, without trimming. It uses its own connection
 	''' and DataSet, so the form's ds and SqlConnection1 are untouched.
 	''' </summary>
-	Private Sub SEARCHUSERS()
+	Private Function SEARCHUSERS() As Boolean
 		On Error Resume Next
 		Dim SqlConnection1 As New SqlClient.SqlConnection(constring)
 		Dim FOUND As Object
@@ -263,11 +263,12 @@ Public Class frmCustomers3
 			MessageBox.Show("تم تسجيل بيانات المستخدم سابقاً", "تكرار بيانات مستخدم", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
 			TEXT2.Focus()
 			FOUND = True
-			Exit Sub
+			SEARCHUSERS = True
+			Exit Function
 		End If
 		SqlDataAdapter1.Dispose()
 		SqlConnection1.Close()
-	End Sub
+	End Function
 
 
 	Private Sub DISPLAYRECORD()

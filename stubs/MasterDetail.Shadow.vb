@@ -1,0 +1,16 @@
+' Stands in for .NET Framework's System.Windows.Forms.BindingSource and DataGridView, whose
+' master-detail behaviour Mono's WinForms lacks (see stubs/MasterDetail.vb). Compiled into
+' MohasebS's projects, these classes come before the framework's classes of the same names, so the
+' screens' New BindingSource and designers' New DataGridView build the stand-ins.
+
+Namespace Global.System.Windows.Forms
+
+    Friend Class BindingSource
+        Inherits Global.MonoForms.AddingBindingSource
+    End Class
+
+    Friend Class DataGridView
+        Inherits Global.MonoForms.RelatedGrid
+    End Class
+
+End Namespace
