@@ -6,8 +6,12 @@
 ' fails to parse, and its DateTimePicker takes as Text only its own display format, so binding a
 ' picker's Text throws. This binding writes a control's value to the row as soon as it changes, by
 ' the code or the user, and again when the control loses focus, but only if it is not what the row
-' holds; it reads "" as DBNull and writes and reads a picker's Text in the picker's format.
-' stubs/Binding.Shadow.vb makes the screens' New System.Windows.Forms.Binding(...) build this class.
+' holds; it reads "" as DBNull and writes and reads a picker's Text in the picker's format. A bound
+' combo box left empty by its row selects no item when its list drops down, as on Windows.
+' Mono's list box also ignores the table of a DisplayMember "TABLE.COLUMN"; TableListBox binds it.
+' Mono's date picker takes as Text only its display format; ParsingDateTimePicker reads any date.
+' stubs/Binding.Shadow.vb makes the screens' New System.Windows.Forms.Binding(...), ListBox and
+' DateTimePicker build these classes.
 
 Namespace MonoForms
 
@@ -42,6 +46,12 @@ Namespace MonoForms
                 Dim changed = ComponentModel.TypeDescriptor.GetEvents(Control).Find(name, False)
                 If changed IsNot Nothing Then changed.AddEventHandler(Control, New EventHandler(AddressOf ControlChanged))
                 AddHandler Control.Validating, AddressOf ControlValidating
+                ' Mono's combo box reports no TextChanged for an item picked from its dropped list.
+                Dim combo = TryCast(Control, ComboBox)
+                If combo IsNot Nothing Then
+                    AddHandler combo.SelectedIndexChanged, AddressOf ControlChanged
+                    AddHandler combo.DropDown, AddressOf ComboDropDown
+                End If
             End If
             MyBase.OnFormat(cevent)
             Dim picker = TryCast(Control, DateTimePicker)
@@ -68,6 +78,16 @@ Namespace MonoForms
 
         Private Sub ControlChanged(ByVal sender As Object, ByVal e As EventArgs)
             If pushing = 0 Then Store()
+        End Sub
+
+        ''' <summary>
+        ''' As Windows does when a list drops down, an empty box selects no item. Mono keeps the item
+        ''' selected before a row's empty value was put in the box, and picking that item again then
+        ''' changes nothing.
+        ''' </summary>
+        Private Sub ComboDropDown(ByVal sender As Object, ByVal e As EventArgs)
+            Dim combo = CType(sender, ComboBox)
+            If combo.Text = "" AndAlso combo.SelectedIndex >= 0 Then combo.SelectedIndex = -1
         End Sub
 
         Private Sub ControlValidating(ByVal sender As Object, ByVal e As ComponentModel.CancelEventArgs)
@@ -117,6 +137,99 @@ Namespace MonoForms
                 Case Else : Return dates.LongDatePattern
             End Select
         End Function
+
+    End Class
+
+    ''' <summary>
+    ''' A list bound to a data set's table as .NET binds it. Mono's list takes its rows from
+    ''' BindingContext(DataSource) and ignores the table of a DisplayMember "TABLE.COLUMN", so it
+    ''' shows the data set itself. This list shows the rows of BindingContext(DataSource, "TABLE"),
+    ''' the manager the screen's boxes share, selects its current row and makes the row picked current.
+    ''' </summary>
+    Public Class TableListBox
+        Inherits System.Windows.Forms.ListBox
+
+        Private source As Object
+        Private member As String = ""
+        Private WithEvents rows As BindingManagerBase
+
+        Public Shadows Property DataSource() As Object
+            Get
+                Return source
+            End Get
+            Set(ByVal value As Object)
+                source = value
+                Bind()
+            End Set
+        End Property
+
+        Public Shadows Property DisplayMember() As String
+            Get
+                Return member
+            End Get
+            Set(ByVal value As String)
+                member = If(value, "")
+                Bind()
+            End Set
+        End Property
+
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            Bind()
+            MyBase.OnBindingContextChanged(e)
+        End Sub
+
+        ''' <summary>The table's rows go to the list once the form's BindingContext is known.</summary>
+        Private Sub Bind()
+            Dim dot As Integer = member.LastIndexOf("."c)
+            rows = Nothing
+            If source Is Nothing OrElse dot < 0 Then
+                MyBase.DisplayMember = member
+                MyBase.DataSource = source
+            ElseIf BindingContext IsNot Nothing Then
+                rows = BindingContext(source, member.Substring(0, dot))
+                MyBase.DisplayMember = member.Substring(dot + 1)
+                MyBase.DataSource = CType(rows, CurrencyManager).List
+            End If
+        End Sub
+
+        ''' <summary>Selects the current row, now and again once the list has taken in a changed table.</summary>
+        Private Sub rows_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rows.CurrentChanged, rows.PositionChanged
+            SelectCurrent()
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf SelectCurrent))
+        End Sub
+
+        Private Sub SelectCurrent()
+            If rows IsNot Nothing AndAlso Not IsDisposed AndAlso rows.Position < Items.Count AndAlso SelectedIndex <> rows.Position Then SelectedIndex = rows.Position
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If rows IsNot Nothing AndAlso SelectedIndex >= 0 AndAlso rows.Position <> SelectedIndex Then rows.Position = SelectedIndex
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' A date picker whose Text takes a date or time as the culture reads it, as .NET's does. Mono's
+    ''' takes only the picker's own display format, so a time such as "08:00 AM" set by the code is lost,
+    ''' and shows the date an empty Text gives (now) only when next drawn.
+    ''' </summary>
+    Public Class ParsingDateTimePicker
+        Inherits System.Windows.Forms.DateTimePicker
+
+        Public Overrides Property Text() As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                Try
+                    MyBase.Text = value
+                    Invalidate()
+                Catch ex As FormatException
+                    Me.Value = Date.Parse(value, Globalization.CultureInfo.CurrentCulture)
+                End Try
+            End Set
+        End Property
 
     End Class
 

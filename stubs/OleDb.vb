@@ -523,7 +523,8 @@ Namespace Global.System.Data.OleDb
         ''' "DELETE * FROM t" loses its *; HAVING in a statement with no GROUP BY filters rows, so it
         ''' becomes WHERE; the column name LIMIT (a keyword of SQLite's, none of Jet's) is bracketed;
         ''' each ? becomes @p0, @p1... in order, and count tells how many. Quoted text and [names]
-        ''' stay as they are.
+        ''' stay as they are. A column set against a number by &lt;, &gt;, &lt;= or &gt;= is read as a
+        ''' number, as Jet reads a text column there (SQLite would put "10" before "9").
         ''' </summary>
         Friend Function Translate(ByVal sql As String, ByRef count As Integer) As String
             Dim sb As New Text.StringBuilder()
@@ -558,7 +559,9 @@ Namespace Global.System.Data.OleDb
                 i = j
             Loop
             If having >= 0 AndAlso Not grouped Then sb.Remove(having, 6).Insert(having, "WHERE")
-            Return Regex.Replace(sb.ToString(), "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
+            Dim text As String = Regex.Replace(sb.ToString(), "'[^']*'|\[[^\]]*\]|(?<![@\w.])([A-Za-z_]\w*(?:\.[A-Za-z_]\w*)?)(\s*(?:<=|>=|<|>)\s*-?\d)",
+                Function(m) If(m.Groups(1).Success, "CAST(" & m.Groups(1).Value & " AS REAL)" & m.Groups(2).Value, m.Value))
+            Return Regex.Replace(text, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
         End Function
 
         ''' <summary>A SQLite error as the OleDbException that Jet would raise.</summary>

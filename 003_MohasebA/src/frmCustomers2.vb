@@ -336,12 +336,12 @@ Public Class frmCustomers2
         conADMINS.Close()
     End Sub
     Private Sub editCREDIT_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editCREDIT.TextChanged, _
-    editDEBIT.TextChanged
+    editDEBIT.TextChanged, editNOTES.TextChanged
         On Error Resume Next
 
             ' Current balance is previous balance plus debit minus credit, shown with two
-            ' decimals; for example 100 + 50 - 20 gives "130.00". It recalculates only when debit
-            ' or credit changes, not when the previous balance changes.
+            ' decimals; for example 100 + 50 - 20 gives "130.00". It recalculates when debit,
+            ' credit or the previous balance changes.
             Me.TextBox1.Text = Format(Val(Me.editNOTES.Text) + Val(Me.editDEBIT.Text) - Val(Me.editCREDIT.Text), "Fixed")
     End Sub
 

@@ -27,7 +27,7 @@ Public Class frmEmployees3
 
 #End Region
 
-    Private Sub bmp_PositionChanged()
+    Private Sub bmp_PositionChanged() Handles bmp.PositionChanged
         On Error Resume Next
         RecordCount()
     End Sub

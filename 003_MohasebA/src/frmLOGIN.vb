@@ -94,6 +94,11 @@ Public Class frmLOGIN
             BUTTONEDIT = CBool(.Item("MOHASEBEDIT"))
             BUTTONDELETE = CBool(.Item("MOHASEBDELETE"))
             BUTTONREVIEWER = CBool(.Item("MOHASEBREVIEWER"))
+            ' The MohasebS screens that the menus open read their buttons' rights from MohasebS.
+            MohasebS.Module1.BUTTON1 = BUTTONADD
+            MohasebS.Module1.BUTTON2 = BUTTONEDIT
+            MohasebS.Module1.BUTTON3 = BUTTONDELETE
+            MohasebS.Module1.BUTTON4 = BUTTONREVIEWER
         End With
         Dim frm As New frmMain
         frm.Show()

@@ -129,7 +129,7 @@ Public Class frmStocks2
     End Sub '-------------------------------
     '______________________________
 
-    Private Sub bmp_PositionChanged()
+    Private Sub bmp_PositionChanged() Handles bmp.PositionChanged
         On Error Resume Next
         RecordCount()
 

@@ -2,8 +2,8 @@ Imports CrystalDecisions.CrystalReports
 Imports System.Data.OleDb
 Imports System.Data
 ''' <summary>
-''' Bound controls and bmp use EgyDataset1, while ds is the copy the adapter fills and SAVERECORD
-''' sends back through OleDbDataAdapter1.
+''' Bound controls and bmp use EgyDataset1, whose changes SAVERECORD sends back through
+''' OleDbDataAdapter1, while ds is the copy the adapter fills.
 ''' </summary>
 Public Class frmSuppliers4
 
@@ -207,9 +207,9 @@ Public Class frmSuppliers4
     End Sub
 
     Private Sub btnCancelAll_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelAll.Click
-        ds.RejectChanges()
+        EgyDataset1.RejectChanges()
         On Error Resume Next
-        ds.RejectChanges()
+        EgyDataset1.RejectChanges()
         Call RecordCount()
     End Sub
 
@@ -399,11 +399,11 @@ Public Class frmSuppliers4
         ' Commits the pending bound edit so GetChanges sees it.
         bmp.EndCurrentEdit()
         ' GetChanges returns Nothing when there are no changes, which skips the Update call.
-        dsChanges = ds.GetChanges
+        dsChanges = EgyDataset1.GetChanges
         If Not dsChanges Is Nothing Then OleDbDataAdapter1.Update(dsChanges)
-        ds.Merge(dsChanges)
+        EgyDataset1.Merge(dsChanges)
         ' Marks rows unchanged so the next save does not resend them.
-        ds.AcceptChanges()
+        EgyDataset1.AcceptChanges()
         OleDbConnection1.Close()
         ' Copies TextBox1 into VENDERS for the supplier in ComboBox2 after every save.
         Call UPDATENOWBALANCEVENDERS()
