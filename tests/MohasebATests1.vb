@@ -328,4 +328,25 @@ Public Class MohasebATests1
         Assert.Contains("Steel", s.ComboBox4.Items.Cast(Of Object).Select(Function(i) CStr(i)))
         s.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub LettersOfCredit_FirstLetter_ShowsItsLinesInTheGrid()
+        ' a file without letters: the screen opens with no letter for its grid to show lines of
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MOHASEB.mdb")), cmd As New Mono.Data.Sqlite.SqliteCommand("DELETE FROM LETTEROFCREDITS", c)
+            c.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim f As New MohasebA.frmBanks4
+        f.Show()
+        f.btnAdd.PerformClick()
+        f.editLOCNUMBER.Text = "LC-0"
+        f.btnUpdate.PerformClick()
+        Dim lines = f.BindingContext(f.grdLETTEROFCREDITSCATEGORIES.DataSource, f.grdLETTEROFCREDITSCATEGORIES.DataMember)
+        lines.AddNew()
+        CType(lines.Current, DataRowView)("CATEGORYNAME") = "Wire"
+        lines.EndCurrentEdit()
+        f.btnUpdate.PerformClick()
+        Assert.Equal("Wire", f.grdLETTEROFCREDITSCATEGORIES(0, 1))
+        f.Dispose()
+    End Sub
 End Class
