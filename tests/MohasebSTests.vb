@@ -87,6 +87,21 @@ Public Class MohasebSTests
     End Function
 
     ''' <summary>
+    ''' Types a line into a screen's lines grid as the user does: a click on the new-row line, each
+    ''' cell (column index, text) typed and left, then a click on the new-row line again, which
+    ''' ends the line.
+    ''' </summary>
+    Private Shared Sub TypeLine(ByVal grid As MonoForms.RelatedGrid, ByVal ParamArray cells As String())
+        grid.CurrentCell = grid(CInt(cells(0)), grid.NewRowIndex)
+        For i As Integer = 0 To cells.Length - 1 Step 2
+            grid.CurrentCell = grid(CInt(cells(i)), grid.CurrentCell.RowIndex)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = cells(i + 1)
+        Next
+        grid.CurrentCell = grid(0, grid.NewRowIndex)
+    End Sub
+
+    ''' <summary>
     ''' Each test's windows go with it (frmMain disposed, not closed: its closing ends the process),
     ''' and so does the culture frmMain's clock set.
     ''' </summary>
@@ -413,8 +428,14 @@ Public Class MohasebSTests
         f.DATETIMEPICKER.Value = New Date(2024, 7, 8)
         EnterNumber(f.TEXT2, number, f.TEXT3)
         Assert.Equal(New Date(2024, 7, 8), Stored("SELECT SLS3 FROM SALES WHERE SLS2 = @p0", number))
-        ' two lines: 100 x 3 less 10 percent, and 50 x 2
-        Stored("INSERT INTO SALESITEMS (SITM2, SITM3, SITM5, SITM6, SITM7, SLS2) VALUES (1, 'a', 100, 3, 10, @p0), (2, 'b', 50, 2, 0, @p0)", number)
+        ' two lines: an item whose code brings its price 100, 3 of it less 10 percent; and 50 x 2
+        Dim code = Unique("T")
+        Stored("INSERT INTO STOCKSITEMS (SKITM1, SKITM4, SKITM5, SKITM8) SELECT COALESCE(MAX(SKITM1), 0) + 1, 100, @p0, 1 FROM STOCKSITEMS", code)
+        TypeLine(f.DataGridView1, "0", "1", "2", code, "4", "3", "5", "10")
+        Assert.Equal(100.0, f.DataGridView1(3, 0).Value)
+        TypeLine(f.DataGridView1, "0", "2", "3", "50", "4", "2", "5", "0")
+        f.SAVEBUTTON.PerformClick()
+        Assert.Equal(2, Stored("SELECT COUNT(*) FROM SALESITEMS WHERE SLS2 = @p0", number))
         f.EDITBUTTON.PerformClick()
         Assert.Equal("370", f.TEXT4.Text)
         Assert.Equal("370.00", f.TEXT19.Text)
@@ -433,7 +454,9 @@ Public Class MohasebSTests
         f.DATETIMEPICKER.Value = New Date(2024, 9, 10)
         f.ComboBox1.Text = supplier
         EnterNumber(f.TEXT2, number, f.TEXT3)
-        Stored("INSERT INTO BUYSITEMS (BITM2, BITM3, BITM5, BITM6, BITM7, BUY2) VALUES (1, 'a', 20, 5, 0, @p0)", number)
+        TypeLine(f.DataGridView1, "0", "1", "3", "20", "4", "5", "5", "0")
+        f.SAVEBUTTON.PerformClick()
+        Assert.Equal(100.0, Stored("SELECT BITM5 * BITM6 FROM BUYSITEMS WHERE BUY2 = @p0", number))
         f.TEXT5.Text = "10"
         f.EDITBUTTON.PerformClick()
         Assert.Equal("90.00", f.TEXT19.Text)
@@ -455,8 +478,10 @@ Public Class MohasebSTests
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number, f.TEXT3)
         Assert.Equal(1, Stored("SELECT COUNT(*) FROM MOVES WHERE MOV2 = @p0", number))
-        Stored("INSERT INTO MOVESDATA (MOVD2, MOVD3, MOVD5, MOVD6, MOV2) VALUES (1, '101', 100, 0, @p0), (2, '201', 0, 60, @p0)", number)
+        TypeLine(f.DataGridView1, "0", "1", "2", "101", "3", "100", "4", "0")
+        TypeLine(f.DataGridView1, "0", "2", "2", "201", "3", "0", "4", "60")
         f.SAVEBUTTON.PerformClick()
+        Assert.Equal(2, Stored("SELECT COUNT(*) FROM MOVESDATA WHERE MOV2 = @p0", number))
         Assert.Equal("100", f.TEXT7.Text)
         Assert.Equal("60", f.TEXT8.Text)
         Dim shown = Screens.Messages(Sub() f.EDITBUTTON.PerformClick())
@@ -473,10 +498,12 @@ Public Class MohasebSTests
         Dim number = CInt(Stored("SELECT COALESCE(MAX(LOC2), 0) + 1 FROM LETTEROFCREDITS"))
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number, f.TEXT3)
-        Stored("INSERT INTO LETTEROFCREDITSITEMS (LITM2, LITM3, LITM5, LITM6, LITM7, LOC2) VALUES (1, 'a', 25, 4, 0, @p0)", number)
+        TypeLine(f.DataGridView1, "0", "1", "3", "25", "4", "4", "5", "0")
         f.TEXT7.Text = "2" : f.TEXT15.Text = "1"
         f.SAVEBUTTON.PerformClick()
         Assert.Equal("202.00", f.TEXT20.Text)
+        Assert.Equal(1, Stored("SELECT COUNT(*) FROM LETTEROFCREDITSITEMS WHERE LOC2 = @p0", number))
+        f.EDITBUTTON.PerformClick()
         Assert.Equal("202.00", Stored("SELECT LOC24 FROM LETTEROFCREDITS WHERE LOC2 = @p0", number))
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))
