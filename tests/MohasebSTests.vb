@@ -464,7 +464,8 @@ Public Class MohasebSTests
         Dim s = Open(Of frmSupplies3)(main.MENU1018)
         s.ComboBox1.Text = ""
         Assert.Equal({"من فضلك  حدد المورد  الذى تبحث عنه"}, Screens.Messages(Sub() s.SEARCHBUTTON.PerformClick()))
-        s.ComboBox1.Text = supplier
+        ' The supplier as stored: Mono's combo may complete the typed name to a listed one.
+        s.ComboBox1.Text = CStr(Stored("SELECT BUY5 FROM BUYS WHERE BUY2 = @p0", number))
         s.DateTimePicker1.Value = New Date(2024, 9, 1) : s.DateTimePicker2.Value = New Date(2024, 9, 10)
         s.SEARCHBUTTON.PerformClick()
         Assert.Equal(number, CType(s.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Single()(1))
