@@ -29,22 +29,6 @@ Public Class MohasebATests1
         Return True
     End Function
 
-    ''' <summary>Runs an action, answering its message boxes Yes, as a user confirming a delete.</summary>
-    Private Shared Sub AnswerYes(ByVal action As Action)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-    End Sub
-
     Private Shared Sub AddCustomer(ByVal name As String)
         Dim f As New MohasebA.frmCustomers1
         f.Show()
@@ -80,7 +64,7 @@ Public Class MohasebATests1
         f.Show()
         Assert.True(Seek(f.btnNavNext, Function() f.FIELDS(1).Text = "Cust B1"))
         Assert.Equal("555", f.FIELDS(5).Text)
-        AnswerYes(Sub() f.btnDelete.PerformClick())
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
         f.Dispose()
         f = New MohasebA.frmCustomers1
         f.Show()

@@ -47,37 +47,6 @@ Public Class MohasebATests2
     End Function
 
     ''' <summary>
-    ''' Runs an action answering its dialogs as a user would: the first message box with answer and
-    ''' the rest with OK, an input box with typed, a file dialog with OK (its file name set before);
-    ''' returns the message boxes' texts.
-    ''' </summary>
-    Private Shared Function Answered(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal typed As String = "") As List(Of String)
-        Dim shown As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
-                                       Select Case f.GetType().Name
-                                           Case "MessageBoxForm"
-                                               shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                               f.DialogResult = If(shown.Count = 1, answer, DialogResult.OK)
-                                           Case "DialogForm"
-                                               f.DialogResult = DialogResult.OK
-                                           Case "Form"
-                                               f.Controls.OfType(Of TextBox).Single().Text = typed
-                                               f.DialogResult = DialogResult.OK
-                                       End Select
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return shown
-    End Function
-
-    ''' <summary>
     ''' Holds the program's folder (the test runner's, which every run on this machine shares) while
     ''' the file menu works on its MOHASEB.mdb: a lock file made new, or one left a minute unreleased.
     ''' </summary>

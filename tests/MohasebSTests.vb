@@ -43,27 +43,6 @@ Public Class MohasebSTests
         End Using
     End Function
 
-    ''' <summary>Runs an action answering each message box it shows with answer; returns their texts.</summary>
-    Private Shared Function Answered(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
-        Dim shown As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                                           shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                                           f.DialogResult = answer
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return shown
-    End Function
-
     ''' <summary>
     ''' Picks an entry of a combo box's list as a click on it does. A click raises SelectedIndexChanged
     ''' even for the entry still selected behind the text ADD emptied; setting SelectedIndex to it

@@ -1,18 +1,32 @@
 ''' <summary>
-''' Runs a screen's action as a user would; every message box it shows is answered with its
-''' default button and its text kept, so the code's own messages can be checked.
+''' Runs a screen's action as a user would, answering the dialogs it shows; the message boxes'
+''' texts are kept, so the code's own messages can be checked.
 ''' </summary>
 Module Screens
+    ''' <summary>Every message box is closed, as with its close box.</summary>
     Public Function Messages(ByVal action As Action) As List(Of String)
+        Return Answered(DialogResult.Cancel, action)
+    End Function
+
+    ''' <summary>
+    ''' Each message box is answered with answer, an input box with typed, a file dialog with OK (its
+    ''' file name set before).
+    ''' </summary>
+    Public Function Answered(ByVal answer As DialogResult, ByVal action As Action, Optional ByVal typed As String = "") As List(Of String)
         Dim shown As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           shown.Add(CStr(text.GetValue(f)))
-                                           f.Close()
-                                       End If
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Visible).ToList()
+                                       Select Case f.GetType().Name
+                                           Case "MessageBoxForm"
+                                               shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                               f.DialogResult = answer
+                                           Case "DialogForm"
+                                               f.DialogResult = DialogResult.OK
+                                           Case "Form"
+                                               f.Controls.OfType(Of TextBox).Single().Text = typed
+                                               f.DialogResult = DialogResult.OK
+                                       End Select
                                    Next
                                End Sub
         timer.Start()
