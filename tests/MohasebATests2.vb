@@ -63,11 +63,6 @@ Public Class MohasebATests2
         Loop
     End Function
 
-    ''' <summary>A name no earlier run has used.</summary>
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & Now.Ticks.ToString().Substring(8)
-    End Function
-
     ''' <summary>Each test's windows go with it (frmMain disposed, not closed: its closing ends the process).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()

@@ -60,11 +60,6 @@ Public Class MohasebSTests
         nextBox.Focus()
     End Sub
 
-    ''' <summary>A name no earlier run has used.</summary>
-    Private Shared Function Unique(ByVal prefix As String) As String
-        Return prefix & Now.Ticks.ToString().Substring(8)
-    End Function
-
     ''' <summary>
     ''' Types a line into a screen's lines grid as the user does: a click on the new-row line, each
     ''' cell (column index, text) typed and left, then a click on the new-row line again, which

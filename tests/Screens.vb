@@ -37,4 +37,9 @@ Module Screens
         End Try
         Return shown
     End Function
+
+    ''' <summary>A name no earlier run has used.</summary>
+    Public Function Unique(ByVal prefix As String) As String
+        Return prefix & Now.Ticks.ToString().Substring(8)
+    End Function
 End Module
