@@ -54,7 +54,7 @@ Public Class frmEmployees1
         On Error Resume Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
-        SETFIELD(0, count + 1)
+        FIELDS(0).Text = count + 1
         FIELDS(1).Focus()
     End Sub
 
@@ -89,15 +89,6 @@ Public Class frmEmployees1
                 btnUpdate_Click(sender, e)
             End If
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Puts VALUE in box I and writes it to the bound row at once, as leaving the box would.
-    ''' </summary>
-    Private Sub SETFIELD(ByVal I As Integer, ByVal VALUE As String)
-        On Error Resume Next
-        FIELDS(I).Text = VALUE
-        FIELDS(I).DataBindings(0).WriteValue()
     End Sub
 
     Private Sub btnNavFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click

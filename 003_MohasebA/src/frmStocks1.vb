@@ -55,7 +55,7 @@ Public Class frmStocks1
         On Error Resume Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
-        SETFIELD(0, count + 1)
+        FIELDS(0).Text = count + 1
         FIELDS(1).Focus()
     End Sub
 
@@ -64,7 +64,7 @@ Public Class frmStocks1
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         On Error Resume Next
-        SETFIELD(15, USERNAME)
+        FIELDS(15).Text = USERNAME
         bmp.EndCurrentEdit()
         OleDbDataAdapter1.Update(DSSTOCKS)
         RecordCount()
@@ -75,8 +75,8 @@ Public Class frmStocks1
     ''' </summary>
     Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REVIEWERBUTTON.Click
         On Error Resume Next
-        SETFIELD(16, USERNAME)
-        SETFIELD(17, Format(Now.Date, "dd-MM-yyyy"))
+        FIELDS(16).Text = USERNAME
+        FIELDS(17).Text = Format(Now.Date, "dd-MM-yyyy")
         btnUpdate_Click(sender, e)
     End Sub
 
@@ -101,15 +101,6 @@ Public Class frmStocks1
                 btnUpdate_Click(sender, e)
             End If
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Puts VALUE in box I and writes it to the bound row at once, as leaving the box would.
-    ''' </summary>
-    Private Sub SETFIELD(ByVal I As Integer, ByVal VALUE As String)
-        On Error Resume Next
-        FIELDS(I).Text = VALUE
-        FIELDS(I).DataBindings(0).WriteValue()
     End Sub
 
     Private Sub btnNavFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click

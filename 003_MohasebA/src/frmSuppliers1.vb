@@ -93,7 +93,7 @@ Public Class frmSuppliers1
         On Error Resume Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
-        SETFIELD(0, count + 1)
+        FIELDS(0).Text = count + 1
         FIELDS(1).Focus()
     End Sub
 
@@ -104,7 +104,7 @@ Public Class frmSuppliers1
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         On Error Resume Next
         Dim P As Integer
-        SETFIELD(22, USERNAME)
+        FIELDS(22).Text = USERNAME
         bmp.EndCurrentEdit()
         DataGridView1.EndEdit()
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).EndEdit()
@@ -121,8 +121,8 @@ Public Class frmSuppliers1
     ''' </summary>
     Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REVIEWERBUTTON.Click
         On Error Resume Next
-        SETFIELD(23, USERNAME)
-        SETFIELD(24, Format(Now.Date, "dd-MM-yyyy"))
+        FIELDS(23).Text = USERNAME
+        FIELDS(24).Text = Format(Now.Date, "dd-MM-yyyy")
         btnUpdate_Click(sender, e)
     End Sub
 
@@ -150,15 +150,6 @@ Public Class frmSuppliers1
                 btnUpdate_Click(sender, e)
             End If
         End If
-    End Sub
-
-    ''' <summary>
-    ''' Puts VALUE in box I and writes it to the bound row at once, as leaving the box would.
-    ''' </summary>
-    Private Sub SETFIELD(ByVal I As Integer, ByVal VALUE As String)
-        On Error Resume Next
-        FIELDS(I).Text = VALUE
-        FIELDS(I).DataBindings(0).WriteValue()
     End Sub
 
     Private Sub btnNavFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click
