@@ -13,15 +13,5 @@ OUT=start/$PROG/bin/Debug
 SQL=stubs/SqlServer/bin/Debug
 if [ ! -f $OUT/$PROG.exe ] || [ ! -f $SQL/SqlServer.exe ]; then dotnet build Mohaseb.slnx; fi
 [ -f $OUT/MOHASEB.mdb ] || sqlite3 $OUT/MOHASEB.mdb < 003_MohasebA/src/MOHASEB.sql
-# The sign-in stand-in accepts any Windows account; the client library wants one to offer.
-export NTLM_USER_FILE=$PWD/stubs/SqlServer/bin/ntlm_users
-echo "$(hostname):$(whoami):mohaseb" > $NTLM_USER_FILE
-export MONO_IOMAP=all
-SERVER=
-if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
-  mono $SQL/SqlServer.exe stubs/SqlServer/bin/data 002_MohasebS/src/RALLANIA.sql &
-  SERVER=$!
-  trap 'kill $SERVER 2>/dev/null' EXIT
-  for i in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done
-fi
+source stubs/SqlServer/serve.sh stubs/SqlServer/bin/data
 cd $OUT && mono $PROG.exe
