@@ -410,12 +410,11 @@ Public Class MohasebSTests
         TypeLine(f.DataGridView1, "0", "2", "3", "50", "4", "2", "5", "0")
         f.SAVEBUTTON.PerformClick()
         Assert.Equal(2, Stored("SELECT COUNT(*) FROM SALESITEMS WHERE SLS2 = @p0", number))
-        f.EDITBUTTON.PerformClick()
         Assert.Equal("370", f.TEXT4.Text)
         Assert.Equal("370.00", f.TEXT19.Text)
         Assert.Equal("ثلاثمائة وسبعون جنيها فقط لاغير", f.TEXT20.Text.TrimEnd())
         Assert.Equal(3, f.DataGridView1.Rows.Count)
-        Assert.Equal("ثلاثمائة وسبعون جنيها فقط لاغير", Stored("SELECT SLS22 FROM SALES WHERE SLS2 = @p0", number))
+        Assert.Equal({"370", "370.00", "ثلاثمائة وسبعون جنيها فقط لاغير"}, {Stored("SELECT SLS6 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS21 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS22 FROM SALES WHERE SLS2 = @p0", number)})
     End Sub
 
     <Fact>
@@ -429,10 +428,9 @@ Public Class MohasebSTests
         f.ComboBox1.Text = supplier
         EnterNumber(f.TEXT2, number, f.TEXT3)
         TypeLine(f.DataGridView1, "0", "1", "3", "20", "4", "5", "5", "0")
+        f.TEXT5.Text = "10"
         f.SAVEBUTTON.PerformClick()
         Assert.Equal(100.0, Stored("SELECT BITM5 * BITM6 FROM BUYSITEMS WHERE BUY2 = @p0", number))
-        f.TEXT5.Text = "10"
-        f.EDITBUTTON.PerformClick()
         Assert.Equal("90.00", f.TEXT19.Text)
         Assert.Equal("تسعون جنيها فقط لاغير", Stored("SELECT BUY22 FROM BUYS WHERE BUY2 = @p0", number))
         Dim s = Open(Of frmSupplies3)(main.MENU1018)
@@ -442,7 +440,8 @@ Public Class MohasebSTests
         s.ComboBox1.Text = CStr(Stored("SELECT BUY5 FROM BUYS WHERE BUY2 = @p0", number))
         s.DateTimePicker1.Value = New Date(2024, 9, 1) : s.DateTimePicker2.Value = New Date(2024, 9, 10)
         s.SEARCHBUTTON.PerformClick()
-        Assert.Equal(number, CType(s.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Single()(1))
+        Dim found = CType(s.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Single()
+        Assert.Equal({CObj(number), "100", "90.00"}, {found(1), found(4), found(5)})
     End Sub
 
     <Fact>
@@ -453,15 +452,16 @@ Public Class MohasebSTests
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number, f.TEXT3)
         Assert.Equal(1, Stored("SELECT COUNT(*) FROM MOVES WHERE MOV2 = @p0", number))
+        f.TEXT3.Text = "قيد"
         TypeLine(f.DataGridView1, "0", "1", "2", "101", "3", "100", "4", "0")
         TypeLine(f.DataGridView1, "0", "2", "2", "201", "3", "0", "4", "60")
         f.SAVEBUTTON.PerformClick()
         Assert.Equal(2, Stored("SELECT COUNT(*) FROM MOVESDATA WHERE MOV2 = @p0", number))
         Assert.Equal("100", f.TEXT7.Text)
         Assert.Equal("60", f.TEXT8.Text)
+        Assert.Equal({"قيد", "100"}, {Stored("SELECT MOV4 FROM MOVES WHERE MOV2 = @p0", number), Stored("SELECT MOV8 FROM MOVES WHERE MOV2 = @p0", number)})
         Dim shown = Screens.Messages(Sub() f.EDITBUTTON.PerformClick())
         Assert.Equal({"اجمالى الطرف المدين لايساوى اجمالى الطرف الدائن"}, shown)
-        Assert.Equal("100", Stored("SELECT MOV8 FROM MOVES WHERE MOV2 = @p0", number))
         Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
         Assert.Equal(0, Stored("SELECT COUNT(*) FROM MOVESDATA WHERE MOV2 = @p0", number))
     End Sub
@@ -478,7 +478,6 @@ Public Class MohasebSTests
         f.SAVEBUTTON.PerformClick()
         Assert.Equal("202.00", f.TEXT20.Text)
         Assert.Equal(1, Stored("SELECT COUNT(*) FROM LETTEROFCREDITSITEMS WHERE LOC2 = @p0", number))
-        f.EDITBUTTON.PerformClick()
         Assert.Equal("202.00", Stored("SELECT LOC24 FROM LETTEROFCREDITS WHERE LOC2 = @p0", number))
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))

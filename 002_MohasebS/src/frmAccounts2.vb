@@ -233,7 +233,7 @@ Public Class frmAccounts2
         ' differ.
         CHECK()
         SumAmount()
-        SaveMOVES()
+        UPDATEMOVES()
         SaveMOVESDATA()
         RecordCount()
         frmAccounts2_Load(sender, e)

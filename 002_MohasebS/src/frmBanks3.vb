@@ -176,7 +176,7 @@ Public Class frmBanks3
         frmBanks3_Load(sender, e)
         BS.Position = y
         SumAmount()
-        SaveLETTEROFCREDITS()
+        UPDATELETTEROFCREDITS()
         SaveLETTEROFCREDITSITEMS()
     End Sub
     Private Sub SaveLETTEROFCREDITS()

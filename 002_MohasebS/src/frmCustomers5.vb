@@ -256,7 +256,8 @@ Public Class frmCustomers5
         ' restored afterwards.
         FALLPOSITION = BS.Position
 
-        ' SumAmount runs first so that SLS6 is saved with the current items total.
+        ' The header is written again after the lines are stored and reloaded, so that SLS6
+        ' holds their total.
         SumAmount()
         UPDATESALES()
         SaveSALESITEMS()
@@ -266,7 +267,7 @@ Public Class frmCustomers5
         BS.Position = FALLPOSITION
 
         SumAmount()
-        SaveSALES()
+        UPDATESALES()
         SaveSALESITEMS()
 
     End Sub

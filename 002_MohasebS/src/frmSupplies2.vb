@@ -350,7 +350,7 @@ Public Class frmSupplies2
         frmSupplies2_Load(sender, e)
         BS.Position = MYPOSITION5
         SumAmount()
-        SaveBUYS()
+        UPDATEBUYS()
         SaveBUYSITEMS()
     End Sub
 
