@@ -290,6 +290,7 @@ Public Class MohasebATests1
         f.editLOCNUMBER.Text = "LC-1"
         f.editLOCCURRENCYRATE.Text = "15.5"
         f.editLOCPSALES.Text = "10"
+        f.editLOCPCOMINDS.Text = "5"
         f.editLOCCHARGEBANK.Text = "100"
         f.btnUpdate.PerformClick()
         ' a line of the grid: 4 at 50 less 10 percent
@@ -303,8 +304,9 @@ Public Class MohasebATests1
         f = New MohasebA.frmBanks4
         f.Show()
         Assert.True(Seek(f.btnNavNext, Function() f.editLOCNUMBER.Text = "LC-1"))
-        ' value 180 * 15.5, sales tax 10 percent of it, total value + bank charge
-        Assert.Equal({180.0, 2790.0, 279.0, 2890.0, 2890.0}, {f.editSUBTOTAL, f.editLOCVALUEEGYPTION, f.editLOCSALESTAX, f.editLOCTOTAL, f.editLOCSUMTOTAL}.Select(Function(t) Val(t.Text)))
+        ' value 180 * 15.5, sales tax 10 and industrial tax 5 percent of it, total value + industrial
+        ' tax + bank charge, grand total that + sales tax
+        Assert.Equal({180.0, 2790.0, 279.0, 3029.5, 3308.5}, {f.editSUBTOTAL, f.editLOCVALUEEGYPTION, f.editLOCSALESTAX, f.editLOCTOTAL, f.editLOCSUMTOTAL}.Select(Function(t) Val(t.Text)))
         f.Dispose()
         Dim s As New MohasebA.frmBanks5
         s.Show()

@@ -379,11 +379,27 @@ Public Class MohasebATests2
     End Sub
 
     <Fact>
-    Public Sub OpenFile_ChoosesAFile()
+    Public Sub OpenFile_ScreensOpenedAfterShowThatFilesRecords()
+        Dim other = IO.Path.Combine(IO.Path.GetTempPath(), Unique("MOHASEB") & ".mdb")
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MOHASEB.mdb"), other)
+        Dim name = Unique("حساب")
+        StoredIn(other, "INSERT INTO ACCOUNTTREE (ACCOUNTNUMBER, ACCOUNTNAME) VALUES (1, @p0)", name)
         Dim main = SignIn("admin", "admin")
-        main.dlgCommonDialog1.FileName = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MOHASEB.mdb")
-        Answered(DialogResult.OK, Sub() main.mnuOPENFILE.PerformClick())
-        Assert.Equal("مؤسسة النموذج   مدير الحسابات", main.Text)
+        Dim kept = Module1.constring
+        Try
+            main.dlgCommonDialog1.FileName = other
+            Answered(DialogResult.OK, Sub() main.mnuOPENFILE.PerformClick())
+            Dim f = Open(Of frmAccounts1)(main.mnuACCOUNTTREE)
+            Assert.Contains(name, f.List1.Items.Cast(Of Object).Select(Function(o) f.List1.GetItemText(o)))
+        Finally
+            Module1.constring = kept
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MoneyMoves_OpenTheJournalEntriesScreen()
+        Dim main = SignIn("admin", "admin")
+        Assert.NotNull(Open(Of MohasebS.frmAccounts2)(main.mnuMONEYMOVE))
     End Sub
 
     <Fact>

@@ -87,7 +87,7 @@ Partial Public Class frmBanks4
         editLOCSALESTAX.Text = Format(Val(editLOCVALUEEGYPTION.Text) * Val(editLOCPSALES.Text) / 100, "Fixed")
         editLOCCOMINDSTAX.Text = Format(Val(editLOCVALUEEGYPTION.Text) * Val(editLOCPCOMINDS.Text) / 100, "Fixed")
         editLOCTOTAL.Text = Format(Val(editLOCVALUEEGYPTION.Text) + Val(editLOCCOMINDSTAX.Text) + Val(editLOCCHARGEBANK.Text) + Val(editLOCCHARGECUSTOMS.Text) + Val(editLOCCHARGESENDDOCUMENTS.Text) + Val(editLOCCHARGETRANSPORT.Text) + Val(editLOCENVIRONMENT.Text) + Val(editLOCOTHERCHARGE.Text), "Fixed")
-        editLOCSUMTOTAL.Text = Format(Val(editLOCTOTAL.Text) + Val(editLOCCOMINDSTAX.Text), "Fixed")
+        editLOCSUMTOTAL.Text = Format(Val(editLOCTOTAL.Text) + Val(editLOCSALESTAX.Text), "Fixed")
         RecordCount()
     End Sub
 

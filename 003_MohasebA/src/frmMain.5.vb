@@ -178,6 +178,7 @@ Partial Public Class frmMain
             .ShowDialog()
             If Len(.FileName) > 0 Then
                 O = dlgCommonDialog1.FileName
+                constring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source =" & O
             End If
         End With
         Me.Text = "مؤسسة النموذج   مدير الحسابات"
@@ -301,7 +302,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub mnuMONEYMOVE_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMONEYMOVE.Click
         On Error Resume Next
-        Dim frm As New frmAccounts4
+        Dim frm As New MohasebS.frmAccounts2
         frm.Show()
 
 
