@@ -198,17 +198,30 @@ Public Class MohasebATests1
         f.FIELDS(3).Text = "Vend C1"
         f.btnUpdate.PerformClick()
         f.btnAddLine.PerformClick()
+        f.btnAddLine.PerformClick()
         Dim line = f.DataGridView1.Rows(0)
         line.Cells(2).Value = "Paper" : line.Cells(3).Value = 50.0 : line.Cells(4).Value = 4.0
+        line = f.DataGridView1.Rows(1)
+        line.Cells(2).Value = "Ink" : line.Cells(3).Value = 100.0 : line.Cells(4).Value = 1.0 : line.Cells(5).Value = 20.0
+        ' rates: discount 10, sales tax 10, discount tax 1 (taken off a purchase), workers' fund 5 per thousand; stamp 3
+        f.FIELDS(6).Text = "10" : f.FIELDS(9).Text = "10" : f.FIELDS(11).Text = "1" : f.FIELDS(15).Text = "5" : f.FIELDS(19).Text = "3"
         f.btnUpdate.PerformClick()
         f.Dispose()
         f = New MohasebA.frmSuppliers1
         f.Show()
         Assert.True(Seek(f.btnNavNext, Function() f.FIELDS(1).Text = "PI-1"))
         Assert.Equal("Vend C1", f.FIELDS(3).Text)
-        Assert.Equal(1, f.DataGridView1.Rows.Count)
-        Assert.Equal({"Paper", "50", "4"}, f.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell).Skip(2).Take(3).Select(Function(c) CStr(c.FormattedValue)))
+        Assert.Equal(2, f.DataGridView1.Rows.Count)
+        Assert.Equal({"Paper", "50", "4", "", "200"}, f.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell).Skip(2).Take(5).Select(Function(c) CStr(c.FormattedValue)))
         f.Dispose()
+        ' lines 200 + 80; less 28 is 252; less 1.26 and 2.52, plus 25.20 and 3
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MOHASEB.mdb")), cmd As New Mono.Data.Sqlite.SqliteCommand("SELECT SUBTOTAL, NETINVOICE, SUMTOTALS, WORDCHR FROM PURCHASES WHERE PINVOICENUMBER = 'PI-1'", c)
+            c.Open()
+            Dim stored = cmd.ExecuteReader()
+            stored.Read()
+            Assert.Equal({280.0, 252.0, 276.42}, {stored(0), stored(1), stored(2)})
+            Assert.Equal(MohasebS.Module1.CALSATRO(276.42D, "EGYPT"), stored(3))
+        End Using
         Dim s As New MohasebA.frmSuppliers2
         s.Show()
         Assert.Contains("PI-1", s.ComboBox3.Items.Cast(Of Object).Select(Function(i) CStr(i)))

@@ -296,6 +296,45 @@ Public Class MohasebATests2
     End Sub
 
     <Fact>
+    Public Sub Sales_InvoiceWithTwoLines_TotalsStoredAndListedBySearch()
+        Dim customer = Unique("عميل"), employee = Unique("مندوب"), number = Unique("S-")
+        Stored("INSERT INTO CUSTOMERS (CODE, CUSTOMERNAME) VALUES (@p0, @p0)", customer)
+        Stored("INSERT INTO SALESEMPLOYEES (CODE, NAME) VALUES (@p0, @p0)", employee)
+        Dim main = SignIn("admin", "admin")
+        Dim f = Open(Of frmCustomers3)(main.mnuSALES)
+        f.btnAdd.PerformClick()
+        f.FIELDS(1).Text = number : f.FIELDS(2).Text = "77"
+        f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf(customer)
+        f.ComboBox2.SelectedIndex = f.ComboBox2.Items.IndexOf(employee)
+        f.btnUpdate.PerformClick()
+        For Each line In {({"ورق", 50.0, 4.0, 0.0}), ({"حبر", 100.0, 1.0, 20.0})}
+            f.btnAddLine.PerformClick()
+            For i = 0 To 3
+                f.DataGridView1.Rows(f.DataGridView1.Rows.Count - 1).Cells(i + 2).Value = line(i)
+            Next
+        Next
+        ' rates: discount 10, sales tax 10, addition tax 1 (added to a sale), workers' fund 5 per thousand; stamp 3
+        f.FIELDS(6).Text = "10" : f.FIELDS(9).Text = "10" : f.FIELDS(11).Text = "1" : f.FIELDS(15).Text = "5" : f.FIELDS(19).Text = "3"
+        f.btnUpdate.PerformClick()
+        ' lines 200 + 80; less 28 is 252; less 1.26, plus 25.20, 2.52 and 3
+        Assert.Equal("281.46", f.FIELDS(17).Text)
+        Assert.Equal(80.0, Stored("SELECT SUBTOTALS FROM SALESCATEGORIES WHERE SINVOICENUMBER = @p0 AND CATEGORYNAME = 'حبر'", number))
+        Assert.Equal({280.0, 252.0, 281.46}, {"SUBTOTAL", "NETINVOICE", "SUMTOTALS"}.Select(Function(c) CDbl(Stored("SELECT " & c & " FROM SALES WHERE SINVOICENUMBER = @p0", number))))
+        Assert.Equal(MohasebS.Module1.CALSATRO(281.46D, "EGYPT"), Stored("SELECT WORDCHR FROM SALES WHERE SINVOICENUMBER = @p0", number))
+        Assert.Equal(employee, Stored("SELECT SALESEMPLOYEES FROM SALES WHERE SINVOICENUMBER = @p0", number))
+        Dim s = Open(Of frmCustomers5)(main.mnuSALESSEARCHANDPRINT)
+        Assert.Equal({"من فضلك حدد رقم الفاتورة  "}, Screens.Messages(Sub() s.SEARCHANDPRINTBUTTON.PerformClick()))
+        Dim listed = Function(c As ComboBox) c.Items.Cast(Of Object).Select(Function(o) CStr(o))
+        Assert.Contains(number, listed(s.ComboBox3))
+        Assert.Contains("77", listed(s.ComboBox4))
+        Assert.Contains(customer, listed(s.ComboBox5))
+        Assert.Contains("حبر", listed(s.ComboBox6))
+        s.ComboBox3.Text = number
+        s.SEARCHANDPRINTBUTTON.PerformClick()
+        Assert.Contains("{SALES.SINVOICENUMBER} like '" & number & "'", Application.OpenForms.OfType(Of frmPrint).Last().CrystalReportViewer1.ShownText)
+    End Sub
+
+    <Fact>
     Public Sub Company_SaveWithLogo_OneRecordOnly()
         Stored("DELETE FROM COMPANY")
         Dim main = SignIn("admin", "admin")

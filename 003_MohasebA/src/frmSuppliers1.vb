@@ -73,6 +73,20 @@ Public Class frmSuppliers1
         DSPURCHASES.PURCHASESCATEGORIES.Rows.Add(LINE)
     End Sub
 
+    ''' <summary>
+    ''' A line's price, quantity or discount changed: the lines' values and the invoice's SUBTOTAL
+    ''' again, and with it its totals.
+    ''' </summary>
+    Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+        On Error Resume Next
+        FIELDS(5).Text = LINESTOTAL(LINES)
+    End Sub
+
+    Private Sub calculation(ByVal sender As Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        INVOICETOTALS(FIELDS, False)
+    End Sub
+
     Private Sub bmp_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bmp.PositionChanged
         On Error Resume Next
         RecordCount()
@@ -98,16 +112,17 @@ Public Class frmSuppliers1
     End Sub
 
     ''' <summary>
-    ''' Commits the box and the grid row being edited, sends the invoices and then the lines to the
+    ''' Commits the grid row and the box being edited, sends the invoices and then the lines to the
     ''' tables, and reloads so new lines show the codes the table gave them.
     ''' </summary>
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         On Error Resume Next
         Dim P As Integer
         FIELDS(22).Text = USERNAME
-        bmp.EndCurrentEdit()
+        ' The line being typed first, as its value changes the invoice's totals.
         DataGridView1.EndEdit()
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).EndEdit()
+        bmp.EndCurrentEdit()
         P = bmp.Position
         OleDbDataAdapter1.Update(DSPURCHASES)
         OleDbDataAdapter2.Update(DSPURCHASES)
