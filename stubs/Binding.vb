@@ -198,8 +198,13 @@ Namespace MonoForms
             If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf SelectCurrent))
         End Sub
 
+        ''' <summary>
+        ''' Only a list holding the table's rows selects: before, Mono's manager of the list still
+        ''' stands on a row that may be gone (a cancelled new row), and moving it ends that row's edit,
+        ''' which throws; the table's view swallows that and the list never hears of the removal.
+        ''' </summary>
         Private Sub SelectCurrent()
-            If rows IsNot Nothing AndAlso Not IsDisposed AndAlso rows.Position < Items.Count AndAlso SelectedIndex <> rows.Position Then SelectedIndex = rows.Position
+            If rows IsNot Nothing AndAlso Not IsDisposed AndAlso Items.Count = rows.Count AndAlso SelectedIndex <> rows.Position Then SelectedIndex = rows.Position
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)

@@ -219,7 +219,10 @@ Public Class MohasebATests2
                                      End Sub)
         Assert.Equal({"تم تسجيل بيانات الصنف سابقاً"}, shown)
         Assert.Equal(1L, Stored("SELECT COUNT(*) FROM STOCKSITEMS WHERE ITEMCODE = @p0", CDbl(item)))
+        ' Cancel drops the refused row from the list too, which then repaints no removed row.
+        f.btnCancel.PerformClick()
         f.editITEMCODE.Text = Unique("7")
+        Assert.Equal(f.EgyDataset1.Tables("STOCKSITEMS").Rows.Count, f.ListBox1.Items.Count)
     End Sub
 
     <Fact>
