@@ -96,7 +96,9 @@ Public Class frmLogin
             BUTTON2 = CInt(.Item("USR14")) <> 0
             BUTTON3 = CInt(.Item("USR15")) <> 0
             BUTTON4 = CInt(.Item("USR16")) <> 0
-            ' The MohasebA screens that the menus open read their buttons' rights from MohasebA.
+            ' The MohasebA screens that the menus open read the user and their buttons' rights from
+            ' MohasebA.
+            MohasebA.Module1.USERNAME = USERNAME
             MohasebA.Module1.BUTTONADD = BUTTON1
             MohasebA.Module1.BUTTONEDIT = BUTTON2
             MohasebA.Module1.BUTTONDELETE = BUTTON3
