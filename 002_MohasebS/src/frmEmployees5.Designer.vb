@@ -14,6 +14,7 @@ Partial Class frmEmployees5
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents SEARCHBUTTON As PinkieControls.ButtonXP
+    Friend WithEvents PRINTBUTTON As PinkieControls.ButtonXP
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -21,6 +22,7 @@ Partial Class frmEmployees5
         Me.Label1 = New System.Windows.Forms.Label
         Me.ComboBox1 = New System.Windows.Forms.ComboBox
         Me.SEARCHBUTTON = New PinkieControls.ButtonXP
+        Me.PRINTBUTTON = New PinkieControls.ButtonXP
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -43,6 +45,13 @@ Partial Class frmEmployees5
         Me.SEARCHBUTTON.Size = New System.Drawing.Size(120, 32)
         Me.SEARCHBUTTON.Text = "بحث"
         '
+        'PRINTBUTTON
+        '
+        Me.PRINTBUTTON.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.PRINTBUTTON.Location = New System.Drawing.Point(136, 8)
+        Me.PRINTBUTTON.Size = New System.Drawing.Size(120, 32)
+        Me.PRINTBUTTON.Text = "طباعة"
+        '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
@@ -59,6 +68,7 @@ Partial Class frmEmployees5
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.SEARCHBUTTON)
+        Me.Controls.Add(Me.PRINTBUTTON)
         Me.Controls.Add(Me.DataGridView1)
         Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
