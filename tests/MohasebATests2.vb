@@ -307,8 +307,10 @@ Public Class MohasebATests2
         Dim f = Open(Of frmCustomers3)(main.mnuSALES)
         f.btnAdd.PerformClick()
         f.FIELDS(1).Text = number : f.FIELDS(2).Text = "77"
-        f.ComboBox1.SelectedIndex = f.ComboBox1.Items.IndexOf(customer)
-        f.ComboBox2.SelectedIndex = f.ComboBox2.Items.IndexOf(employee)
+        For Each picked In {(3, customer), (22, employee)}
+            Dim list = CType(f.FIELDS(picked.Item1), ComboBox)
+            list.SelectedIndex = list.Items.IndexOf(picked.Item2)
+        Next
         f.btnUpdate.PerformClick()
         For Each line In {({"ورق", 50.0, 4.0, 0.0}), ({"حبر", 100.0, 1.0, 20.0})}
             f.btnAddLine.PerformClick()

@@ -10,10 +10,11 @@ Partial Class frmSuppliers1
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' The invoice's boxes, FIELDS(i) bound to PURCHASES column COLUMNS(i), each with its caption
-    ''' to the right, in two columns of thirteen; the invoice date shows as a short date.
+    ''' The invoice's boxes, FIELDS(i) bound to HEADER's column COLUMNS(i), each with its caption to
+    ''' the right, in two columns of thirteen; the invoice date shows as a short date, and a column of
+    ''' LISTS is a list.
     ''' </summary>
-    Friend FIELDS(24) As System.Windows.Forms.TextBox
+    Friend FIELDS() As System.Windows.Forms.Control
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents btnNavFirst As PinkieControls.ButtonXP
     Friend WithEvents btnNavPrev As PinkieControls.ButtonXP
@@ -32,9 +33,7 @@ Partial Class frmSuppliers1
     Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Dim COLUMNS() As String = {"CODE", "PINVOICENUMBER", "ORDERNUMBER", "VENDERNAME", "INVOICEDATE", "SUBTOTAL", "PDISCOUNT", "VPDISCOUNT", "NETINVOICE", "PSALES", "SALESTAX", "PADDITION", "ADDITIONTAX", "PDISCOUNTTAX", "COMINDSTAX", "PEGCABBOX", "EGCABBOX", "SUMTOTALS", "WORDCHR", "STAMP", "POTHERADDITION", "OTHERADDITION", "USERNAME", "REVIEWERNAME", "REVIEWDATE"}
-        Dim CAPTIONS() As String = {"مسلسل", "رقم الفاتورة", "رقم الاذن", "المورد", "التاريخ", "اجمالى الاصناف", "نسبة الخصم", "الخصم", "صافى الاصناف", "نسبة ض المبيعات", "ض المبيعات", "نسبة ض خصم", "ض خصم", "نسبة ض ا ت ص", "ض ا ت ص", "نسبة ص العاملين", "ص العاملين", "اجمالى الفاتورة", "المبلغ بالحروف", "ض دمغة", "نسبة اضافات آخرى", "اضافات آخرى", "اسم المستخدم", "اسم المراجع", "تاريخ المراجعة"}
-        Dim LINECOLUMNS() As String = {"CODESERIAL", "CATEGORYCODE", "CATEGORYNAME", "UNITPRICE", "QUANTITY", "DISCOUNT", "SUBTOTALS", "PINVOICENUMBER"}
+        Dim LINECOLUMNS() As String = {"CODESERIAL", "CATEGORYCODE", "CATEGORYNAME", "UNITPRICE", "QUANTITY", "DISCOUNT", "SUBTOTALS", NUMBER}
         Dim LINECAPTIONS() As String = {"مسلسل", "كود الصنف", "الصنف", "السعر", "الكمية", "الخصم", "القيمة"}
         Dim LBL As System.Windows.Forms.Label
         Dim BIND As System.Windows.Forms.Binding
@@ -46,6 +45,7 @@ Partial Class frmSuppliers1
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        ReDim Me.FIELDS(COLUMNS.Length - 1)
         For i = 0 To COLUMNS.Length - 1
             LBL = New System.Windows.Forms.Label
             LBL.BackColor = System.Drawing.Color.Transparent
@@ -53,12 +53,16 @@ Partial Class frmSuppliers1
             LBL.Location = New System.Drawing.Point(526 - 338 * (i \ 13), 8 + 26 * (i Mod 13))
             LBL.Size = New System.Drawing.Size(150, 26)
             LBL.Text = CAPTIONS(i)
-            BIND = New System.Windows.Forms.Binding("Text", Me.DSPURCHASES, "PURCHASES." & COLUMNS(i), True)
-            If Me.DSPURCHASES.PURCHASES.Columns(COLUMNS(i)).DataType Is GetType(Date) Then BIND.FormatString = "d"
-            Me.FIELDS(i) = New System.Windows.Forms.TextBox
+            BIND = New System.Windows.Forms.Binding("Text", Me.DS, HEADER & "." & COLUMNS(i), True)
+            If Me.DS.Tables(HEADER).Columns(COLUMNS(i)).DataType Is GetType(Date) Then BIND.FormatString = "d"
+            If LISTS.ContainsKey(COLUMNS(i)) Then
+                Me.FIELDS(i) = New System.Windows.Forms.ComboBox
+            Else
+                Me.FIELDS(i) = New System.Windows.Forms.TextBox
+                CType(Me.FIELDS(i), System.Windows.Forms.TextBox).ReadOnly = (i >= USERFIELD)
+                CType(Me.FIELDS(i), System.Windows.Forms.TextBox).TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+            End If
             Me.FIELDS(i).DataBindings.Add(BIND)
-            Me.FIELDS(i).ReadOnly = (i >= 22)
-            Me.FIELDS(i).TextAlign = System.Windows.Forms.HorizontalAlignment.Center
             Me.FIELDS(i).Location = New System.Drawing.Point(346 - 338 * (i \ 13), 8 + 26 * (i Mod 13))
             Me.FIELDS(i).Size = New System.Drawing.Size(180, 26)
             ' The boxes of SUBTOTAL to OTHERADDITION work the totals out again as they change.
@@ -85,30 +89,30 @@ Partial Class frmSuppliers1
         '
         'OleDbDataAdapter1 (invoices) and OleDbDataAdapter2 (their lines)
         '
-        Me.OleDbDataAdapter1.TableMappings.Add("Table", "PURCHASES")
-        Me.OleDbDataAdapter1.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT CODE, PINVOICENUMBER, ORDERNUMBER, VENDERNAME, INVOICEDATE, SUBTOTAL, PDISCOUNT, VPDISCOUNT, NETINVOICE, PSALES, SALESTAX, PADDITION, ADDITIONTAX, PDISCOUNTTAX, COMINDSTAX, PEGCABBOX, EGCABBOX, SUMTOTALS, WORDCHR, STAMP, POTHERADDITION, OTHERADDITION, USERNAME, REVIEWERNAME, REVIEWDATE FROM PURCHASES", Me.OleDbConnection1)
-        Me.OleDbDataAdapter1.InsertCommand = New System.Data.OleDb.OleDbCommand("INSERT INTO PURCHASES(CODE, PINVOICENUMBER, ORDERNUMBER, VENDERNAME, INVOICEDATE, SUBTOTAL, PDISCOUNT, VPDISCOUNT, NETINVOICE, PSALES, SALESTAX, PADDITION, ADDITIONTAX, PDISCOUNTTAX, COMINDSTAX, PEGCABBOX, EGCABBOX, SUMTOTALS, WORDCHR, STAMP, POTHERADDITION, OTHERADDITION, USERNAME, REVIEWERNAME, REVIEWDATE) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Me.OleDbConnection1)
-        Me.OleDbDataAdapter1.UpdateCommand = New System.Data.OleDb.OleDbCommand("UPDATE PURCHASES SET CODE = ?, PINVOICENUMBER = ?, ORDERNUMBER = ?, VENDERNAME = ?, INVOICEDATE = ?, SUBTOTAL = ?, PDISCOUNT = ?, VPDISCOUNT = ?, NETINVOICE = ?, PSALES = ?, SALESTAX = ?, PADDITION = ?, ADDITIONTAX = ?, PDISCOUNTTAX = ?, COMINDSTAX = ?, PEGCABBOX = ?, EGCABBOX = ?, SUMTOTALS = ?, WORDCHR = ?, STAMP = ?, POTHERADDITION = ?, OTHERADDITION = ?, USERNAME = ?, REVIEWERNAME = ?, REVIEWDATE = ? WHERE CODE = ? AND PINVOICENUMBER = ?", Me.OleDbConnection1)
-        Me.OleDbDataAdapter1.DeleteCommand = New System.Data.OleDb.OleDbCommand("DELETE FROM PURCHASES WHERE CODE = ? AND PINVOICENUMBER = ?", Me.OleDbConnection1)
+        Me.OleDbDataAdapter1.TableMappings.Add("Table", HEADER)
+        Me.OleDbDataAdapter1.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT " & Join(COLUMNS, ", ") & " FROM " & HEADER, Me.OleDbConnection1)
+        Me.OleDbDataAdapter1.InsertCommand = New System.Data.OleDb.OleDbCommand("INSERT INTO " & HEADER & "(" & Join(COLUMNS, ", ") & ") VALUES (" & Join(Array.ConvertAll(COLUMNS, Function(C) "?"), ", ") & ")", Me.OleDbConnection1)
+        Me.OleDbDataAdapter1.UpdateCommand = New System.Data.OleDb.OleDbCommand("UPDATE " & HEADER & " SET " & Join(Array.ConvertAll(COLUMNS, Function(C) C & " = ?"), ", ") & " WHERE CODE = ? AND " & NUMBER & " = ?", Me.OleDbConnection1)
+        Me.OleDbDataAdapter1.DeleteCommand = New System.Data.OleDb.OleDbCommand("DELETE FROM " & HEADER & " WHERE CODE = ? AND " & NUMBER & " = ?", Me.OleDbConnection1)
         For i = 0 To COLUMNS.Length - 1
-            Me.OleDbDataAdapter1.InsertCommand.Parameters.Add(NEWPARAMETER("PURCHASES", COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Current))
-            Me.OleDbDataAdapter1.UpdateCommand.Parameters.Add(NEWPARAMETER("PURCHASES", COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Current))
+            Me.OleDbDataAdapter1.InsertCommand.Parameters.Add(NEWPARAMETER(HEADER, COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Current))
+            Me.OleDbDataAdapter1.UpdateCommand.Parameters.Add(NEWPARAMETER(HEADER, COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Current))
         Next
         For i = 0 To 1
-            Me.OleDbDataAdapter1.UpdateCommand.Parameters.Add(NEWPARAMETER("PURCHASES", "Original_" & COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Original))
-            Me.OleDbDataAdapter1.DeleteCommand.Parameters.Add(NEWPARAMETER("PURCHASES", "Original_" & COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Original))
+            Me.OleDbDataAdapter1.UpdateCommand.Parameters.Add(NEWPARAMETER(HEADER, "Original_" & COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Original))
+            Me.OleDbDataAdapter1.DeleteCommand.Parameters.Add(NEWPARAMETER(HEADER, "Original_" & COLUMNS(i), COLUMNS(i), System.Data.DataRowVersion.Original))
         Next
-        Me.OleDbDataAdapter2.TableMappings.Add("Table", "PURCHASESCATEGORIES")
-        Me.OleDbDataAdapter2.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT CODE, CODESERIAL, CATEGORYCODE, CATEGORYNAME, UNITPRICE, QUANTITY, DISCOUNT, SUBTOTALS, PINVOICENUMBER FROM PURCHASESCATEGORIES", Me.OleDbConnection1)
-        Me.OleDbDataAdapter2.InsertCommand = New System.Data.OleDb.OleDbCommand("INSERT INTO PURCHASESCATEGORIES(CODESERIAL, CATEGORYCODE, CATEGORYNAME, UNITPRICE, QUANTITY, DISCOUNT, SUBTOTALS, PINVOICENUMBER) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", Me.OleDbConnection1)
-        Me.OleDbDataAdapter2.UpdateCommand = New System.Data.OleDb.OleDbCommand("UPDATE PURCHASESCATEGORIES SET CODESERIAL = ?, CATEGORYCODE = ?, CATEGORYNAME = ?, UNITPRICE = ?, QUANTITY = ?, DISCOUNT = ?, SUBTOTALS = ?, PINVOICENUMBER = ? WHERE CODE = ?", Me.OleDbConnection1)
-        Me.OleDbDataAdapter2.DeleteCommand = New System.Data.OleDb.OleDbCommand("DELETE FROM PURCHASESCATEGORIES WHERE CODE = ?", Me.OleDbConnection1)
+        Me.OleDbDataAdapter2.TableMappings.Add("Table", LINESTABLE)
+        Me.OleDbDataAdapter2.SelectCommand = New System.Data.OleDb.OleDbCommand("SELECT CODE, " & Join(LINECOLUMNS, ", ") & " FROM " & LINESTABLE, Me.OleDbConnection1)
+        Me.OleDbDataAdapter2.InsertCommand = New System.Data.OleDb.OleDbCommand("INSERT INTO " & LINESTABLE & "(" & Join(LINECOLUMNS, ", ") & ") VALUES (" & Join(Array.ConvertAll(LINECOLUMNS, Function(C) "?"), ", ") & ")", Me.OleDbConnection1)
+        Me.OleDbDataAdapter2.UpdateCommand = New System.Data.OleDb.OleDbCommand("UPDATE " & LINESTABLE & " SET " & Join(Array.ConvertAll(LINECOLUMNS, Function(C) C & " = ?"), ", ") & " WHERE CODE = ?", Me.OleDbConnection1)
+        Me.OleDbDataAdapter2.DeleteCommand = New System.Data.OleDb.OleDbCommand("DELETE FROM " & LINESTABLE & " WHERE CODE = ?", Me.OleDbConnection1)
         For i = 0 To LINECOLUMNS.Length - 1
-            Me.OleDbDataAdapter2.InsertCommand.Parameters.Add(NEWPARAMETER("PURCHASESCATEGORIES", LINECOLUMNS(i), LINECOLUMNS(i), System.Data.DataRowVersion.Current))
-            Me.OleDbDataAdapter2.UpdateCommand.Parameters.Add(NEWPARAMETER("PURCHASESCATEGORIES", LINECOLUMNS(i), LINECOLUMNS(i), System.Data.DataRowVersion.Current))
+            Me.OleDbDataAdapter2.InsertCommand.Parameters.Add(NEWPARAMETER(LINESTABLE, LINECOLUMNS(i), LINECOLUMNS(i), System.Data.DataRowVersion.Current))
+            Me.OleDbDataAdapter2.UpdateCommand.Parameters.Add(NEWPARAMETER(LINESTABLE, LINECOLUMNS(i), LINECOLUMNS(i), System.Data.DataRowVersion.Current))
         Next
-        Me.OleDbDataAdapter2.UpdateCommand.Parameters.Add(NEWPARAMETER("PURCHASESCATEGORIES", "Original_CODE", "CODE", System.Data.DataRowVersion.Original))
-        Me.OleDbDataAdapter2.DeleteCommand.Parameters.Add(NEWPARAMETER("PURCHASESCATEGORIES", "Original_CODE", "CODE", System.Data.DataRowVersion.Original))
+        Me.OleDbDataAdapter2.UpdateCommand.Parameters.Add(NEWPARAMETER(LINESTABLE, "Original_CODE", "CODE", System.Data.DataRowVersion.Original))
+        Me.OleDbDataAdapter2.DeleteCommand.Parameters.Add(NEWPARAMETER(LINESTABLE, "Original_CODE", "CODE", System.Data.DataRowVersion.Original))
         '
         'lblNavLocation
         '
@@ -169,9 +173,9 @@ Partial Class frmSuppliers1
     ''' </summary>
     Private Function NEWPARAMETER(ByVal TABLE As String, ByVal NAME As String, ByVal COLUMN As String, ByVal VERSION As System.Data.DataRowVersion) As System.Data.OleDb.OleDbParameter
         Dim TYPE As System.Data.OleDb.OleDbType = System.Data.OleDb.OleDbType.VarWChar
-        If Me.DSPURCHASES.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Double) Then TYPE = System.Data.OleDb.OleDbType.Double
-        If Me.DSPURCHASES.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Date) Then TYPE = System.Data.OleDb.OleDbType.Date
-        If Me.DSPURCHASES.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Integer) Then TYPE = System.Data.OleDb.OleDbType.Integer
+        If Me.DS.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Double) Then TYPE = System.Data.OleDb.OleDbType.Double
+        If Me.DS.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Date) Then TYPE = System.Data.OleDb.OleDbType.Date
+        If Me.DS.Tables(TABLE).Columns(COLUMN).DataType Is GetType(Integer) Then TYPE = System.Data.OleDb.OleDbType.Integer
         Return New System.Data.OleDb.OleDbParameter(NAME, TYPE, 0, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), COLUMN, VERSION, Nothing)
     End Function
 End Class

@@ -3,15 +3,34 @@ Imports System.Data.OleDb
 ''' <summary>
 ''' Purchase invoices: the PURCHASES table in bound boxes and, in the grid, the lines of the shown
 ''' invoice (PURCHASESCATEGORIES with the same PINVOICENUMBER). An invoice is saved before its lines
-''' are added with the line button. The adapters' commands are built in InitializeComponent.
+''' are added with the line button. The adapters' commands are built in InitializeComponent. The
+''' sales invoices' screen (frmCustomers3) is this screen over SALES and SALESCATEGORIES.
 ''' </summary>
 Public Class frmSuppliers1
     Private WithEvents bmp As BindingManagerBase
-    Dim DSPURCHASES As New EgyDataSet2
-    Dim LINES As New DataView(DSPURCHASES.PURCHASESCATEGORIES)
+    ' The data set, its invoices' table HEADER with the columns COLUMNS, their lines' table
+    ' LINESTABLE, joined by the invoice number NUMBER; the columns of LISTS are picked from their SQL.
+    Dim DS As DataSet
+    Dim HEADER, LINESTABLE, NUMBER As String
+    Dim COLUMNS(), CAPTIONS() As String
+    Dim LISTS As Dictionary(Of String, String)
+    Dim SALE As Boolean
+    Dim LINES As DataView
+    Dim USERFIELD As Integer
 
     Public Sub New()
+        Me.New(New EgyDataSet2, "PURCHASES", "PURCHASESCATEGORIES", "PINVOICENUMBER", _
+            {"CODE", "PINVOICENUMBER", "ORDERNUMBER", "VENDERNAME", "INVOICEDATE", "SUBTOTAL", "PDISCOUNT", "VPDISCOUNT", "NETINVOICE", "PSALES", "SALESTAX", "PADDITION", "ADDITIONTAX", "PDISCOUNTTAX", "COMINDSTAX", "PEGCABBOX", "EGCABBOX", "SUMTOTALS", "WORDCHR", "STAMP", "POTHERADDITION", "OTHERADDITION", "USERNAME", "REVIEWERNAME", "REVIEWDATE"}, _
+            {"مسلسل", "رقم الفاتورة", "رقم الاذن", "المورد", "التاريخ", "اجمالى الاصناف", "نسبة الخصم", "الخصم", "صافى الاصناف", "نسبة ض المبيعات", "ض المبيعات", "نسبة ض خصم", "ض خصم", "نسبة ض ا ت ص", "ض ا ت ص", "نسبة ص العاملين", "ص العاملين", "اجمالى الفاتورة", "المبلغ بالحروف", "ض دمغة", "نسبة اضافات آخرى", "اضافات آخرى", "اسم المستخدم", "اسم المراجع", "تاريخ المراجعة"}, _
+            New Dictionary(Of String, String), False)
+    End Sub
+
+    Protected Sub New(ByVal DS As DataSet, ByVal HEADER As String, ByVal LINESTABLE As String, ByVal NUMBER As String, ByVal COLUMNS() As String, ByVal CAPTIONS() As String, ByVal LISTS As Dictionary(Of String, String), ByVal SALE As Boolean)
         MyBase.New()
+        Me.DS = DS : Me.HEADER = HEADER : Me.LINESTABLE = LINESTABLE : Me.NUMBER = NUMBER
+        Me.COLUMNS = COLUMNS : Me.CAPTIONS = CAPTIONS : Me.LISTS = LISTS : Me.SALE = SALE
+        LINES = New DataView(DS.Tables(LINESTABLE))
+        USERFIELD = Array.IndexOf(COLUMNS, "USERNAME")
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
@@ -20,10 +39,26 @@ Public Class frmSuppliers1
     Private Sub frmSuppliers1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         OleDbConnection1.ConnectionString = constring
-        bmp = Me.BindingContext.Item(DSPURCHASES, "PURCHASES")
+        bmp = Me.BindingContext.Item(DS, HEADER)
         LoadDataSet()
         RecordCount()
         SHOWBUTTON()
+        Dim LIST As KeyValuePair(Of String, String)
+        For Each LIST In LISTS
+            FILLCOMBO(FIELDS(Array.IndexOf(COLUMNS, LIST.Key)), LIST.Value)
+        Next
+    End Sub
+
+    Private Sub FILLCOMBO(ByVal COMBO As ComboBox, ByVal SQL As String)
+        On Error Resume Next
+        Dim DSCOMBO As New DataSet
+        Dim I As Integer
+        Dim DA As New OleDbDataAdapter(SQL, OleDbConnection1)
+        DA.Fill(DSCOMBO)
+        For I = 0 To DSCOMBO.Tables(0).Rows.Count - 1
+            COMBO.Items.Add(DSCOMBO.Tables(0).Rows(I).Item(0))
+        Next
+        DA.Dispose()
     End Sub
 
     ''' <summary>
@@ -32,11 +67,11 @@ Public Class frmSuppliers1
     ''' </summary>
     Sub LoadDataSet()
         On Error Resume Next
-        DSPURCHASES.EnforceConstraints = False
-        DSPURCHASES.Clear()
-        OleDbDataAdapter1.Fill(DSPURCHASES)
-        OleDbDataAdapter2.Fill(DSPURCHASES)
-        DSPURCHASES.EnforceConstraints = True
+        DS.EnforceConstraints = False
+        DS.Clear()
+        OleDbDataAdapter1.Fill(DS)
+        OleDbDataAdapter2.Fill(DS)
+        DS.EnforceConstraints = True
     End Sub
 
     ''' <summary>
@@ -57,9 +92,9 @@ Public Class frmSuppliers1
     ''' </summary>
     Private Sub SHOWLINES()
         On Error Resume Next
-        Dim NUMBER As String = ""
-        If bmp.Count > 0 Then NUMBER = CType(bmp.Current, DataRowView).Item("PINVOICENUMBER").ToString
-        LINES.RowFilter = "PINVOICENUMBER = '" & Replace(NUMBER, "'", "''") & "'"
+        Dim SHOWN As String = ""
+        If bmp.Count > 0 Then SHOWN = CType(bmp.Current, DataRowView).Item(NUMBER).ToString
+        LINES.RowFilter = NUMBER & " = '" & Replace(SHOWN, "'", "''") & "'"
     End Sub
 
     ''' <summary>
@@ -68,9 +103,9 @@ Public Class frmSuppliers1
     ''' </summary>
     Private Sub btnAddLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddLine.Click
         On Error Resume Next
-        Dim LINE As DataRow = DSPURCHASES.PURCHASESCATEGORIES.NewRow()
-        LINE.Item("PINVOICENUMBER") = CType(bmp.Current, DataRowView).Item("PINVOICENUMBER")
-        DSPURCHASES.PURCHASESCATEGORIES.Rows.Add(LINE)
+        Dim LINE As DataRow = DS.Tables(LINESTABLE).NewRow()
+        LINE.Item(NUMBER) = CType(bmp.Current, DataRowView).Item(NUMBER)
+        DS.Tables(LINESTABLE).Rows.Add(LINE)
     End Sub
 
     ''' <summary>
@@ -84,7 +119,7 @@ Public Class frmSuppliers1
 
     Private Sub calculation(ByVal sender As Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        INVOICETOTALS(FIELDS, False)
+        INVOICETOTALS(FIELDS, SALE)
     End Sub
 
     Private Sub bmp_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bmp.PositionChanged
@@ -118,14 +153,14 @@ Public Class frmSuppliers1
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         On Error Resume Next
         Dim P As Integer
-        FIELDS(22).Text = USERNAME
+        FIELDS(USERFIELD).Text = USERNAME
         ' The line being typed first, as its value changes the invoice's totals.
         DataGridView1.EndEdit()
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).EndEdit()
         bmp.EndCurrentEdit()
         P = bmp.Position
-        OleDbDataAdapter1.Update(DSPURCHASES)
-        OleDbDataAdapter2.Update(DSPURCHASES)
+        OleDbDataAdapter1.Update(DS)
+        OleDbDataAdapter2.Update(DS)
         LoadDataSet()
         bmp.Position = P
         RecordCount()
@@ -136,8 +171,8 @@ Public Class frmSuppliers1
     ''' </summary>
     Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REVIEWERBUTTON.Click
         On Error Resume Next
-        FIELDS(23).Text = USERNAME
-        FIELDS(24).Text = Format(Now.Date, "dd-MM-yyyy")
+        FIELDS(USERFIELD + 1).Text = USERNAME
+        FIELDS(USERFIELD + 2).Text = Format(Now.Date, "dd-MM-yyyy")
         btnUpdate_Click(sender, e)
     End Sub
 
@@ -149,7 +184,7 @@ Public Class frmSuppliers1
 
     Private Sub btnCancelAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancelAll.Click
         On Error Resume Next
-        DSPURCHASES.RejectChanges()
+        DS.RejectChanges()
         RecordCount()
     End Sub
 
