@@ -1,70 +1,22 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmEmployees3
-    Inherits System.Windows.Forms.Form
+    Inherits RECORDSSCREEN
 
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then components.Dispose()
-        MyBase.Dispose(disposing)
-    End Sub
-
-    Private components As System.ComponentModel.IContainer
+    Friend WithEvents COMBOMONTHSEARCH As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents PRINTBUTTON As PinkieControls.ButtonXP
 
     ''' <summary>
     ''' The record's boxes, FIELDS(i) for column EXW(i + 1), each with its caption to the right, in
     ''' two columns of five: the employee (EXW2) and the month (EXW3) are combo boxes, the times in
     ''' and out (EXW4, EXW5) date and time pickers. Below them the print's month and employee.
     ''' </summary>
-    Friend FIELDS(9) As System.Windows.Forms.Control
-    Friend WithEvents COMBOMONTHSEARCH As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents PRINTBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents LISTBOX As System.Windows.Forms.ListBox
-    Friend WithEvents RECORDSLABEL As System.Windows.Forms.Label
-    Friend WithEvents FIRSTBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents PREVIOUSBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents NEXTBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents LASTBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents ADDBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents SAVEBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents EDITBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents BUTTONCANCEL As PinkieControls.ButtonXP
-    Friend WithEvents DELETEBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents REVIEWERBUTTON As PinkieControls.ButtonXP
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim CAPTIONS() As String = {"مسلسل", "الموظف", "شهر", "وقت الحضور", "وقت الانصراف", "ساعات العمل الاساسية", "ساعات الاضافى", "اسم المستخدم", "اسم المراجع", "تاريخ المراجعة"}
         Dim MONTHS() As Object = {"يناير", "فبراير", "مارس", "ابريل", "مايو", "يونية", "يوليو", "اغسطس", "سبتمبر", "اكتوبر", "نوفمبر", "ديسمبر"}
         Dim LBL As System.Windows.Forms.Label
-        Dim BOX As System.Windows.Forms.TextBox
-        Dim PICKER As System.Windows.Forms.DateTimePicker
-        Dim i As Integer
         Me.SuspendLayout()
-        For i = 0 To CAPTIONS.Length - 1
-            LBL = New System.Windows.Forms.Label
-            LBL.Location = New System.Drawing.Point(734 - 338 * (i \ 5), 8 + 26 * (i Mod 5))
-            LBL.Size = New System.Drawing.Size(150, 26)
-            LBL.Text = CAPTIONS(i)
-            If i = 1 Or i = 2 Then
-                Me.FIELDS(i) = New System.Windows.Forms.ComboBox
-            ElseIf i = 3 Or i = 4 Then
-                PICKER = New System.Windows.Forms.DateTimePicker
-                PICKER.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-                PICKER.CustomFormat = "dd/MM/yyyy hh:mm tt"
-                Me.FIELDS(i) = PICKER
-            Else
-                BOX = New System.Windows.Forms.TextBox
-                BOX.ReadOnly = (i = 0 Or i >= 6)
-                BOX.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-                Me.FIELDS(i) = BOX
-            End If
-            Me.FIELDS(i).Location = New System.Drawing.Point(554 - 338 * (i \ 5), 8 + 26 * (i Mod 5))
-            Me.FIELDS(i).Size = New System.Drawing.Size(180, 26)
-            Me.Controls.Add(LBL)
-            Me.Controls.Add(Me.FIELDS(i))
-        Next
+        FIELDSBUILD(New String() {"مسلسل", "الموظف", "شهر", "وقت الحضور", "وقت الانصراف", "ساعات العمل الاساسية", "ساعات الاضافى", "اسم المستخدم", "اسم المراجع", "تاريخ المراجعة"}, "RCCHHTRRRR", 5, 734, 150, 180, 338)
         CType(Me.FIELDS(2), System.Windows.Forms.ComboBox).Items.AddRange(MONTHS)
         '
         'COMBOMONTHSEARCH, ComboBox1, PRINTBUTTON
@@ -89,61 +41,13 @@ Partial Class frmEmployees3
         Me.ComboBox1.Size = New System.Drawing.Size(180, 26)
         Me.Controls.Add(Me.ComboBox1)
         Me.PRINTBUTTON = NEWBUTTON("طباعة", 8, 176, 120)
-        '
-        'LISTBOX
-        '
-        Me.LISTBOX = New System.Windows.Forms.ListBox
-        Me.LISTBOX.BackColor = System.Drawing.Color.Pink
-        Me.LISTBOX.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.LISTBOX.Location = New System.Drawing.Point(8, 8)
-        Me.LISTBOX.Size = New System.Drawing.Size(200, 128)
-        Me.Controls.Add(Me.LISTBOX)
-        '
-        'RECORDSLABEL
-        '
-        Me.RECORDSLABEL = New System.Windows.Forms.Label
-        Me.RECORDSLABEL.BackColor = System.Drawing.Color.Pink
-        Me.RECORDSLABEL.Location = New System.Drawing.Point(88, 144)
-        Me.RECORDSLABEL.Size = New System.Drawing.Size(176, 32)
-        Me.RECORDSLABEL.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Controls.Add(Me.RECORDSLABEL)
-        Me.FIRSTBUTTON = NEWBUTTON("> |", 304, 144, 40)
-        Me.PREVIOUSBUTTON = NEWBUTTON("> ", 264, 144, 40)
-        Me.NEXTBUTTON = NEWBUTTON(" <", 48, 144, 40)
-        Me.LASTBUTTON = NEWBUTTON("| <", 8, 144, 40)
-        Me.ADDBUTTON = NEWBUTTON("اضافة", 440, 214, 72)
-        Me.SAVEBUTTON = NEWBUTTON("حفظ ", 368, 214, 72)
-        Me.EDITBUTTON = NEWBUTTON("تعديل", 296, 214, 72)
-        Me.BUTTONCANCEL = NEWBUTTON("الغاء", 224, 214, 72)
-        Me.DELETEBUTTON = NEWBUTTON("حذف", 152, 214, 72)
-        Me.REVIEWERBUTTON = NEWBUTTON("المراجع", 80, 214, 72)
+        BUTTONSBUILD(200, 128, 144, 214, 440, 892)
         '
         'frmEmployees3
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 19)
-        Me.ClientSize = New System.Drawing.Size(892, 256)
-        Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
-        Me.MaximizeBox = False
         Me.Name = "frmEmployees3"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "الاضافى"
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
-
-    ''' <summary>
-    ''' A flat button at (X, Y), W wide, added to the form. Left to right, so the arrows of the
-    ''' navigation buttons are not mirrored.
-    ''' </summary>
-    Private Function NEWBUTTON(ByVal TXT As String, ByVal X As Integer, ByVal Y As Integer, ByVal W As Integer) As PinkieControls.ButtonXP
-        NEWBUTTON = New PinkieControls.ButtonXP
-        NEWBUTTON.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        NEWBUTTON.Location = New System.Drawing.Point(X, Y)
-        NEWBUTTON.RightToLeft = System.Windows.Forms.RightToLeft.No
-        NEWBUTTON.Size = New System.Drawing.Size(W, 32)
-        NEWBUTTON.Text = TXT
-        Me.Controls.Add(NEWBUTTON)
-    End Function
 End Class
