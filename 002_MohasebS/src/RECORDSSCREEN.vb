@@ -17,7 +17,6 @@ Public Class RECORDSSCREEN
     Dim PREFIX As String
     Dim LISTCOLUMN As String
     Dim SIGNED As Boolean
-    Private components As System.ComponentModel.IContainer
 
     Friend FIELDS() As System.Windows.Forms.Control
     Friend WithEvents LISTBOX As System.Windows.Forms.ListBox
@@ -38,13 +37,6 @@ Public Class RECORDSSCREEN
         PREFIX = COLUMNPREFIX
         LISTCOLUMN = LISTCOLUMNNAME
         SIGNED = SIGNEDRECORDS
-    End Sub
-
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then components.Dispose()
-        MyBase.Dispose(disposing)
     End Sub
 
     ''' <summary>

@@ -13,7 +13,6 @@ Public Class SEARCHSCREEN
     Dim COLUMN As String
     Dim ASK As String
     Dim rpt As Object
-    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -30,13 +29,6 @@ Public Class SEARCHSCREEN
         COLUMN = COLUMNNAME
         ASK = ASKTEXT
         rpt = REPORT
-    End Sub
-
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then components.Dispose()
-        MyBase.Dispose(disposing)
     End Sub
 
     ''' <summary>
