@@ -5,7 +5,7 @@
 Public Class frmPrint
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Public WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
 
     Public Sub New()
         InitializeComponent()
