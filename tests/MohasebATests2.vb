@@ -12,17 +12,7 @@ Public Class MohasebATests2
 
     ''' <summary>Signs in through frmLOGIN and returns the frmMain it opens.</summary>
     Private Shared Function SignIn(ByVal user As String, ByVal password As String) As frmMain
-        Dim f As New frmLOGIN
-        f.Show()
-        f.TEXT1.Text = user : f.TEXT2.Text = password
-        f.OKBUTTON.PerformClick()
-        ' frmMain's clock sets the program's culture (ar-EG) on its first tick.
-        Dim until = Now.AddSeconds(3)
-        While Threading.Thread.CurrentThread.CurrentCulture.Name <> "ar-EG" AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return Application.OpenForms.OfType(Of frmMain).Single()
+        Return Screens.SignIn(Of frmMain)(New frmLOGIN, user, password)
     End Function
 
     ''' <summary>Clicks a menu entry of frmMain and returns the screen it opened.</summary>

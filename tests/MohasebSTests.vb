@@ -13,17 +13,7 @@ Public Class MohasebSTests
 
     ''' <summary>Signs in through frmLogin and returns the frmMain it opens.</summary>
     Private Shared Function SignIn(ByVal user As String, ByVal password As String) As frmMain
-        Dim f As New frmLogin
-        f.Show()
-        f.TEXT1.Text = user : f.TEXT2.Text = password
-        f.OKBUTTON.PerformClick()
-        ' frmMain's clock sets the program's culture (ar-EG) on its first tick.
-        Dim until = Now.AddSeconds(3)
-        While Threading.Thread.CurrentThread.CurrentCulture.Name <> "ar-EG" AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return Application.OpenForms.OfType(Of frmMain).Single()
+        Return Screens.SignIn(Of frmMain)(New frmLogin, user, password)
     End Function
 
     ''' <summary>Clicks a menu entry of frmMain and returns the screen it opened.</summary>

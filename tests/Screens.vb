@@ -38,6 +38,22 @@ Module Screens
         Return shown
     End Function
 
+    ''' <summary>
+    ''' Signs in through a program's sign-in screen and returns the frmMain it opens, once its clock has
+    ''' set the program's culture (ar-EG) on its first tick.
+    ''' </summary>
+    Public Function SignIn(Of TMain As Form)(ByVal login As MohasebS.SIGNINSCREEN, ByVal user As String, ByVal password As String) As TMain
+        login.Show()
+        login.TEXT1.Text = user : login.TEXT2.Text = password
+        login.OKBUTTON.PerformClick()
+        Dim until = Now.AddSeconds(3)
+        While Threading.Thread.CurrentThread.CurrentCulture.Name <> "ar-EG" AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return Application.OpenForms.OfType(Of TMain).Single()
+    End Function
+
     ''' <summary>A name no earlier run has used.</summary>
     Public Function Unique(ByVal prefix As String) As String
         Return prefix & Now.Ticks.ToString().Substring(8)
