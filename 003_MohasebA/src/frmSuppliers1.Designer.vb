@@ -65,8 +65,9 @@ Partial Class frmSuppliers1
             Me.FIELDS(i).DataBindings.Add(BIND)
             Me.FIELDS(i).Location = New System.Drawing.Point(346 - 338 * (i \ 13), 8 + 26 * (i Mod 13))
             Me.FIELDS(i).Size = New System.Drawing.Size(180, 26)
-            ' The boxes of SUBTOTAL to OTHERADDITION work the totals out again as they change.
-            If i >= 5 And i <= 21 Then AddHandler Me.FIELDS(i).TextChanged, AddressOf Me.calculation
+            ' The subtotal, the rates and the stamp work the totals out again as they change; the boxes
+            ' the totals are written to do not.
+            If Array.IndexOf(New String() {"SUBTOTAL", "PDISCOUNT", "PSALES", "PADDITION", "PDISCOUNTTAX", "PEGCABBOX", "STAMP", "POTHERADDITION"}, COLUMNS(i)) >= 0 Then AddHandler Me.FIELDS(i).TextChanged, AddressOf Me.calculation
             Me.Controls.Add(LBL)
             Me.Controls.Add(Me.FIELDS(i))
         Next
