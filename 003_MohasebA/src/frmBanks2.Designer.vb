@@ -1,115 +1,15 @@
 Partial Class frmBanks2
-    Inherits System.Windows.Forms.Form
-
-    'Form overrides dispose to clean up the component list.
-    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        If disposing AndAlso components IsNot Nothing Then components.Dispose()
-        MyBase.Dispose(disposing)
-    End Sub
-
-    Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents SEARCHBUTTON As PinkieControls.ButtonXP
-    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Inherits SEARCHSCREEN
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label1 = New System.Windows.Forms.Label
-        Me.Label2 = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox
-        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
-        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker
-        Me.SEARCHBUTTON = New PinkieControls.ButtonXP
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(664, 8)
-        Me.Label1.Size = New System.Drawing.Size(120, 26)
-        Me.Label1.Text = "اسم البنك"
-        '
-        'ComboBox1
-        '
-        Me.ComboBox1.Location = New System.Drawing.Point(364, 8)
-        Me.ComboBox1.Size = New System.Drawing.Size(300, 27)
-        '
-        'Label2
-        '
-        Me.Label2.BackColor = System.Drawing.Color.Transparent
-        Me.Label2.ForeColor = System.Drawing.Color.White
-        Me.Label2.Location = New System.Drawing.Point(664, 42)
-        Me.Label2.Size = New System.Drawing.Size(120, 26)
-        Me.Label2.Text = "من"
-        '
-        'DateTimePicker1
-        '
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.DateTimePicker1.Location = New System.Drawing.Point(514, 42)
-        Me.DateTimePicker1.Size = New System.Drawing.Size(150, 26)
-        '
-        'Label3
-        '
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.ForeColor = System.Drawing.Color.White
-        Me.Label3.Location = New System.Drawing.Point(424, 42)
-        Me.Label3.Size = New System.Drawing.Size(80, 26)
-        Me.Label3.Text = "الى"
-        '
-        'DateTimePicker2
-        '
-        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Short
-        Me.DateTimePicker2.Location = New System.Drawing.Point(274, 42)
-        Me.DateTimePicker2.Size = New System.Drawing.Size(150, 26)
-        '
-        'SEARCHBUTTON
-        '
-        Me.SEARCHBUTTON.DefaultScheme = True
-        Me.SEARCHBUTTON.Location = New System.Drawing.Point(8, 8)
-        Me.SEARCHBUTTON.Scheme = PinkieControls.ButtonXP.Schemes.Silver
-        Me.SEARCHBUTTON.Size = New System.Drawing.Size(120, 40)
-        Me.SEARCHBUTTON.Text = "بحث"
-        '
-        'DataGridView1
-        '
-        Me.DataGridView1.AllowUserToAddRows = False
-        Me.DataGridView1.AllowUserToDeleteRows = False
-        Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
-        Me.DataGridView1.Location = New System.Drawing.Point(8, 80)
-        Me.DataGridView1.ReadOnly = True
-        Me.DataGridView1.Size = New System.Drawing.Size(776, 316)
+        SEARCHBUILD("اسم البنك", True)
         '
         'frmBanks2
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(8, 19)
-        Me.BackColor = System.Drawing.Color.FromArgb(192, 0, 0)
-        Me.ClientSize = New System.Drawing.Size(792, 404)
-        Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.DateTimePicker1)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.DateTimePicker2)
-        Me.Controls.Add(Me.SEARCHBUTTON)
-        Me.Controls.Add(Me.DataGridView1)
-        Me.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.MaximizeBox = False
         Me.Name = "frmBanks2"
-        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "البنوك بحث و طباعة"
-        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
     End Sub
 End Class

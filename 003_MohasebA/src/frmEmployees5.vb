@@ -5,42 +5,16 @@ Imports System.Data.OleDb
 ''' no report for this search, so the grid is its result.
 ''' </summary>
 Public Class frmEmployees5
-    Dim con As New OleDbConnection(constring)
-
     Public Sub New()
-        MyBase.New()
+        MyBase.New("SALARIES", "OFFICERNAME", "من فضلك ادخل اسم الموظف  الذى تبحث عنه")
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
     End Sub
 
-    ''' <summary>
-    ''' Loads the distinct names of SALARIES.OFFICERNAME into ComboBox1.
-    ''' </summary>
-    Private Sub frmEmployees5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Protected Overrides Function SEARCHADAPTER(ByVal con As OleDbConnection) As OleDbDataAdapter
         On Error Resume Next
-        Dim I As Integer
-        Dim ds As New DataSet
-        Dim da As New OleDbDataAdapter("SELECT DISTINCT OFFICERNAME FROM SALARIES", con)
-        da.Fill(ds)
-        For I = 0 To ds.Tables(0).Rows.Count - 1
-            ComboBox1.Items.Add(ds.Tables(0).Rows(I).Item(0))
-        Next
-        da.Dispose()
-    End Sub
-
-    Private Sub SEARCHBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SEARCHBUTTON.Click
-        On Error Resume Next
-        If Len(ComboBox1.Text) = 0 Then
-            MessageBox.Show("من فضلك ادخل اسم الموظف  الذى تبحث عنه", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
-            ComboBox1.Focus()
-            Exit Sub
-        End If
-        Dim dt As New DataTable
-        Dim da As New OleDbDataAdapter("SELECT CODE AS [مسلسل], SALARYMONTH AS [الشهر], BASICSALARY AS [المرتب الاساسى], BONUSAMOUNT AS [قيمة العلاوة], INDUCEMENTAMOUNT AS [قيمة الحافز], EXTRAAMOUNT AS [قيمة الاضافى], CHANGEDSALARY AS [الاجر المتغير], INSURANCEAMOUNT AS [التأمينات], WORKTAX AS [ضريبة كسب عمل], ADVANCEDPAYMENT AS [سلفة], NETSALARY AS [صافى المرتب] FROM SALARIES WHERE OFFICERNAME = ? ORDER BY CODE", con)
-        da.SelectCommand.Parameters.AddWithValue("OFFICERNAME", ComboBox1.Text)
-        da.Fill(dt)
-        DataGridView1.DataSource = dt
-        da.Dispose()
-    End Sub
+        SEARCHADAPTER = New OleDbDataAdapter("SELECT CODE AS [مسلسل], SALARYMONTH AS [الشهر], BASICSALARY AS [المرتب الاساسى], BONUSAMOUNT AS [قيمة العلاوة], INDUCEMENTAMOUNT AS [قيمة الحافز], EXTRAAMOUNT AS [قيمة الاضافى], CHANGEDSALARY AS [الاجر المتغير], INSURANCEAMOUNT AS [التأمينات], WORKTAX AS [ضريبة كسب عمل], ADVANCEDPAYMENT AS [سلفة], NETSALARY AS [صافى المرتب] FROM SALARIES WHERE OFFICERNAME = ? ORDER BY CODE", con)
+        SEARCHADAPTER.SelectCommand.Parameters.AddWithValue("OFFICERNAME", ComboBox1.Text)
+    End Function
 End Class
