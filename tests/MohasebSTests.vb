@@ -457,6 +457,22 @@ Public Class MohasebSTests
     End Sub
 
     <Fact>
+    Public Sub JournalEntry_ReopenedShowsAndKeepsItsDate()
+        Dim main = SignIn("admin", "admin")
+        Dim f = Open(Of frmAccounts2)(main.MENU1026)
+        Dim number = CInt(Stored("SELECT COALESCE(MAX(MOV2), 0) + 1 FROM MOVES"))
+        f.ADDBUTTON.PerformClick()
+        f.DATETIMEPICKER.Value = New Date(2026, 6, 20)
+        EnterNumber(f.TEXT2, number, f.TEXT3)
+        f.Close()
+        f = Open(Of frmAccounts2)(main.MENU1026)
+        f.LASTBUTTON.PerformClick()
+        Assert.Equal(New Date(2026, 6, 20), f.DATETIMEPICKER.Value.Date)
+        f.EDITBUTTON.PerformClick()
+        Assert.Equal(New Date(2026, 6, 20), CDate(Stored("SELECT MOV3 FROM MOVES WHERE MOV2 = @p0", number)).Date)
+    End Sub
+
+    <Fact>
     Public Sub LetterOfCredit_TotalAndSearchLists()
         Dim main = SignIn("admin", "admin")
         Dim f = Open(Of frmBanks3)(main.MENU1022)

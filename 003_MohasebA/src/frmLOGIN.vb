@@ -30,7 +30,8 @@ Public Class frmLOGIN
             BUTTONEDIT = CBool(.Item("MOHASEBEDIT"))
             BUTTONDELETE = CBool(.Item("MOHASEBDELETE"))
             BUTTONREVIEWER = CBool(.Item("MOHASEBREVIEWER"))
-            ' The MohasebS screens that the menus open read their buttons' rights from MohasebS.
+            ' The MohasebS screens that the menus open read their user and buttons' rights from MohasebS.
+            MohasebS.Module1.USERNAME = USERNAME
             MohasebS.Module1.BUTTON1 = BUTTONADD
             MohasebS.Module1.BUTTON2 = BUTTONEDIT
             MohasebS.Module1.BUTTON3 = BUTTONDELETE
