@@ -435,15 +435,10 @@ Public Class MohasebATests2
         MohasebS.Module1.USERNAME = Nothing ' as a MohasebS sign-in earlier in this run may have set it
         Dim main = SignIn("admin", "admin")
         Dim f = Open(Of MohasebS.frmAccounts2)(main.mnuMONEYMOVE)
-        Using c As New SqlClient.SqlConnection(MohasebS.Module1.constring), cmd As New SqlClient.SqlCommand("SELECT COALESCE(MAX(MOV2), 0) + 1 FROM MOVES", c)
-            c.Open()
-            Dim number = CInt(cmd.ExecuteScalar())
-            f.ADDBUTTON.PerformClick()
-            f.TEXT2.Focus() : f.TEXT2.Text = CStr(number) : f.TEXT3.Focus()
-            cmd.CommandText = "SELECT MOV5 FROM MOVES WHERE MOV2 = @p0"
-            cmd.Parameters.AddWithValue("@p0", number)
-            Assert.Equal("admin", cmd.ExecuteScalar())
-        End Using
+        Dim number = CInt(MohasebSTests.Stored("SELECT COALESCE(MAX(MOV2), 0) + 1 FROM MOVES"))
+        f.ADDBUTTON.PerformClick()
+        MohasebSTests.EnterNumber(f.TEXT2, number, f.TEXT3)
+        Assert.Equal("admin", MohasebSTests.Stored("SELECT MOV5 FROM MOVES WHERE MOV2 = @p0", number))
     End Sub
 
     <Fact>

@@ -23,7 +23,7 @@ Public Class MohasebSTests
     End Function
 
     ''' <summary>One value straight from RALLANIA.</summary>
-    Private Shared Function Stored(ByVal sql As String, ByVal ParamArray args As Object()) As Object
+    Friend Shared Function Stored(ByVal sql As String, ByVal ParamArray args As Object()) As Object
         Using c As New SqlConnection(Module1.constring), cmd As New SqlCommand(sql, c)
             For i As Integer = 0 To args.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, args(i))
@@ -44,7 +44,7 @@ Public Class MohasebSTests
     End Sub
 
     ''' <summary>Types the number of a new entry and leaves the box, which stores the entry's header.</summary>
-    Private Shared Sub EnterNumber(ByVal box As TextBox, ByVal number As Integer, ByVal nextBox As Control)
+    Friend Shared Sub EnterNumber(ByVal box As TextBox, ByVal number As Integer, ByVal nextBox As Control)
         box.Focus()
         box.Text = CStr(number)
         nextBox.Focus()
