@@ -30,7 +30,7 @@ Module Module1
     Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" _
     (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
     'Make a call using TAPI
-    Public Declare Function tapiRequestMakeCall Lib "tapi32" (ByVal lpszdestaddress As String, ByVal lpszappname As String, ByVal lpszcalledparty As String, ByVal lpszcomment As String) As Long
+    Public Declare Function tapiRequestMakeCall Lib "tapi32" (ByVal lpszdestaddress As String, ByVal lpszappname As String, ByVal lpszcalledparty As String, ByVal lpszcomment As String) As Integer
     ''' <summary>
     ''' These are show-window values for the nShowCmd argument of ShellExecute.
     ''' </summary>
@@ -94,8 +94,8 @@ Module Module1
     End Function
 
     Public Sub ATTACHDATABASENAME(ByVal MYDBNAME As String, ByVal f1lepathprimary As String, ByVal f1lepathlog As String)
-        Dim SQLCOMM As SqlCommand
-        Dim SQLCONNT As SqlConnection
+        Dim SQLCOMM As SqlCommand = Nothing
+        Dim SQLCONNT As SqlConnection = Nothing
         Try
             ' This uses tempdb for the same reason: RALLANIA does not exist on the server until the
             ' attach succeeds.
@@ -118,6 +118,9 @@ Module Module1
             ' The failure is only shown to the user and not passed on. Callers can call
             ' GETATTACHDATABASENAME again to learn the outcome.
             Call MessageBox.Show("فشل البرنامج فى انشاء اتصال  قاعدة البيانات 'RALLANIA' بالسرفر", "ATTCH DATABASE", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+        Finally
+            If SQLCOMM IsNot Nothing Then SQLCOMM.Dispose()
+            If SQLCONNT IsNot Nothing Then SQLCONNT.Dispose()
         End Try
 
     End Sub
@@ -193,7 +196,9 @@ Module Module1
                 SqlConnection1.Open()
                 SQLCOMM.CommandText = SQLSTR
                 SQLCOMM.Parameters.AddWithValue("@VALUE", TXT.Text.Trim)
+                Err.Clear()
                 SQLCOMM.ExecuteNonQuery()
+                If Err.Number <> 0 Then MessageBox.Show(Err.Description, "حذف سجل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
                 SqlConnection1.Close()
             Else
                 MessageBox.Show("تم ايقاف عملية الحذف", "حذف سجل", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
@@ -223,7 +228,7 @@ Module Module1
                 ' AMOUNT3 is the whole part without sign. AMOUNT4 is the last two characters of
                 ' the value formatted to two decimals, so the fraction is rounded to hundredths.
                 ' For example 1234.56 becomes "000000001234.56", which gives 56.
-                AMOUNT3 = Int(Math.Abs(CALSATRO1)) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.00"), 2))
+                AMOUNT3 = Int(Math.Abs(Math.Round(CALSATRO1, 2, MidpointRounding.AwayFromZero))) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.00"), 2))
                 xSTRING = AmountWord(AMOUNT3) : A = AmountWord(AMOUNT4)
 
                 ' These checks run in order and a later match overwrites A. A zero fraction also
@@ -242,7 +247,7 @@ Module Module1
                 If xSTRING <> "" And AMOUNT4 = 0 Then : A = xSTRING & AMOUNT2 & "فقط لاغير " : End If
             Case "USA" ' USA
                 E = " دولار " : FF = " سنتاً " : C = "سنتات"
-                AMOUNT3 = Int(Math.Abs(CALSATRO1)) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.00"), 2))
+                AMOUNT3 = Int(Math.Abs(Math.Round(CALSATRO1, 2, MidpointRounding.AwayFromZero))) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.00"), 2))
                 xSTRING = AmountWord(AMOUNT3) : A = AmountWord(AMOUNT4)
 
                 If xSTRING <> "" And AMOUNT4 <= 2 Then : A = xSTRING & E & " و " & A & FF & "فقط لاغير " : End If
@@ -260,7 +265,7 @@ Module Module1
                 xSTRING1 = " طن " : KILO = " كيلو جرام " : D = "كيلو جرامات"
                 ' Weight uses three decimals, so the fraction counts kilograms in a ton. For
                 ' example 2.5 becomes "000000000002.500", which gives 2 tons and 500 kilograms.
-                AMOUNT3 = Int(Math.Abs(CALSATRO1)) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.000"), 3))
+                AMOUNT3 = Int(Math.Abs(Math.Round(CALSATRO1, 3, MidpointRounding.AwayFromZero))) : AMOUNT4 = Val(Strings.Right(Format$(CALSATRO1, "000000000000.000"), 3))
                 xSTRING = AmountWord(AMOUNT3) : A = AmountWord(AMOUNT4)
 
                 If xSTRING <> "" And AMOUNT4 <= 2 Then : A = xSTRING & xSTRING1 & " و " & A & KILO & "فقط لاغير " : End If
@@ -483,7 +488,7 @@ Module Module1
         ' reached by this loop.
         For Each Myctrlfrm In frm.Controls
             If TypeOf (Myctrlfrm) Is TextBox Or TypeOf (Myctrlfrm) Is ComboBox Then Myctrlfrm.Text = ""
-            If gbx Is Nothing Then Exit Sub
+            If gbx Is Nothing Then Continue For
             For Each Myctrlsex In gbx.Controls
                 If TypeOf (Myctrlsex) Is CheckBox Then Myctrlsex.Checked = False
             Next
