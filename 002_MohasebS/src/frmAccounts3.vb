@@ -3,6 +3,7 @@ Option Explicit On
 Public Class frmAccounts3
     Private WithEvents BS As New BindingSource
     Private rpt As New rptAccounts4
+    Private writeFailed As Boolean
 
     Public Sub New()
         MyBase.New()
@@ -99,6 +100,7 @@ Public Class frmAccounts3
     Private Sub SAVEBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVEBUTTON.Click
         On Error Resume Next
         SAVERECORD()
+        If writeFailed Then Exit Sub
         ' Reloading re-reads the table so the saved row is included.
         Call frmAccounts3_Load(sender, e)
     End Sub
@@ -137,6 +139,8 @@ Public Class frmAccounts3
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
     Private Sub DISPLAYRECORD()
@@ -165,6 +169,7 @@ Public Class frmAccounts3
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
         On Error Resume Next
         UPDATERECORD()
+        If writeFailed Then Exit Sub
         Call frmAccounts3_Load(sender, e)
     End Sub
     Private Sub UPDATERECORD()
@@ -218,6 +223,8 @@ Public Class frmAccounts3
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
 
     End Sub
