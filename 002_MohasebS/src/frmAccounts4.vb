@@ -4,8 +4,8 @@ Public Class frmAccounts4
     Private rpt As New rptAccounts5
 
     Private Sub frmAccounts4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' With On Error Resume Next, any failing line is skipped without a message.
-        On Error Resume Next
+        ' Any failing line stops the load and its error is shown in a message.
+        On Error GoTo LoadError
         SqlConnection1.ConnectionString = constring
         ' Constraints are off while the table is cleared and refilled, then turned back on once
         ' the rows are loaded.
@@ -27,6 +27,10 @@ Public Class frmAccounts4
         ' This shows the row at BS.Position. On an empty table the row lookup fails on every line,
         ' and the boxes keep their previous text.
         DISPLAYRECORD()
+        Exit Sub
+LoadError:
+        MsgBox(Err.Description)
+        SqlConnection1.Close()
     End Sub
     ''' <summary>
     ''' TEXT1 is not in the Handles list, so editing the serial number leaves the totals as they
@@ -81,13 +85,17 @@ Public Class frmAccounts4
         newf.Show()
     End Sub
     Private Sub SAVEBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVEBUTTON.Click
-        On Error Resume Next
-        Call SAVERECORD()
+        Try
+            Call SAVERECORD()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            SqlConnection1.Close()
+            Exit Sub
+        End Try
         ' Reloading lets the form show what the database now holds.
         frmAccounts4_Load(sender, e)
     End Sub
     Private Sub SAVERECORD()
-        On Error Resume Next
         ' Every column, including both totals, is sent as text, so the totals are stored in the
         ' "Fixed" form shown on screen.
         Dim strinsert As String = "INSERT INTO GENERALBALANCE( GBLN1,GBLN2, GBLN3, GBLN4, GBLN5, GBLN6, GBLN7, GBLN8, GBLN9, GBLN10, GBLN11, GBLN12) VALUES     ( @GBLN1,@GBLN2, @GBLN3, @GBLN4, @GBLN5, @GBLN6, @GBLN7, @GBLN8, @GBLN9, @GBLN10, @GBLN11, @GBLN12)"
@@ -134,12 +142,16 @@ Public Class frmAccounts4
         End With
     End Sub
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
-        On Error Resume Next
-        Call UPDATERECORD()
+        Try
+            Call UPDATERECORD()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            SqlConnection1.Close()
+            Exit Sub
+        End Try
         frmAccounts4_Load(sender, e)
     End Sub
     Private Sub UPDATERECORD()
-        On Error Resume Next
         ' GBLN1 is the key and is never changed here. If no row matches the trimmed TEXT1, no row
         ' changes and no error is raised.
         Dim strUpdate As String = " Update GENERALBALANCE SET  GBLN2 = @GBLN2, GBLN3 = @GBLN3, GBLN4 = @GBLN4, GBLN5 = @GBLN5, GBLN6 = @GBLN6, GBLN7 = @GBLN7, GBLN8 = @GBLN8, GBLN9 = @GBLN9, GBLN10 = @GBLN10, GBLN11 = @GBLN11, GBLN12 = @GBLN12 WHERE GBLN1 = @GBLN1"
