@@ -192,8 +192,8 @@ Public Class frmAssets
     End Sub
     Private Sub REVIEWERBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REVIEWERBUTTON.Click
         On Error Resume Next
-        ' The position is saved because the edit reloads the data set. The update writes USERNAME
-        ' and today into the reviewer fields whatever TEXT8 and TEXT9 hold.
+        ' The position is saved because the edit reloads the data set. The update writes TEXT8
+        ' and TEXT9 into the reviewer fields, so they are set to USERNAME and today first.
         i = BS.Position
         TEXT8.Text = USERNAME
         TEXT9.Text = Format(Now.Date, "dd-MM-yyyy")
@@ -266,7 +266,11 @@ Public Class frmAssets
             Module1.SqlConnection1.Close()
         End If
         Module1.SqlConnection1.Open()
+        Err.Clear()
         sqlcmd8.ExecuteNonQuery()
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description, "حفظ", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
+        End If
         SqlConnection1.Close()
     End Sub
     Private Sub DISPLAYRECORD()
@@ -328,16 +332,20 @@ Public Class frmAssets
             .Parameters.Add("@ASS7", SqlDbType.Float).Value = TEXT5.Text.Trim
             .Parameters.Add("@ASS8", SqlDbType.NVarChar).Value = TEXT6.Text.Trim
             .Parameters.Add("@ASS9", SqlDbType.NVarChar).Value = USERNAME
-            .Parameters.Add("@ASS10", SqlDbType.NVarChar).Value = USERNAME
+            .Parameters.Add("@ASS10", SqlDbType.NVarChar).Value = TEXT8.Text.Trim
             ' The review date is stored as dd-MM-yyyy text, not a date.
-            .Parameters.Add("@ASS11", SqlDbType.NVarChar).Value = Format(Now.Date, "dd-MM-yyyy")
+            .Parameters.Add("@ASS11", SqlDbType.NVarChar).Value = TEXT9.Text.Trim
             .CommandText = sql
         End With
         If Module1.SqlConnection1.State = ConnectionState.Open Then
             Module1.SqlConnection1.Close()
         End If
         Module1.SqlConnection1.Open()
+        Err.Clear()
         sqlcmd9.ExecuteNonQuery()
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description, "تعديل", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
+        End If
         SqlConnection1.Close()
     End Sub
     Private Sub LISTBOX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LISTBOX.Click
