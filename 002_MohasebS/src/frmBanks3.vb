@@ -147,10 +147,10 @@ Public Class frmBanks3
         End Select
     End Sub
     Private Sub ADDBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADDBUTTON.Click
-        ' This is read before AddNew, so the new row is not counted. With 4 records the new serial
-        ' is 5. The serial comes from the count, not from the highest LOC1.
-        Dim ID As Double = BS.Count
+        ' This is read before AddNew, so the new row is not counted. With a highest LOC1 of 4 the
+        ' new serial is 5. The serial comes from the highest LOC1, not from the count.
         On Error Resume Next
+        Dim ID As Double = Val(ds3.Tables("LETTEROFCREDITS").Compute("MAX(LOC1)", "").ToString)
         ' Pending edits to the current row are committed before the new row is added.
         BS.EndEdit()
         BS.AddNew()
@@ -171,6 +171,7 @@ Public Class frmBanks3
         y = BS.Position
         SumAmount()
         UPDATELETTEROFCREDITS()
+        UPDATELETTEROFCREDITSITEMS()
         SaveLETTEROFCREDITSITEMS()
         RecordCount()
         frmBanks3_Load(sender, e)
@@ -181,6 +182,9 @@ Public Class frmBanks3
     End Sub
     Private Sub SaveLETTEROFCREDITS()
         On Error Resume Next
+        ' A letter whose LOC1 is already loaded is stored, so it is not inserted again.
+        Dim n As Integer = ds3.Tables("LETTEROFCREDITS").Select("LOC1 = " & Val(TEXT1.Text.Trim)).Length
+        If n > 0 Then Exit Sub
         Dim q As String = "INSERT INTO LETTEROFCREDITS (LOC1, LOC2, LOC3, LOC4, LOC5, LOC6, LOC7, LOC8, LOC9, LOC10, LOC11, LOC12, LOC13, LOC14, LOC15, LOC16, LOC17, LOC18, LOC19, LOC20, LOC21, LOC22, LOC23, LOC24, LOC25, LOC26, LOC27) VALUES     (@LOC1, @LOC2, @LOC3, @LOC4, @LOC5, @LOC6, @LOC7, @LOC8, @LOC9, @LOC10, @LOC11, @LOC12, @LOC13, @LOC14, @LOC15, @LOC16, @LOC17, @LOC18, @LOC19, @LOC20, @LOC21, @LOC22, @LOC23, @LOC24, @LOC25, @LOC26, @LOC27)"
         Dim SqlCommand1 As New SqlClient.SqlCommand()
         With SqlCommand1
@@ -247,6 +251,8 @@ Public Class frmBanks3
         SqlConnection1.Open()
         SqlDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "LETTEROFCREDITSITEMS", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("LITM1", "LITM1"), New System.Data.Common.DataColumnMapping("LITM2", "LITM2"), New System.Data.Common.DataColumnMapping("LITM3", "LITM3"), New System.Data.Common.DataColumnMapping("LITM4", "LITM4"), New System.Data.Common.DataColumnMapping("LITM5", "LITM5"), New System.Data.Common.DataColumnMapping("LITM6", "LITM6"), New System.Data.Common.DataColumnMapping("LITM7", "LITM7"), New System.Data.Common.DataColumnMapping("LITM8", "LITM8"), New System.Data.Common.DataColumnMapping("LOC2", "LOC2")})})
         SqlDataAdapter2.InsertCommand = SqlCommand1
+        SqlDataAdapter2.DeleteCommand = New SqlClient.SqlCommand("DELETE FROM LETTEROFCREDITSITEMS WHERE LITM1 = @LITM1", SqlConnection1)
+        SqlDataAdapter2.DeleteCommand.Parameters.Add("@LITM1", SqlDbType.Int, 4, "LITM1").SourceVersion = DataRowVersion.Original
         SqlDataAdapter2.Update(ds3, "LETTEROFCREDITSITEMS")
         SqlConnection1.Close()
     End Sub
@@ -290,7 +296,7 @@ Public Class frmBanks3
         RecordCount()
     End Sub
     ''' <summary>
-    ''' Leaving the LOC2 box inserts the letter row at once and reloads, so that the new LOC2 exists
+    ''' Leaving the LOC2 box inserts a letter row not yet stored at once and reloads, so that the new LOC2 exists
     ''' in ds3 before item rows are entered under REL1.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
@@ -376,7 +382,7 @@ Public Class frmBanks3
         SqlConnection1.Open()
         SqlDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "LETTEROFCREDITSITEMS", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("LITM1", "LITM1"), New System.Data.Common.DataColumnMapping("LITM2", "LITM2"), New System.Data.Common.DataColumnMapping("LITM3", "LITM3"), New System.Data.Common.DataColumnMapping("LITM4", "LITM4"), New System.Data.Common.DataColumnMapping("LITM5", "LITM5"), New System.Data.Common.DataColumnMapping("LITM6", "LITM6"), New System.Data.Common.DataColumnMapping("LITM7", "LITM7"), New System.Data.Common.DataColumnMapping("LITM8", "LITM8"), New System.Data.Common.DataColumnMapping("LOC2", "LOC2")})})
         SqlDataAdapter2.UpdateCommand = SqlCommand1
-        SqlDataAdapter2.Update(ds3, "LETTEROFCREDITSITEMS")
+        SqlDataAdapter2.Update(ds3.Tables("LETTEROFCREDITSITEMS").Select("", "", DataViewRowState.ModifiedCurrent))
         SqlConnection1.Close()
     End Sub
     Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
