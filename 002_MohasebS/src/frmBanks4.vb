@@ -3,8 +3,8 @@ Public Class frmBanks4
     Dim con As New SqlConnection(constring)
     Private WithEvents BS As New BindingSource
     ''' <summary>
-    ''' The report objects live as long as the form and are reused across clicks; each branch sets
-    ''' the whole RecordSelectionFormula, so the previous filter never carries over.
+    ''' The report objects are replaced with new instances on each click, so an open preview keeps
+    ''' its own report; each branch sets the whole RecordSelectionFormula.
     ''' </summary>
     Dim rpt1 As New rptBanks17
     Dim rpt2 As New rptBanks19
@@ -12,13 +12,13 @@ Public Class frmBanks4
 
 
     Private Sub frmBanks4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        On Error Resume Next
+        On Error GoTo LoadError
         Dim STRSQL As String
 
         SqlConnection1.ConnectionString = constring
         ' Constraints are off during Fill so rows are not checked one by one; turning them back on
-        ' validates the whole table, and any ConstraintException is swallowed by On Error Resume
-        ' Next.
+        ' validates the whole table, and any ConstraintException is reported by the error
+        ' handler.
         ds.EnforceConstraints = False
         SqlConnection1.Open()
 
@@ -43,6 +43,11 @@ Public Class frmBanks4
         FILLCOMBOBOX("LETTEROFCREDITS", "LOC6", ComboBox2)
         FILLCOMBOBOX("LETTEROFCREDITS", "LOC5", ComboBox3)
         FILLCOMBOBOX("LETTEROFCREDITSITEMS", "LITM3", ComboBox4)
+        Exit Sub
+
+LoadError:
+        SqlConnection1.Close()
+        MessageBox.Show(Err.Description, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
     End Sub
 
@@ -114,14 +119,16 @@ Public Class frmBanks4
         ' window.
         Dim MYFRM As New frmPrint
         Dim T1 As CrystalDecisions.CrystalReports.Engine.TextObject
+        rpt1 = New rptBanks17
+        rpt2 = New rptBanks19
+        rpt3 = New rptBanks18
         ' Both bounds are built as "year, month, day, 00, 00, 00" for Crystal's DateTime(y, m, d,
         ' h, m, s), so the pickers' time of day is dropped and each bound falls at midnight.
         Dim datepar1 As String = Format(DateTimePicker1.Value, "yyy, MM, dd, 00, 00, 000")
         Dim datepar2 As String = Format(DateTimePicker2.Value, "yyy, MM, dd, 00, 00, 00")
 
-        ' From here on, any error is skipped silently, so a report that fails to load shows no
-        ' message.
-        On Error Resume Next
+        ' From here on, any error is shown in a message and the preview is not opened.
+        On Error GoTo PrintError
 
         If RadioButton1.Checked = True Then
             ' Nothing compared with an Integer is 0, so this tests for empty combo text.
@@ -158,8 +165,8 @@ Public Class frmBanks4
                         ' Single quotes are doubled so the bank name stays inside the Crystal
                         ' string literal.
                         rpt2.RecordSelectionFormula = "{LETTEROFCREDITS.LOC3} in DateTime (" & datepar1 & ") to DateTime (" & datepar2 & ")AND {LETTEROFCREDITS.LOC6} like '" & Replace(ComboBox2.Text, "'", "''") & "'"
-                        ' Section1 of rptBanks19 must contain a text object named Text9, or T1
-                        ' stays Nothing and the header is left unchanged.
+                        ' Section1 of rptBanks19 must contain a text object named Text9, or the
+                        ' lookup fails and an error message is shown.
                         T1 = rpt2.Section1.ReportObjects("Text9")
                         T1.Text = "خلال الفترة من" & Format(DateTimePicker1.Value, "dd - MM - yyyy") & " الى " & Format(DateTimePicker2.Value, "dd - MM - yyyy")
                         MYFRM.CrystalReportViewer1.ReportSource = rpt2
@@ -237,6 +244,12 @@ Public Class frmBanks4
                 End If
             End If
         End If
+
+        Exit Sub
+
+PrintError:
+        MYFRM.Dispose()
+        MessageBox.Show(Err.Description, "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
     End Sub
 End Class
