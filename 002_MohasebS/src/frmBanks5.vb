@@ -3,6 +3,7 @@ Imports CrystalDecisions.CrystalReports
 Public Class frmBanks5
     Private WithEvents BS As New BindingSource
     Dim rpt As New rptBanks20
+    Dim COMMANDFAILED As Boolean
 
     ''' <summary>
     ''' Constraints are off while the table is refilled and back on afterwards. Save, edit and
@@ -191,10 +192,10 @@ Public Class frmBanks5
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
         Dim i As Integer
-        For i = 0 To BS.Count + 1
+        For i = 0 To BS.Count - 1
             BS.Position = i
             ProgressBar1.Visible = (True)
-            ProgressBar1.Minimum = 1
+            ProgressBar1.Minimum = 0
             ProgressBar1.Maximum = BS.Count - 1
             ProgressBar1.Value = (i)
             ' UPDATERECORD opens the connection itself, so any connection left open is closed
@@ -202,6 +203,7 @@ Public Class frmBanks5
             If SqlConnection1.State = 1 Then SqlConnection1.Close()
             GETBANKNOWBALANCE()
             EDITBUTTON_Click(sender, e)
+            If COMMANDFAILED Then Exit For
         Next
         ProgressBar1.Visible = (False)
         BS.Position = (0)
@@ -267,7 +269,9 @@ Public Class frmBanks5
         Static X As Integer
         X = BS.Count
 
+        COMMANDFAILED = False
         SAVERECORD()
+        If COMMANDFAILED Then Exit Sub
         Call frmBanks5_Load(sender, e)
 
         BS.Position = X + 1
@@ -307,6 +311,7 @@ Public Class frmBanks5
         If SqlConnection1.State = 1 Then SqlConnection1.Close()
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
+        If Err.Number <> 0 Then COMMANDFAILED = True : MessageBox.Show(Err.Description)
         SqlConnection1.Close()
     End Sub
 
@@ -339,7 +344,9 @@ Public Class frmBanks5
         Static X As Integer
         X = BS.Position 'your position you want to keep
 
+        COMMANDFAILED = False
         UPDATERECORD()
+        If COMMANDFAILED Then Exit Sub
         Call frmBanks5_Load(sender, e)
 
         BS.Position = X
@@ -380,6 +387,7 @@ Public Class frmBanks5
 
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
+        If Err.Number <> 0 Then COMMANDFAILED = True : MessageBox.Show(Err.Description)
         SqlConnection1.Close()
 
     End Sub
