@@ -170,6 +170,10 @@ Public Class frmCall2
         ' Clear removes the column headers as well as the items, so the headers are re-added from
         ' the reader on every search.
         ListView1.Clear()
+        If dr Is Nothing Then
+            Conn.Close()
+            Exit Sub
+        End If
         'SET HEADER TEXT
         For i = 0 To dr.FieldCount - 1
             Me.ListView1.Columns.Add(dr.GetName(i), 200, HorizontalAlignment.Center)
