@@ -50,7 +50,7 @@ Public Class frmCompany
         Dim ByteArray As Byte()
         ' Returns the CMP7 bytes of the row whose CMP1 matches TEXT1.
         ByteArray = SqlCommand1.ExecuteScalar
-        If ByteArray.Length > 0 Then
+        If ByteArray IsNot Nothing AndAlso ByteArray.Length > 0 Then
             Dim Memo As New MemoryStream(ByteArray, True)
             Memo.Write(ByteArray, 0, ByteArray.Length)
             PictureBox1.Image = New System.Drawing.Bitmap(Memo)
@@ -120,14 +120,17 @@ Public Class frmCompany
         frmCompany_Load(sender, e)
     End Sub
     Private Sub SAVEBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SAVEBUTTON.Click
-        On Error Resume Next
-        SAVERECORD()
+        Try
+            SAVERECORD()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         ' Reload from the database so the form shows the stored row, not just what was typed.
         frmCompany_Load(sender, e)
     End Sub
     Private Sub SAVERECORD()
 
-        On Error Resume Next
         Dim QUARY As String
         QUARY = "INSERT INTO COMPANY(CMP1, CMP2, CMP3, CMP4, CMP5, CMP6, CMP7) VALUES " _
                 & "    (@CMP1, @CMP2, @CMP3, @CMP4, @CMP5, @CMP6, @CMP7)"
@@ -140,6 +143,7 @@ Public Class frmCompany
         ' file byte; a 2048-byte file yields indices 0 to 2047.
         Dim ImageByteArray(Fstream.Length - 1) As Byte
         BR.Read(ImageByteArray, 0, Fstream.Length)
+        BR.Close()
 
         With SqlCommand1
             .CommandType = CommandType.Text
@@ -177,9 +181,12 @@ Public Class frmCompany
         SHOWPHOTO()
     End Sub
     Private Sub EDITBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
-        On Error Resume Next
-
-        UPDATERECORD()
+        Try
+            UPDATERECORD()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         frmCompany_Load(sender, e)
     End Sub
@@ -188,7 +195,6 @@ Public Class frmCompany
     ''' the key and is never changed here.
     ''' </summary>
     Private Sub UPDATERECORD()
-        On Error Resume Next
 
         Dim QUARY As String
         QUARY = " Update COMPANY SET  CMP2 = @CMP2, " _
@@ -240,6 +246,7 @@ Public Class frmCompany
         Dim BR As New System.IO.BinaryReader(Fstream)
         Dim ImageByteArray(Fstream.Length - 1) As Byte
         BR.Read(ImageByteArray, 0, Fstream.Length)
+        BR.Close()
 
         With SqlCommand1
             .CommandType = System.Data.CommandType.Text
