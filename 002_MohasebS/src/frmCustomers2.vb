@@ -126,7 +126,7 @@ Public Class frmCustomers2
         If mydataset.Tables(0).Rows.Count > 0 Then
             ' Debit total minus credit total; e.g. debits 500 and credits 200 give a previous
             ' balance of 300. Setting TEXT3 also refreshes TEXT6 through the TextChanged handler.
-            TEXT3.Text = Val(mydataset.Tables(0).Rows(0).Item(0)) - Val(mydataset.Tables(0).Rows(0).Item(1))
+            TEXT3.Text = Val(mydataset.Tables(0).Rows(0).Item(0).ToString) - Val(mydataset.Tables(0).Rows(0).Item(1).ToString)
         Else
             TEXT3.Text = "0"
         End If
@@ -223,9 +223,9 @@ Public Class frmCustomers2
 
         On Error Resume Next
         If RadioButton1.Checked = True Then
-            If Len(ComboBox1.Text) = 0 Then
+            If Len(ComboBox5.Text) = 0 Then
                 MessageBox.Show("من فضلك ادخل اسم العميل", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
-                ComboBox1.Focus()
+                ComboBox5.Focus()
                 Exit Sub
             ElseIf DateTimePicker3.Checked = False And DateTimePicker4.Checked = False Then
                 MessageBox.Show("من فضلك ادخل التاريخ  فى خانة من - الى", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
@@ -234,7 +234,7 @@ Public Class frmCustomers2
             GETSERVERNAMEANDDATABASENAME(rpt, "RALLANIA", "", "")
             ' Single quotes in the customer name are doubled so the name stays inside the quoted
             ' string in the selection formula.
-            rpt.RecordSelectionFormula = "{CUSTOMERSMOVE.CMV5} in DateTime (" & p1 & ") to DateTime (" & p2 & ")AND {CUSTOMERSMOVE.CMV2} like '" & ComboBox1.Text.Replace("'", "''") & "'"
+            rpt.RecordSelectionFormula = "{CUSTOMERSMOVE.CMV5} in DateTime (" & p1 & ") to DateTime (" & p2 & ")AND {CUSTOMERSMOVE.CMV2} like '" & ComboBox5.Text.Replace("'", "''") & "'"
         Else
             If RadioButton2.Checked = True Then
                 If DateTimePicker3.Checked = False And DateTimePicker4.Checked = False Then
@@ -302,7 +302,7 @@ Public Class frmCustomers2
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
 
-        For u As Integer = 0 To BS.Count + 1
+        For u As Integer = 0 To BS.Count - 1
             ' Each position change reloads that row into the controls through PositionChanged, so
             ' the balance query and save below act on that row's serial and customer.
             BS.Position = u
@@ -314,7 +314,8 @@ Public Class frmCustomers2
                 SqlConnection1.Close()
             End If
             SEARCHPREVIOUSBALANCECUSTOMERS()
-            SAVERECORD()
+            UPDATERECORD()
+            UPDATENOWBALANCECUSTOMERS()
         Next
         FIRSTBUTTON_Click(sender, e)
         ProgressBar1.Visible = False
