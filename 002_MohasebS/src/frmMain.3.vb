@@ -9,6 +9,8 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
     #Region "VARIABLES"
     Private WithEvents BMB As System.Windows.Forms.BindingManagerBase
+    Private BACKUPOK As Boolean
+    Private NEWFILEFAILED As Boolean
 
     #End Region
 
@@ -164,6 +166,7 @@ Partial Public Class frmMain
         COMMANDSTR7 = "DELETE  FROM " & TABLE
         SqlCommand1.CommandText = COMMANDSTR7
         SqlCommand1.ExecuteNonQuery()
+        If Err.Number <> 0 Then NEWFILEFAILED = True
 
         SqlConnection1.Close()
 
@@ -196,6 +199,7 @@ Partial Public Class frmMain
 
         SqlCommand2.Parameters.Add("@PATHFILE", SqlDbType.NVarChar, 255).Value = Application.StartupPath & "\BACKUPAQSA\RALLANIA" & DAT1 & ".dmp"
         SqlCommand2.ExecuteNonQuery()
+        BACKUPOK = (Err.Number = 0)
         SqlConnection2.Dispose()
 
     End Sub
@@ -207,12 +211,13 @@ Partial Public Class frmMain
         ' user chooses No.
         USA = MessageBox.Show("سيتم انشاء نسخه احتياطية من قاعدة البيانات الحالية" + vbCrLf + vbCrLf + "و مسح جميع بيانات الجداول الموجودة بالقاعده موافق؟", "ملف جديد", MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
         Me.MENU1006_Click(sender, e)
-        If USA = DialogResult.Yes Then
+        If USA = DialogResult.Yes And BACKUPOK Then
             Me.Cursor = Cursors.WaitCursor
 
-            ' Each table is cleared on its own connection with errors swallowed, so a failed
+            ' Each table is cleared on its own connection and failures are only noted, so a failed
             ' DELETE leaves that table's rows in place while the remaining tables are still
             ' emptied.
+            NEWFILEFAILED = False
             Call NEWFILE("ACCOUNTSTREE")
             Call NEWFILE("ASSETS")
             Call NEWFILE("BANKS")
@@ -237,6 +242,9 @@ Partial Public Class frmMain
             Call NEWFILE("STOCKSITEMS")
             Call NEWFILE("SUPPLIERS")
             Call NEWFILE("SUPPLIERSMOVE")
+            If NEWFILEFAILED Then
+                MessageBox.Show("لم يتم مسح بيانات بعض الجداول", "ملف جديد", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
+            End If
 
             ' The users form is opened after clearing, and USERS is not in the cleared list, so
             ' existing logins survive a new file.
@@ -280,7 +288,7 @@ Partial Public Class frmMain
         TSL1.Text = sec
         If sec = 60 Then
             min = min + 1
-            sec = 1
+            sec = 0
             TSL2.Text = min
         End If
 
