@@ -13,12 +13,14 @@ Public Class frmOptions
             ' user's logon.
             key = Registry.CurrentUser.OpenSubKey(Startup, True)
             key.SetValue("CUSTOMS", Application.ExecutablePath)
+            key.Close()
             mykey.SetValue("UP", "YES")
         ElseIf ComboBox1.Text = "NO" Then
             key = Registry.CurrentUser.OpenSubKey(Startup, True)
             ' DeleteValue throws when CUSTOMS is absent; execution then continues, so UP is still
             ' set to NO.
             key.DeleteValue("CUSTOMS")
+            key.Close()
             mykey.SetValue("UP", "NO")
         End If
         If ComboBox2.Text = "YES" Then
