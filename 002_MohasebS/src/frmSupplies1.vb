@@ -145,7 +145,7 @@ Public Class frmSupplies1
             End If
             Call GETSERVERNAMEANDDATABASENAME(rpt, "AQSA", "", "")
             ' Prints only rows whose SPLY2 equals the name in ComboBox2 exactly.
-            rpt.RecordSelectionFormula = "{SUPPLIERS.SPLY2} ='" & ComboBox2.Text & "'"
+            rpt.RecordSelectionFormula = "{SUPPLIERS.SPLY2} ='" & ComboBox2.Text.Replace("'", "''") & "'"
             X.CrystalReportViewer1.ReportSource = rpt
             X.CrystalReportViewer1.Zoom(70)
             X.CrystalReportViewer1.RefreshReport()
@@ -195,7 +195,12 @@ Public Class frmSupplies1
         X = BS.Count
         ' A name that is already saved stops the save before any insert.
         If SEARCHUSERS() Then Exit Sub
+        Err.Clear()
         Call SAVERECORD()
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Call frmSupplies1_Load(sender, e)
 
         BS.Position = X + 1
@@ -234,7 +239,12 @@ Public Class frmSupplies1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
 
         SqlConnection1.Open() : CMD.ExecuteNonQuery()
+        Dim saveError As Exception = Err.GetException()
         SqlConnection1.Close()
+        If saveError IsNot Nothing Then
+            On Error GoTo 0
+            Throw saveError
+        End If
 
     End Sub
     ''' <summary>
@@ -295,7 +305,12 @@ Public Class frmSupplies1
         ' The reload resets the position, so it is saved here and restored afterwards.
         Static Ps As Integer
         Ps = BS.Position
+        Err.Clear()
         Call UPDATERECORD()
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Call frmSupplies1_Load(sender, e)
         BS.Position = Ps
         RecordCount()
@@ -330,7 +345,12 @@ Public Class frmSupplies1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         CMD.ExecuteNonQuery()
+        Dim updateError As Exception = Err.GetException()
         SqlConnection1.Close()
+        If updateError IsNot Nothing Then
+            On Error GoTo 0
+            Throw updateError
+        End If
     End Sub
 
     Private Sub LISTBOX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LISTBOX.Click
