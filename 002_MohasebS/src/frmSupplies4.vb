@@ -112,7 +112,7 @@ Public Class frmSupplies4
             ' Previous balance is credits minus debits of the supplier's earlier documents, for
             ' example credits 500 and debits 200 give 300. Item(1) is SumCREDIT and Item(0) is
             ' SumDEBIT.
-            TEXT3.Text = Val(myds.Tables(0).Rows(0).Item(1)) - Val(myds.Tables(0).Rows(0).Item(0))
+            TEXT3.Text = Val(myds.Tables(0).Rows(0).Item(1).ToString) - Val(myds.Tables(0).Rows(0).Item(0).ToString)
 
         Else
             TEXT3.Text = "0"
@@ -270,17 +270,18 @@ Public Class frmSupplies4
         ' Each position change reloads that row into the controls through RecordCount before its
         ' previous balance is recalculated. That order makes TEXT6 follow the freshly read debit
         ' and credit.
-        For nextrec = 0 To BS.Count + 1
+        For nextrec = 0 To BS.Count - 1
             BS.Position = nextrec
             ProgressBar1.Visible = True
-            ProgressBar1.Minimum = 1
+            ProgressBar1.Minimum = 0
             ProgressBar1.Maximum = BS.Count - 1
             ProgressBar1.Value = nextrec
             If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
             SEARCHPREVIOUSBALANCEVENDERS()
-            ' SAVERECORD ends with UPDATENOWBALANCEVENDERS, so each supplier's SPLY10 is left
+            ' UPDATENOWBALANCEVENDERS follows each row's update, so each supplier's SPLY10 is left
             ' holding the TEXT6 of the last row handled for that supplier.
-            SAVERECORD()
+            UPDATERECORD()
+            UPDATENOWBALANCEVENDERS()
         Next
         FIRSTBUTTON_Click(sender, e)
         ProgressBar1.Visible = False
@@ -338,6 +339,10 @@ Public Class frmSupplies4
         On Error Resume Next
         nextrecord = BS.Count
         SAVERECORD()
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            Exit Sub
+        End If
         frmSupplies4_Load(sender, e)
         ' Position is clamped to the last row, which is where the reload leaves the user after
         ' saving.
@@ -381,6 +386,12 @@ Public Class frmSupplies4
         SqlConnection1.Close()
         SqlConnection1.Open()
         mycom.ExecuteNonQuery()
+        If Err.Number <> 0 Then
+            Dim saveError As Exception = Err.GetException()
+            SqlConnection1.Close()
+            On Error GoTo 0
+            Throw saveError
+        End If
         SqlConnection1.Close()
 
         UPDATENOWBALANCEVENDERS()
