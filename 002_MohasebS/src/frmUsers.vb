@@ -178,6 +178,7 @@ Public Class frmUsers
         j = BS.Count
         SEARCHUSERS()
         If flag = True Then
+            flag = False
             Exit Sub
         End If
         If TEXT3.Text <> TEXT4.Text Then
@@ -185,7 +186,7 @@ Public Class frmUsers
                             MessageBoxButtons.OK, MessageBoxIcon.Information, _
                             MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
             TEXT4.Focus()
-            GoTo 1000
+            Exit Sub
         End If
 
         SAVERECORD()
@@ -198,7 +199,7 @@ Public Class frmUsers
     End Sub
 
     Private Sub SAVERECORD()
-        On Error Resume Next
+        On Error GoTo SaveFailed
         Dim insertSQL As String
         Dim CMD As SqlCommand
 
@@ -237,11 +238,17 @@ Public Class frmUsers
         SqlConnection1.Open()
         CMD.ExecuteNonQuery()
         SqlConnection1.Close()
+        Exit Sub
+SaveFailed:
+        SqlConnection1.Close()
+        MessageBox.Show(Err.Description, "حفظ سجل", _
+                        MessageBoxButtons.OK, MessageBoxIcon.Error, _
+                        MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
 
     End Sub
 
     Private Sub SEARCHUSERS()
-        On Error Resume Next
+        On Error GoTo SearchFailed
         flag = False
         Dim cnNames As New SqlConnection(constring)
         Dim daNames As SqlDataAdapter
@@ -266,6 +273,12 @@ Public Class frmUsers
         End If
         daNames.Dispose()
         cnNames.Close()
+        Exit Sub
+SearchFailed:
+        flag = True
+        MessageBox.Show(Err.Description, "تكرار بيانات مستخدم", _
+                        MessageBoxButtons.OK, MessageBoxIcon.Error, _
+                        MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
     End Sub
 
     Private Sub DISPLAYRECORD()
@@ -317,7 +330,7 @@ Public Class frmUsers
         RecordCount()
     End Sub
     Private Sub UPDATERECORD()
-        On Error Resume Next
+        On Error GoTo UpdateFailed
         Dim CMD As SqlCommand
         Dim UPDATESQL As String
         UPDATESQL = " Update USERS SET " & _
@@ -358,6 +371,12 @@ Public Class frmUsers
         SqlConnection1.Open()
         CMD.ExecuteNonQuery()
         SqlConnection1.Close()
+        Exit Sub
+UpdateFailed:
+        SqlConnection1.Close()
+        MessageBox.Show(Err.Description, "حفظ سجل", _
+                        MessageBoxButtons.OK, MessageBoxIcon.Error, _
+                        MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
     End Sub
 #End Region
 
