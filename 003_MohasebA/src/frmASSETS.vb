@@ -13,7 +13,7 @@ Public Class frmASSETS
     Dim ds As New EgyDataset1
 
     Public Sub LoadDataSet()
-        On Error Resume Next
+        On Error GoTo LoadFailed
         OleDbConnection1.ConnectionString = constring
         ' Constraints are off during the fill so rows that break the schema still load.
         ds.EnforceConstraints = False
@@ -25,6 +25,10 @@ Public Class frmASSETS
         EgyDataset1.Merge(ds)
         ds.EnforceConstraints = True
         OleDbConnection1.Close()
+        Exit Sub
+LoadFailed:
+        OleDbConnection1.Close()
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub frmASSETS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -102,10 +106,14 @@ Public Class frmASSETS
         RecordCount()
     End Sub
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' The count is read before AddNew adds the new row, so the new code is count plus one,
-        ' e.g. 5 rows give code 6.
-        Dim CO As Double = bmp.Count
+        ' The highest code is read before AddNew adds the new row, so the new code is that plus one,
+        ' e.g. a highest code of 5 gives code 6.
+        Dim CO As Double = 0
         On Error Resume Next
+        Dim CodeField As String = editCODE.DataBindings("Text").BindingMemberInfo.BindingField
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            If Val(RowView(CodeField) & "") > CO Then CO = Val(RowView(CodeField) & "")
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If CO = 0 Then
@@ -116,7 +124,7 @@ Public Class frmASSETS
         editCODE.Focus()
     End Sub
     Private Sub btnUpdate_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        On Error Resume Next
+        On Error GoTo SaveFailed
         ' The user name goes in before EndCurrentEdit so it is committed with the rest of the row.
         TextBox6.Text = USERNAME
         If OleDbConnection1.State = ConnectionState.Open Then
@@ -129,12 +137,16 @@ Public Class frmASSETS
         foo = EgyDataset1.GetChanges
         If Not foo Is Nothing Then
             OleDbDataAdapter1.Update(foo)
+            EgyDataset1.Merge(foo)
         End If
-        EgyDataset1.Merge(foo)
         ' Rows are marked unchanged so the next save does not send them again.
         EgyDataset1.AcceptChanges()
         OleDbConnection1.Close()
         RecordCount()
+        Exit Sub
+SaveFailed:
+        OleDbConnection1.Close()
+        MessageBox.Show(Err.Description)
     End Sub
     Private Sub btnCancel_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         On Error Resume Next
