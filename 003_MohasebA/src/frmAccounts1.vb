@@ -158,7 +158,13 @@ Public Class frmAccounts1
         dataset1 = CType(Me.EgyDataset1.GetChanges(), EgyDataset1)
 
         If Not dataset1 Is Nothing Then
+            Err.Clear()
             Me.OleDbDataAdapter1.Update(dataset1)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
 
         Me.EgyDataset1.Merge(dataset1)
