@@ -81,7 +81,7 @@ Public Class frmAccounts3
         End If
         EgyDataset1.Merge(tempDS)
         ' Marks rows unchanged so the next save does not send them again.
-        EgyDataset1.AcceptChanges()
+        If Err.Number = 0 Then EgyDataset1.AcceptChanges()
         OleDbConnection1.Close()
     End Sub
 
