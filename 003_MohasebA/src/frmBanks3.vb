@@ -71,7 +71,7 @@ Public Class frmBanks3
         If Me.bmp.Position > 0 Then
             bToBegin = True
         End If
-        If Me.bmp.Position < ds.Tables("CASHIER").Rows.Count - 1 Then
+        If Me.bmp.Position < bmp.Count - 1 Then
             bToEnd = True
         End If
         btnNavFirst.Enabled = bToBegin
@@ -150,9 +150,9 @@ Public Class frmBanks3
         If Iposistion > 0 Then
 
             ' Before saving, the previous balance is reread from the row just before this one;
-            ' stepping back and forth makes the bound box show that row's balance. Applies only
-            ' from position 2 onward.
-            If bmp.Position > 1 Then
+            ' stepping back and forth makes the bound box show that row's balance. Applies from
+            ' the second row onward.
+            If bmp.Position > 0 Then
                 btnNavPrev_Click_1(sender, e)
                 LastRecored = Val(editNOWBALANCE.Text)
                 btnNavNext_Click_1(sender, e)
@@ -168,7 +168,13 @@ Public Class frmBanks3
         ' GetChanges gives Nothing when no row changed, and the database call is skipped.
         dsChanges = Me.EgyDataset1.GetChanges
         If Not dsChanges Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(dsChanges)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
 
         Me.EgyDataset1.Merge(dsChanges)
@@ -320,7 +326,7 @@ Public Class frmBanks3
 
         Dim i As Integer
         Dim lcount As Integer
-        lcount = bmp.Count + 1
+        lcount = bmp.Count - 1
         For i = 0 To lcount
 
             bmp.Position = i
