@@ -65,7 +65,7 @@ Partial Public Class frmCompany
         If bmp.Position > 0 Then
             PrevEnb = True
         End If
-        If bmp.Position < ds.Tables("COMPANY").Rows.Count - 1 Then
+        If bmp.Position < bmp.Count - 1 Then
             NextEnb = True
         End If
         Me.btnNavFirst.Enabled = PrevEnb
@@ -100,7 +100,9 @@ Partial Public Class frmCompany
         If barray.Length > 0 Then
             Dim ms As New System.IO.MemoryStream(barray, True)
             ms.Write(barray, 0, barray.Length)
-            PictureBox1.Image = New Bitmap(ms)
+            Using src As New Bitmap(ms)
+                PictureBox1.Image = New Bitmap(src)
+            End Using
             ms.Close()
         Else : PictureBox1.Image = Nothing
         End If
@@ -111,7 +113,7 @@ Partial Public Class frmCompany
         On Error Resume Next
 
         OpenFileDialog1.Filter = "Image Files (*.bmp) | *.bmp|JPEG Files (*.jpg)|*.jpg|AllFiles (*.*)|*.*"
-        Dim Defaults As Object
+        Dim Defaults As Object = OpenFileDialog1.Filter
         With OpenFileDialog1
             .Filter = Defaults
             .FilterIndex = 1
@@ -140,6 +142,8 @@ Partial Public Class frmCompany
         'Storing data to a byte array for each photo at a time.
         ReDim barray(fStream.Length - 1)
         bReader.Read(barray, 0, CInt(fStream.Length))
+        bReader.Close()
+        fStream.Close()
 
         'Updating the database.
         strupsql = "UPDATE COMPANY SET  COMPANYLOGO = ? WHERE COMPANYCODE = ?"
@@ -194,9 +198,9 @@ Partial Public Class frmCompany
              MessageBoxDefaultButton.Button2, _
              MessageBoxOptions.RtlReading)
         Else
-            TextBox5.Text = 1
             bmp.EndCurrentEdit()
             bmp.AddNew()
+            TextBox5.Text = 1
             TextBox5.Focus()
             PictureBox1.Image = Nothing
         End If
@@ -216,7 +220,13 @@ Partial Public Class frmCompany
         ' GetChanges returns Nothing when no row has changed.
         ds = EgyDataset1.GetChanges()
         If Not ds Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(ds)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
         EgyDataset1.Merge(ds)
         ' Rows are marked unchanged so the next save does not send them again.
