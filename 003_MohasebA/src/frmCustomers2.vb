@@ -59,8 +59,8 @@ Public Class frmCustomers2
             NavFirst = True
         End If
 
-        ' Next and Last are enabled against the row count of ds, not bmp.Count.
-        If bmp.Position < (ds.Tables("TRANSACTIONCUSTOMERS").Rows.Count - 1) Then
+        ' Next and Last are enabled against bmp.Count.
+        If bmp.Position < (bmp.Count - 1) Then
             NavLast = True
         End If
 
@@ -319,7 +319,7 @@ Public Class frmCustomers2
         ' Previous balance counts only this customer's rows whose CODE is numerically below the
         ' current code. Ordering therefore depends on CODE, not on DOCDATE.
         str = "SELECT Sum(TRANSACTIONCUSTOMERS.DEBIT) AS SumDEBIT,Sum(TRANSACTIONCUSTOMERS.CREDIT) AS SumCREDIT" & _
-        " FROM TRANSACTIONCUSTOMERS  HAVING (TRANSACTIONCUSTOMERS.CUSTOMERNAME)=?" & _
+        " FROM TRANSACTIONCUSTOMERS  WHERE (TRANSACTIONCUSTOMERS.CUSTOMERNAME)=?" & _
             " AND TRANSACTIONCUSTOMERS.CODE <" & Val(Me.editCODE.Text)
         ds = New DataSet()
         da = New OleDb.OleDbDataAdapter(str, conADMINS)
@@ -329,7 +329,7 @@ Public Class frmCustomers2
 
         ' If the query returns no row, the previous balance is set to "0".
         If ds.Tables(0).Rows.Count > 0 Then
-            Me.editNOTES.Text = Val(ds.Tables(0).Rows(0).Item(0)) - Val(ds.Tables(0).Rows(0).Item(1))
+            Me.editNOTES.Text = Val(ds.Tables(0).Rows(0).Item(0).ToString) - Val(ds.Tables(0).Rows(0).Item(1).ToString)
         Else : Me.editNOTES.Text = "0"
         End If
         da.Dispose()
@@ -351,12 +351,12 @@ Public Class frmCustomers2
         ' For each record, the previous balance is recalculated first and the record is then
         ' saved. The save also writes the current balance back to CUSTOMERS, so these two steps
         ' must stay in this order.
-        For i As Integer = 0 To bmp.Count + 1
+        For i As Integer = 0 To bmp.Count - 1
 
             bmp.Position = i
             ProgressBar1.Visible = True
-            ProgressBar1.Minimum = 1
-            ' The bar's range is 1 to Count - 1, while i starts at 0.
+            ProgressBar1.Minimum = 0
+            ' The bar's range is 0 to Count - 1, matching i.
             ProgressBar1.Maximum = bmp.Count - 1
             ProgressBar1.Value = i
             If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
@@ -396,7 +396,13 @@ Public Class frmCustomers2
         bmp.EndCurrentEdit()
             dshhh = EgyDataset1.GetChanges()
             If dshhh IsNot Nothing Then
+                Err.Clear()
                 Me.OleDbDataAdapter1.Update(dshhh)
+                If Err.Number <> 0 Then
+                    MessageBox.Show(Err.Description)
+                    OleDbConnection1.Close()
+                    Exit Sub
+                End If
             End If
             EgyDataset1.Merge(dshhh)
             EgyDataset1.AcceptChanges()
