@@ -72,16 +72,22 @@ Public Class frmCustomers4
     End Sub
     
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' Count is read before AddNew, so the new code is one more than the existing rows: with 4
-        ' rows the new record gets code 5.
+        ' Codes are read before AddNew, so the new code is one more than the highest existing
+        ' code: with codes 1, 2 and 5 the new record gets code 6.
         Dim RecordCount As Double = bmp.Count
         On Error Resume Next
         bmp.EndCurrentEdit()
+        Dim CodeField As String = editCODE.DataBindings("Text").BindingMemberInfo.BindingField
+        Dim MaxCode As Double = 0
+        Dim I As Integer
+        For I = 0 To bmp.Count - 1
+            MaxCode = Math.Max(MaxCode, Val(CType(CType(bmp, CurrencyManager).List(I), DataRowView)(CodeField).ToString()))
+        Next
         bmp.AddNew()
         If RecordCount = 0 Then
             editCODE.Text = 1
         Else
-            editCODE.Text = Val(RecordCount) + 1
+            editCODE.Text = MaxCode + 1
         End If
         editCODE.Focus()
     End Sub
@@ -99,7 +105,13 @@ Public Class frmCustomers4
         dsTemp = EgyDataset1.GetChanges()
 
         If Not dsTemp Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(dsTemp)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
 
 
