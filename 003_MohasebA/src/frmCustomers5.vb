@@ -6,8 +6,8 @@ Imports System.Data.SqlClient
 
 Public Class frmCustomers5
     ''' <summary>
-    ''' The report objects live as long as the form and are reused on every click. Each branch
-    ''' overwrites the selection formula before showing the report.
+    ''' Each click replaces the report objects with new ones, so an open viewer keeps its own. Each
+    ''' branch sets the selection formula before showing the report.
     ''' </summary>
     Dim rpt1 As New rpCustomers3
     Dim rpt2 As New rptCustomers6
@@ -146,6 +146,9 @@ Public Class frmCustomers5
     Private Sub SEARCHANDPRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SEARCHANDPRINTBUTTON.Click
         ' A new viewer form is created on each click, so several printouts can be open at once.
         Dim frm As New frmPrint
+        rpt1 = New rpCustomers3
+        rpt2 = New rptCustomers6
+        rpt3 = New rptCustomers5
         Dim txt1 As CrystalDecisions.CrystalReports.Engine.TextObject
         ' Crystal's DateTime takes year, month, day, hour, minute, second. The picker's time of
         ' day is dropped, so each bound is midnight of the chosen day. The year, month and day
@@ -224,7 +227,8 @@ Public Class frmCustomers5
             frm.Show()
 
         ElseIf RadioButton4.Checked = True Then
-            If Len(ComboBox4.Text) = 0 Then
+            Dim ordNum As Decimal
+            If Len(ComboBox4.Text) = 0 OrElse Not Decimal.TryParse(ComboBox4.Text, ordNum) Then
                 MessageBox.Show("من فضلك حدد رقم الأذن  ", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
                 ComboBox4.Focus()
                 Exit Sub
@@ -233,9 +237,9 @@ Public Class frmCustomers5
             rpt1.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
             rpt1.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
             rpt1.Database.Tables(2).Location = Application.StartupPath & "\MOHASEB.mdb"
-            ' The text is inserted unquoted, so the formula compares it as a number. ComboBox4
-            ' text must parse as a Crystal number.
-            rpt1.RecordSelectionFormula = "{SALES.ORDERNUMBER} = " & ComboBox4.Text
+            ' The text is parsed as a number and written in invariant form, so the formula compares
+            ' it as a number.
+            rpt1.RecordSelectionFormula = "{SALES.ORDERNUMBER} = " & ordNum.ToString(System.Globalization.CultureInfo.InvariantCulture)
             frm.CrystalReportViewer1.ReportSource = rpt1
             frm.CrystalReportViewer1.RefreshReport()
             frm.Show()
