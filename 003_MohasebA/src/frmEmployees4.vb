@@ -148,6 +148,11 @@ Public Class frmEmployees4
         If Not myTable Is Nothing Then
             OleDbDataAdapter1.Update(myTable)
         End If
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            OleDbConnection1.Close()
+            Exit Sub
+        End If
         Me.EgyDataset1.Merge(myTable)
         ' After the merge, AcceptChanges marks every row unchanged, so the next save sends only
         ' newer edits.
