@@ -22,7 +22,7 @@ Module Screens
                                                shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                                                f.DialogResult = answer
                                            Case "DialogForm"
-                                               f.DialogResult = DialogResult.OK
+                                               f.AcceptButton.PerformClick()
                                            Case "Form"
                                                f.Controls.OfType(Of TextBox).Single().Text = typed
                                                f.DialogResult = DialogResult.OK

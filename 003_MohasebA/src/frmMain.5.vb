@@ -8,18 +8,19 @@ Partial Public Class frmMain
     Dim d As Long
     Dim f As Long
     Dim g As Long
+    Dim backupOk As Boolean
     ''' <summary>
-    ''' Each tick adds one to d; at 60, f goes up by one and d restarts at 1. At 60, f rolls into g
+    ''' Each tick adds one to d; at 60, f goes up by one and d restarts at 0. At 60, f rolls into g
     ''' and restarts at 0. Labels 6, 5 and 4 show d, f and g.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         On Error Resume Next
         d = d + 1
         ToolStripStatusLabel6.Text = d
-        ' Because d restarts at 1 rather than 0, after the first rollover it counts 1 to 59.
+        ' Because d restarts at 0, every minute counts 60 ticks.
         If d = 60 Then
             f = f + 1
-            d = 1
+            d = 0
             ToolStripStatusLabel5.Text = f
         End If
         If f = 60 Then
@@ -74,6 +75,7 @@ Partial Public Class frmMain
             End If
             ' The backup must run before the deletes, while the file still holds the old records.
             Call MOHASEBBACKUP()
+            If Not backupOk Then Exit Sub
             Me.Text = "مؤسسة النموذج   مدير الحسابات"
             ' The Jet 4.0 provider opens the .mdb file in the program folder directly.
             cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source =" & x
@@ -214,7 +216,9 @@ Partial Public Class frmMain
             MkDir(Save_Dbase)
             Save_Dbase = Save_Dbase & "MOHASEB - " & New_Rec & ".mdb"
         End If
+        Err.Clear()
         FileCopy(Dbase, Save_Dbase)
+        backupOk = (Err.Number = 0)
         Me.Cursor = Nothing
     End Sub
     Private Sub mnuRESTOREFILE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRESTOREFILE.Click
@@ -232,9 +236,8 @@ Partial Public Class frmMain
                 .Filter = "Microsoft Access MDBs (*.mdb)|*.mdb"
                 .FilterIndex = 1
                 .Title = "حدد موقع النسخه الاحتياطية"
-                .ShowDialog()
-                ' An empty file name leaves the current database untouched.
-                If Len(.FileName) > 0 Then
+                ' Cancel or an empty file name leaves the current database untouched.
+                If .ShowDialog() = Windows.Forms.DialogResult.OK AndAlso Len(.FileName) > 0 Then
                     Dbase = dlgCommonDialog1.FileName
                 Else
                     Me.Cursor = Nothing
@@ -245,8 +248,13 @@ Partial Public Class frmMain
             ' file becomes the database for all of them.
             Save_Dbase = Application.StartupPath & "\MOHASEB.mdb"
             ' Nothing here keeps a copy of the file being replaced.
+            Err.Clear()
             FileCopy(Dbase, Save_Dbase)
             Me.Cursor = Nothing
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description, MsgBoxStyle.Critical Or MsgBoxStyle.MsgBoxRight)
+                Exit Sub
+            End If
             X = Save_Dbase
             MsgBox("تمت عملية استبدال الملف الاحتياطى بالملف المستخدم بنجاح", MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, "تمت العملية بنجاح")
         End If
