@@ -163,9 +163,9 @@ Public Class frmStocks2
         lblNavLocation.Text = Position.ToString & " من " & LocationCount.ToString
         '-----------------------------------------------------
         If bmp.Position > 0 Then ISFirst = True
-        ' Next and Last compare against the row count of ds, which only LoadDataSet fills. Rows
-        ' added or deleted since load do not change this limit.
-        If bmp.Position < (ds.Tables("STOCKSITEMS").Rows.Count - 1) Then ISLast = True
+        ' Next and Last compare against the current count of the bound rows, so rows added or
+        ' deleted since load change this limit.
+        If bmp.Position < (bmp.Count - 1) Then ISLast = True
         '----------------------------------------
         btnNavFirst.Enabled = ISFirst
         btnNavPrev.Enabled = ISFirst
@@ -233,6 +233,12 @@ Public Class frmStocks2
         Dim DtAdapt As OleDb.OleDbDataAdapter
         Dim SQLSTring As String
         Dim sqldatset As DataSet
+        ' A saved record that keeps its own stored code is saved without the duplicate check.
+        Dim curRow As DataRow = CType(bmp.Current, DataRowView).Row
+        If curRow.HasVersion(DataRowVersion.Original) AndAlso Val(curRow("ITEMCODE", DataRowVersion.Original).ToString) = Val(editITEMCODE.Text) Then
+            SAVERECORD()
+            Exit Sub
+        End If
         cn = New OleDb.OleDbConnection(constring)
         SQLSTring = "SELECT ITEMCODE  FROM STOCKSITEMS  WHERE (STOCKSITEMS.ITEMCODE)=?"
         sqldatset = New DataSet
@@ -270,10 +276,16 @@ Public Class frmStocks2
         bmp.EndCurrentEdit()
         ' GetChanges returns Nothing when no row changed, so Update is skipped.
         ChangedRecords = EgyDataset1.GetChanges()
+        Err.Clear()
         If Not ChangedRecords Is Nothing Then OleDbDataAdapter1.Update(ChangedRecords)
-        EgyDataset1.Merge(ChangedRecords)
-        ' Rows are marked unchanged so the next save does not send them again.
-        EgyDataset1.AcceptChanges()
+        If Err.Number = 0 Then
+            EgyDataset1.Merge(ChangedRecords)
+            ' Rows are marked unchanged so the next save does not send them again.
+            EgyDataset1.AcceptChanges()
+        Else
+            MessageBox.Show(Err.Description)
+            Err.Clear()
+        End If
         OleDbConnection1.Close()
         RecordCount()
     End Sub
