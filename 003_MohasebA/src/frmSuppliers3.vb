@@ -101,7 +101,13 @@ Public Class frmSuppliers3
         bmp.EndCurrentEdit()
         Dseditor = EgyDataset1.GetChanges()
         If Not Dseditor Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(Dseditor)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
         EgyDataset1.Merge(Dseditor)
         ' Marks the saved rows unchanged so the next save does not send them again, and Cancel All
