@@ -14,7 +14,7 @@ Public Class frmUsers
     End Sub
 
     Sub LoadDataSet()
-        On Error Resume Next
+        On Error GoTo LoadFailed
 
         ds.EnforceConstraints = False
         OleDbConnection1.Open()
@@ -23,6 +23,10 @@ Public Class frmUsers
         EgyDataset1.Clear()
         EgyDataset1.Merge(ds)
         ds.EnforceConstraints = True
+        OleDbConnection1.Close()
+        Exit Sub
+LoadFailed:
+        MessageBox.Show(Err.Description)
         OleDbConnection1.Close()
     End Sub
 
@@ -82,7 +86,7 @@ Public Class frmUsers
     End Sub
 
     Private Sub btnUpdate_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        On Error Resume Next
+        On Error GoTo UpdateFailed
 
         If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
         OleDbConnection1.Open()
@@ -92,13 +96,17 @@ Public Class frmUsers
         cngTanesh = Me.EgyDataset1.GetChanges
         If Not cngTanesh Is Nothing Then
             OleDbDataAdapter1.Update(cngTanesh)
+            EgyDataset1.Merge(cngTanesh)
         End If
-        EgyDataset1.Merge(cngTanesh)
         EgyDataset1.AcceptChanges()
 
         OleDbConnection1.Close()
 
         RecordCount()
+        Exit Sub
+UpdateFailed:
+        MessageBox.Show(Err.Description)
+        OleDbConnection1.Close()
     End Sub
 
     Private Sub btnCancel_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
