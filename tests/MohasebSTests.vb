@@ -348,7 +348,10 @@ Public Class MohasebSTests
     <Fact>
     Public Sub CustomerMoves_BalanceCarriesOverToTheCustomer()
         Dim name = Unique("عميل")
-        Stored("INSERT INTO CUSTOMERS (CMS1, CMS2, CMS10) SELECT COALESCE(MAX(CMS1), 0) + 1, @p0, 0 FROM CUSTOMERS", name)
+        Dim other = Unique("عميل")
+        For Each customer In {name, other}
+            Stored("INSERT INTO CUSTOMERS (CMS1, CMS2, CMS10) SELECT COALESCE(MAX(CMS1), 0) + 1, @p0, 0 FROM CUSTOMERS", customer)
+        Next
         Dim main = SignIn("admin", "admin")
         Dim f = Open(Of frmCustomers2)(main.MENU1015)
         f.ADDBUTTON.PerformClick()
@@ -358,16 +361,30 @@ Public Class MohasebSTests
         f.ADDBUTTON.PerformClick()
         Pick(f.ComboBox1, name)
         Assert.Equal("200", f.TEXT3.Text)
+        Pick(f.ComboBox1, other)
+        Assert.Equal("0", f.TEXT3.Text)
+        Pick(f.ComboBox1, name)
+        Dim serial = f.TEXT1.Text
         f.TEXT5.Text = "50"
         Assert.Equal("150.00", f.TEXT6.Text)
         f.SAVEBUTTON.PerformClick()
         Assert.Equal(150.0, Stored("SELECT CMS10 FROM CUSTOMERS WHERE CMS2 = @p0", name))
+        ' an earlier amount edited, the balance button carries it into the later entry and the customer
+        f.PREVIOUSBUTTON.PerformClick()
+        f.TEXT4.Text = "300"
+        f.EDITBUTTON.PerformClick()
+        f.BALANCEBUTTON.PerformClick()
+        Assert.Equal(250.0, CDbl(Stored("SELECT CMV12 FROM CUSTOMERSMOVE WHERE CMV1 = @p0", serial)))
+        Assert.Equal(2, Stored("SELECT COUNT(*) FROM CUSTOMERSMOVE WHERE CMV2 = @p0", name))
     End Sub
 
     <Fact>
     Public Sub SupplierMoves_BalanceCarriesOverToTheSupplier()
         Dim name = Unique("مورد")
-        Stored("INSERT INTO SUPPLIERS (SPLY1, SPLY2, SPLY10) SELECT COALESCE(MAX(SPLY1), 0) + 1, @p0, 0 FROM SUPPLIERS", name)
+        Dim other = Unique("مورد")
+        For Each supplier In {name, other}
+            Stored("INSERT INTO SUPPLIERS (SPLY1, SPLY2, SPLY10) SELECT COALESCE(MAX(SPLY1), 0) + 1, @p0, 0 FROM SUPPLIERS", supplier)
+        Next
         Dim main = SignIn("admin", "admin")
         Dim f = Open(Of frmSupplies4)(main.MENU1019)
         f.ADDBUTTON.PerformClick()
@@ -377,10 +394,21 @@ Public Class MohasebSTests
         f.ADDBUTTON.PerformClick()
         Pick(f.ComboBox1, name)
         Assert.Equal("300", f.TEXT3.Text)
+        Pick(f.ComboBox1, other)
+        Assert.Equal("0", f.TEXT3.Text)
+        Pick(f.ComboBox1, name)
+        Dim serial = f.TEXT1.Text
         f.TEXT4.Text = "100"
         Assert.Equal("200.00", f.TEXT6.Text)
         f.SAVEBUTTON.PerformClick()
         Assert.Equal(200.0, Stored("SELECT SPLY10 FROM SUPPLIERS WHERE SPLY2 = @p0", name))
+        ' an earlier amount edited, the balance button carries it into the later entry and the supplier
+        f.PREVIOUSBUTTON.PerformClick()
+        f.TEXT5.Text = "400"
+        f.EDITBUTTON.PerformClick()
+        f.BALANCEBUTTON.PerformClick()
+        Assert.Equal(300.0, CDbl(Stored("SELECT SMOV12 FROM SUPPLIERSMOVE WHERE SMOV1 = @p0", serial)))
+        Assert.Equal(2, Stored("SELECT COUNT(*) FROM SUPPLIERSMOVE WHERE SMOV2 = @p0", name))
     End Sub
 
     <Fact>
@@ -487,6 +515,15 @@ Public Class MohasebSTests
         Assert.Equal("202.00", Stored("SELECT LOC24 FROM LETTEROFCREDITS WHERE LOC2 = @p0", number))
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))
+        ' a letter added after an earlier one was deleted takes a serial of its own
+        f.ADDBUTTON.PerformClick()
+        EnterNumber(f.TEXT2, number + 1, f.TEXT3)
+        f.SAVEBUTTON.PerformClick()
+        f.PREVIOUSBUTTON.PerformClick()
+        Assert.Equal(CStr(number), f.TEXT2.Text)
+        Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
+        f.ADDBUTTON.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(LOC1) FROM LETTEROFCREDITS")) + 1, CInt(f.TEXT1.Text))
     End Sub
 
     <Fact>
