@@ -76,7 +76,13 @@ Public Class frmAccounts2
         bmp.EndCurrentEdit()
         changes = EgyDataset1.GetChanges
         If Not changes Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(changes)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
 
         EgyDataset1.Merge(changes)
