@@ -192,7 +192,13 @@ Partial Public Class frmBanks1
 
         If Not ChangesDs Is Nothing Then
 
+            Err.Clear()
             Me.OleDbDataAdapter1.Update(ChangesDs)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
 
         End If
 
@@ -287,10 +293,10 @@ Partial Public Class frmBanks1
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
         Dim i As Integer
-        For i = 0 To bmp.Count + 1
+        For i = 0 To bmp.Count - 1
             bmp.Position = i
             ProgressBar1.Visible = True
-            ProgressBar1.Minimum = 1
+            ProgressBar1.Minimum = 0
             ProgressBar1.Maximum = bmp.Count - 1
             ProgressBar1.Value = i
             If OleDbConnection1.State = ConnectionState.Open Then
@@ -323,7 +329,7 @@ Partial Public Class frmBanks1
 
         ' Create a query to retrieve data
         sql = "SELECT Sum(BANKS.DEBIT) AS SumDEBIT,Sum(BANKS.CREDIT) AS SumCREDIT FROM BANKS  " & _
-        "HAVING (BANKS.ACCOUNTNUMBER)=? " & "AND BANKS.CODE <" & Val(editCODE.Text)
+        "WHERE (BANKS.ACCOUNTNUMBER)=? " & "AND BANKS.CODE <" & Val(editCODE.Text)
 
         ds2 = New DataSet()
 
@@ -345,7 +351,7 @@ Partial Public Class frmBanks1
         If rowsFound > 0 Then
             ' Item(1) is SumCREDIT and Item(0) is SumDEBIT, so the order of the select list must
             ' not change.
-            TextBox1.Text = Val(ds2.Tables(0).Rows(0).Item(1)) - Val(ds2.Tables(0).Rows(0).Item(0))
+            TextBox1.Text = Val(ds2.Tables(0).Rows(0).Item(1).ToString) - Val(ds2.Tables(0).Rows(0).Item(0).ToString)
         Else
             TextBox1.Text = "0"
         End If
