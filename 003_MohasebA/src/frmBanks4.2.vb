@@ -25,8 +25,14 @@ Partial Public Class frmBanks4
         myChangedRecords = EgyDataset5.GetChanges()
 
         If Not myChangedRecords Is Nothing Then
+            Err.Clear()
             OleDbDataAdapter1.Update(myChangedRecords)
             OleDbDataAdapter2.Update(myChangedRecords)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
             ' Merging back copies values set during Update into the main set. AcceptChanges then
             ' marks the rows unchanged, so the next Save does not send them again.
             EgyDataset5.Merge(myChangedRecords)
@@ -136,7 +142,7 @@ Partial Public Class frmBanks4
         CurrcntRcd = bmp.Position + 1
         lblNavLocation.Text = CurrcntRcd.ToString & " من " & TotalCount.ToString
         If bmp.Position > 0 Then bPrvs = True
-        If bmp.Position < (ds.Tables("LETTEROFCREDITS").Rows.Count - 1) Then bNext = True
+        If bmp.Position < (bmp.Count - 1) Then bNext = True
         btnNavFirst.Enabled = bPrvs
         btnNavPrev.Enabled = bPrvs
         btnNavNext.Enabled = bNext

@@ -90,8 +90,7 @@ Partial Public Class frmBanks4
         '
         'EgyDataset5
         '
-        ' The controls bind to the form's typed set ds itself, so the row count of ds that
-        ' RecordCount reads is the count of the records shown.
+        ' The controls bind to the form's typed set ds itself.
         Me.EgyDataset5 = Me.ds
         '
         'lblCODE
