@@ -101,7 +101,13 @@ Public Class frmEmployees3
         ds = Me.EgyDataset1.GetChanges()
 
         If Not (ds Is Nothing) Then
+            Err.Clear()
             Me.OleDbDataAdapter1.Update(ds)
+            If Err.Number <> 0 Then
+                MessageBox.Show(Err.Description)
+                OleDbConnection1.Close()
+                Exit Sub
+            End If
         End If
         Me.EgyDataset1.Merge(ds)
         ' Marks every row unchanged, so the next save does not send the same rows again.
@@ -217,9 +223,8 @@ Public Class frmEmployees3
         ' Position is shown 1-based, such as "3 من 10".
         lblNavLocation.Text = Position.ToString & " من " & Count.ToString
         If bmp.Position > 0 Then goFirst = True
-        ' Next and Last stay enabled while the position is before the last row of the ds EXTRAWORK
-        ' table.
-        If bmp.Position < ds.Tables("EXTRAWORK").Rows.Count - 1 Then goLast = True
+        ' Next and Last stay enabled while the position is before the last row of bmp.
+        If bmp.Position < bmp.Count - 1 Then goLast = True
         Me.btnNavFirst.Enabled = goFirst
         Me.btnNavPrev.Enabled = goFirst
         Me.btnNavNext.Enabled = goLast
