@@ -78,8 +78,8 @@ Public Class frmSuppliers4
         End If
 
 
-        ' Next and Last are enabled against ds's row count, not bmp.Count.
-        If bmp.Position < ds.Tables("TRANSACTIONVENDERS").Rows.Count - 1 Then
+        ' Next and Last are enabled against bmp.Count.
+        If bmp.Position < bmp.Count - 1 Then
             MoveNextEnabled = True
 
         End If
@@ -333,14 +333,14 @@ Public Class frmSuppliers4
         ' Sums only this supplier's rows with a lower CODE; previous balance = credits − debits,
         ' e.g. 500 − 200 = 300.
         Dim sql7 As String = "SELECT Sum(TRANSACTIONVENDERS.DEBIT) AS SumDEBIT,Sum(TRANSACTIONVENDERS.CREDIT) AS SumCREDIT " & _
-        "FROM TRANSACTIONVENDERS  HAVING (TRANSACTIONVENDERS.VENDERNAME)=? " & "AND TRANSACTIONVENDERS.CODE <" & Val(editCODE.Text)
+        "FROM TRANSACTIONVENDERS  WHERE (TRANSACTIONVENDERS.VENDERNAME)=? " & "AND TRANSACTIONVENDERS.CODE <" & Val(editCODE.Text)
         ds7 = New DataSet
         dataadpter7 = New OleDbDataAdapter(sql7, conn)
         dataadpter7.SelectCommand.Parameters.Add("VENDERNAME", OleDbType.VarWChar).Value = ComboBox2.Text
         ds7.Clear()
         dataadpter7.Fill(ds7, "TRANSACTIONVENDERS")
         If ds7.Tables(0).Rows.Count > 0 Then
-            editNOTES.Text = Val(ds7.Tables(0).Rows(0).Item(1)) - Val(ds7.Tables(0).Rows(0).Item(0))
+            editNOTES.Text = Val(ds7.Tables(0).Rows(0).Item(1).ToString) - Val(ds7.Tables(0).Rows(0).Item(0).ToString)
         Else : editNOTES.Text = "0"
 
         End If
@@ -361,13 +361,11 @@ Public Class frmSuppliers4
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
         Dim counter1 As Integer
-        ' Setting Position past the last row clamps it to the last row, so the final iterations
-        ' revisit that row.
-        For counter1 = 0 To bmp.Count + 1
+        For counter1 = 0 To bmp.Count - 1
 
             bmp.Position = counter1
             ProgressBar1.Visible = True
-            ProgressBar1.Minimum = 1
+            ProgressBar1.Minimum = 0
             ProgressBar1.Maximum = bmp.Count - 1
             ProgressBar1.Value = counter1
             If Me.OleDbConnection1.State = ConnectionState.Open Then Me.OleDbConnection1.Close()
@@ -400,7 +398,13 @@ Public Class frmSuppliers4
         bmp.EndCurrentEdit()
         ' GetChanges returns Nothing when there are no changes, which skips the Update call.
         dsChanges = EgyDataset1.GetChanges
+        Err.Clear()
         If Not dsChanges Is Nothing Then OleDbDataAdapter1.Update(dsChanges)
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            OleDbConnection1.Close()
+            Exit Sub
+        End If
         EgyDataset1.Merge(dsChanges)
         ' Marks rows unchanged so the next save does not resend them.
         EgyDataset1.AcceptChanges()
