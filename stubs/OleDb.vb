@@ -520,16 +520,13 @@ Namespace Global.System.Data.OleDb
     Friend Module JetSql
 
         ''' <summary>
-        ''' "DELETE * FROM t" loses its *; HAVING in a statement with no GROUP BY filters rows, so it
-        ''' becomes WHERE; the column name LIMIT (a keyword of SQLite's, none of Jet's) is bracketed;
-        ''' each ? becomes @p0, @p1... in order, and count tells how many. Quoted text and [names]
-        ''' stay as they are. A column set against a number by &lt;, &gt;, &lt;= or &gt;= is read as a
-        ''' number, as Jet reads a text column there (SQLite would put "10" before "9").
+        ''' "DELETE * FROM t" loses its *; the column name LIMIT (a keyword of SQLite's, none of Jet's)
+        ''' is bracketed; each ? becomes @p0, @p1... in order, and count tells how many. Quoted text
+        ''' and [names] stay as they are. A column set against a number by &lt;, &gt;, &lt;= or &gt;=
+        ''' is read as a number, as Jet reads a text column there (SQLite would put "10" before "9").
         ''' </summary>
         Friend Function Translate(ByVal sql As String, ByRef count As Integer) As String
             Dim sb As New Text.StringBuilder()
-            Dim having As Integer = -1
-            Dim grouped As Boolean
             count = 0
             Dim i As Integer = 0
             Do While i < sql.Length
@@ -548,8 +545,6 @@ Namespace Global.System.Data.OleDb
                     Loop
                     Dim word As String = sql.Substring(i, j - i)
                     Select Case word.ToUpperInvariant()
-                        Case "GROUP" : grouped = True
-                        Case "HAVING" : having = sb.Length
                         Case "LIMIT" : word = "[LIMIT]"
                     End Select
                     sb.Append(word)
@@ -558,7 +553,6 @@ Namespace Global.System.Data.OleDb
                 End If
                 i = j
             Loop
-            If having >= 0 AndAlso Not grouped Then sb.Remove(having, 6).Insert(having, "WHERE")
             Dim text As String = Regex.Replace(sb.ToString(), "'[^']*'|\[[^\]]*\]|(?<![@\w.])([A-Za-z_]\w*(?:\.[A-Za-z_]\w*)?)(\s*(?:<=|>=|<|>)\s*-?\d)",
                 Function(m) If(m.Groups(1).Success, "CAST(" & m.Groups(1).Value & " AS REAL)" & m.Groups(2).Value, m.Value))
             Return Regex.Replace(text, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
