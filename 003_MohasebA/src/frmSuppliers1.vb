@@ -159,8 +159,13 @@ Public Class frmSuppliers1
         CType(DataGridView1.CurrentRow.DataBoundItem, DataRowView).EndEdit()
         bmp.EndCurrentEdit()
         P = bmp.Position
+        Err.Clear()
         OleDbDataAdapter1.Update(DS)
         OleDbDataAdapter2.Update(DS)
+        If Err.Number <> 0 Then
+            MessageBox.Show(Err.Description)
+            Exit Sub
+        End If
         LoadDataSet()
         bmp.Position = P
         RecordCount()
