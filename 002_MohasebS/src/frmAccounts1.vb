@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Public Class frmAccounts1
     Private rpt As New rptAccounts1
     Private WithEvents BS As New BindingSource
+    Private writeFailed As Boolean
     Private Sub frmAccounts1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
@@ -162,6 +163,7 @@ Public Class frmAccounts1
         ' The update reloads the form and resets the position, so the saved position is put back
         ' afterwards.
         EDITBUTTON_Click(sender, e)
+        If writeFailed Then Exit Sub
         BS.Position = CURRENTPOSITION
         Call RecordCount()
     End Sub
@@ -203,6 +205,7 @@ Public Class frmAccounts1
         CURRENTPOSITION = BS.Count
         If SEARCHUSERS() Then Exit Sub
         Call SAVERECORD()
+        If writeFailed Then Exit Sub
         ' The reload rebuilds the list, tree and combos, and it resets the position. So the
         ' position must be set after it.
         frmAccounts1_Load(sender, e)
@@ -238,6 +241,8 @@ Public Class frmAccounts1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         mycommand.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
 
     End Sub
@@ -293,6 +298,7 @@ Public Class frmAccounts1
         On Error Resume Next
         CURRENTPOSITION = BS.Position
         Call UPDATERECORD()
+        If writeFailed Then Exit Sub
         ' Same reason: the reload resets the position, which is then restored.
         frmAccounts1_Load(sender, e)
         BS.Position = CURRENTPOSITION
@@ -326,6 +332,8 @@ Public Class frmAccounts1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         mycommand.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
