@@ -6,6 +6,7 @@ Public Class frmAccounts2
     Private WithEvents BS As New BindingSource
     Private rpt As New rptAccounts2
     Dim ds1 As New DataSet
+    Private writeFailed As Boolean
     Private Sub frmAccounts2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' With On Error Resume Next, any failing step is skipped without a message and the
         ' remaining steps still run.
@@ -234,6 +235,7 @@ Public Class frmAccounts2
         CHECK()
         SumAmount()
         UPDATEMOVES()
+        If writeFailed Then Exit Sub
         SaveMOVESDATA()
         RecordCount()
         frmAccounts2_Load(sender, e)
@@ -313,6 +315,7 @@ Public Class frmAccounts2
         ' The review date is stored as dd-MM-yyyy text in MOV7.
         TEXT6.Text = Format(Now.Date, "dd-MM-yyyy")
         UPDATEMOVES()
+        If writeFailed Then Exit Sub
         frmAccounts2_Load(sender, e)
         BS.Position = rMOVES
         RecordCount()
@@ -366,6 +369,7 @@ Public Class frmAccounts2
         CHECK()
         SumAmount()
         UPDATEMOVES()
+        If writeFailed Then Exit Sub
         UPDATEMOVESDATA()
         RecordCount()
         frmAccounts2_Load(sender, e)
@@ -401,6 +405,8 @@ Public Class frmAccounts2
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmdUpdateMOVES.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
