@@ -6,6 +6,7 @@ Public Class frmBanks1
     ''' order.
     ''' </summary>
     Dim l, m, n As Integer
+    Private writeFailed As Boolean
 
     Private Sub frmBanks1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Every failing statement is skipped, so a lost connection leaves the dataset and controls
@@ -194,6 +195,7 @@ Public Class frmBanks1
         TEXT9.Text = USERNAME
         TEXT10.Text = Format(Now.Date, "dd-MM-yyyy")
         EDITBUTTON_Click(sender, e)
+        If writeFailed Then Exit Sub
         BS.Position = l
         RecordCount()
     End Sub
@@ -201,10 +203,10 @@ Public Class frmBanks1
     Private Sub BALANCEBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BALANCEBUTTON.Click
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
-        For MN As Integer = 0 To BS.Count + 1
+        For MN As Integer = 0 To BS.Count - 1
             BS.Position = MN
             ProgressBar1.Visible = True
-            ProgressBar1.Minimum = 1
+            ProgressBar1.Minimum = 0
             ProgressBar1.Maximum = BS.Count - 1
             ProgressBar1.Value = MN
             If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
@@ -212,6 +214,7 @@ Public Class frmBanks1
             ' its TextChanged handler, hold fresh values when written.
             SEARCHBALANCEBANKS()
             EDITBUTTON_Click(sender, e)
+            If writeFailed Then Exit For
         Next
         FIRSTBUTTON_Click(sender, e)
         ProgressBar1.Visible = False
@@ -254,6 +257,7 @@ Public Class frmBanks1
         On Error Resume Next
         m = BS.Count
         SAVERECORD()
+        If writeFailed Then Exit Sub
         ' The form reloads so that BS includes the row just inserted.
         frmBanks1_Load(sender, e)
         BS.Position = m + 1
@@ -290,6 +294,8 @@ Public Class frmBanks1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
 
     End Sub
@@ -322,6 +328,7 @@ Public Class frmBanks1
         On Error Resume Next
         n = BS.Position
         UPDATERECORD()
+        If writeFailed Then Exit Sub
         frmBanks1_Load(sender, e)
         BS.Position = n
         RecordCount()
@@ -361,6 +368,8 @@ Public Class frmBanks1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
 
     End Sub
