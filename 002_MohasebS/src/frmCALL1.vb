@@ -11,6 +11,7 @@ Public Class frmCall1
     ''' Position taken before an edit, so the edit can return to the same row after the reload.
     ''' </summary>
     Dim x As Integer
+    Private writeFailed As Boolean
 
 #Region " FORM LOAD AND DATA BINDING "
 
@@ -227,6 +228,7 @@ Public Class frmCall1
 
         If SEARCHUSERS() Then Exit Sub 'RUN SEARCH
         SAVERECORD() 'COMMIT SAVE 
+        If writeFailed Then Exit Sub
         ' Reloading is what makes the new row appear in BS and the other views.
         frmCall1_Load(sender, e)
         ' w + 1 is past the last index of the reloaded rows, so the binding source settles on the
@@ -260,6 +262,8 @@ Public Class frmCall1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         mycom.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
@@ -320,6 +324,7 @@ Public Class frmCall1
         ' order. The same index finds it again after the reload.
         x = BS.Position
         UPDATERECORD()
+        If writeFailed Then Exit Sub
         frmCall1_Load(sender, e)
         BS.Position = x
         RecordCount()
@@ -348,6 +353,8 @@ Public Class frmCall1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         mycom.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
