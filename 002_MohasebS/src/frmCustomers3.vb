@@ -8,6 +8,7 @@ Imports System.Data.SqlClient
 Public Class frmCustomers3
 
 	Private WithEvents BS As New BindingSource
+	Private writeFailed As Boolean
 	''' <summary>
 	''' One report object serves the whole form. Each print sets RecordSelectionFormula again, so no
 	''' earlier filter carries over.
@@ -214,6 +215,7 @@ Public Class frmCustomers3
 		ab = BS.Count
 		If SEARCHUSERS() Then Exit Sub
 		Call SAVERECORD()
+		If writeFailed Then Exit Sub
 		Call frmCustomers3_Load(sender, e)
 		BS.Position = ab + 1
 		RecordCount()
@@ -241,6 +243,8 @@ Public Class frmCustomers3
 		End If
 		SqlConnection1.Open()
 		add.ExecuteNonQuery()
+		writeFailed = (Err.Number <> 0)
+		If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 		SqlConnection1.Close()
 	End Sub
 	''' <summary>
@@ -292,6 +296,7 @@ Public Class frmCustomers3
 		' The position is saved because the reload rebinds BS.
 		ac = BS.Position
 		Call UPDATERECORD()
+		If writeFailed Then Exit Sub
 		Call frmCustomers3_Load(sender, e)
 		BS.Position = ac
 		RecordCount()
@@ -328,6 +333,8 @@ Public Class frmCustomers3
 		SqlConnection1.Open()
 
 		UPDATE.ExecuteNonQuery()
+		writeFailed = (Err.Number <> 0)
+		If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 		SqlConnection1.Close()
 	End Sub
 
