@@ -4,6 +4,7 @@ Public Class frmCustomers5
     Private WithEvents BS As New System.Windows.Forms.BindingSource
     Private rpt As New rptCustomers9
     Private ds2 As New DataSet
+    Private writeFailed As Boolean
 
     Private Sub frmCustomers5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
@@ -260,6 +261,7 @@ Public Class frmCustomers5
         ' holds their total.
         SumAmount()
         UPDATESALES()
+        If writeFailed Then Exit Sub
         SaveSALESITEMS()
 
         RecordCount()
@@ -417,6 +419,7 @@ Public Class frmCustomers5
             ' The review date is stored as text in dd-MM-yyyy form, not in the picker's format.
             TEXT23.Text = Format(Now.Date, "dd-MM-yyyy")
             UPDATESALES()
+            If writeFailed Then Exit Sub
 
             frmCustomers5_Load(sender, e)
             BS.Position = REVIEWPOSITION
@@ -462,6 +465,7 @@ Public Class frmCustomers5
         EDITPOSITION = BS.Position
         SumAmount()
         UPDATESALES()
+        If writeFailed Then Exit Sub
         ' Sends only Modified rows, matched on the hidden SITM1 column.
         UPDATESALESITEMS()
         RecordCount()
@@ -556,6 +560,8 @@ Public Class frmCustomers5
         SqlConnection1.Open()
 
         mysqlcmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
 
         SqlConnection1.Close()
 
