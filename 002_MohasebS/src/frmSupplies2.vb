@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Purchase invoice form. The BUYS table holds one row per invoice header, and BUYSITEMS holds its
 ''' item lines, linked by the invoice number BUY2. Every handler uses On Error Resume Next, so a
-''' failing step is skipped silently and the steps after it still run.
+''' failing step is skipped silently and the steps after it still run; only a failed header update
+''' is shown, and it stops the save, edit or review.
 ''' </summary>
 Public Class frmSupplies2
 
@@ -10,6 +11,7 @@ Public Class frmSupplies2
     ''' line totals through RecordCount.
     ''' </summary>
     Private WithEvents BS As New BindingSource
+    Private writeFailed As Boolean
 
     Private Sub frmSupplies2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
@@ -344,6 +346,7 @@ Public Class frmSupplies2
         MYPOSITION5 = BS.Position
         SumAmount()
         UPDATEBUYS()
+        If writeFailed Then Exit Sub
         SaveBUYSITEMS()
         RecordCount()
         ' The reload resets the position, so it is restored from MYPOSITION5 afterwards.
@@ -375,6 +378,7 @@ Public Class frmSupplies2
         TEXT22.Text = USERNAME
         TEXT23.Text = Format(Now.Date, "dd-MM-yyyy")
         UPDATEBUYS()
+        If writeFailed Then Exit Sub
         frmSupplies2_Load(sender, e)
         BS.Position = MYPOSITION1
         RecordCount()
@@ -427,6 +431,7 @@ Public Class frmSupplies2
         POSITION_EDIT = BS.Position
         SumAmount()
         UPDATEBUYS()
+        If writeFailed Then Exit Sub
         UPDATEBUYSITEMS()
         RecordCount()
         frmSupplies2_Load(sender, e)
@@ -485,6 +490,8 @@ Public Class frmSupplies2
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         UpdateCommand1.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
