@@ -17,6 +17,7 @@ Public Class RECORDSSCREEN
     Dim PREFIX As String
     Dim LISTCOLUMN As String
     Dim SIGNED As Boolean
+    Dim writeFailed As Boolean
 
     Friend FIELDS() As System.Windows.Forms.Control
     Friend WithEvents LISTBOX As System.Windows.Forms.ListBox
@@ -242,6 +243,7 @@ Public Class RECORDSSCREEN
             VALUES &= ", @" & PREFIX & i
         Next
         SAVERECORD("INSERT INTO " & TABLE & "(" & COLUMNS & ") VALUES (" & VALUES & ")")
+        If writeFailed Then Exit Sub
         LOADRECORDS()
         BS.Position = X
         RecordCount()
@@ -257,6 +259,7 @@ Public Class RECORDSSCREEN
             SETS &= PREFIX & i & " = @" & PREFIX & i
         Next
         SAVERECORD("UPDATE " & TABLE & " SET " & SETS & " WHERE " & PREFIX & "1 = @" & PREFIX & "1")
+        If writeFailed Then Exit Sub
         LOADRECORDS()
         BS.Position = P
         RecordCount()
@@ -290,6 +293,8 @@ Public Class RECORDSSCREEN
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         CMD.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
