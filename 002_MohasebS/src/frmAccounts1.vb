@@ -124,6 +124,7 @@ Public Class frmAccounts1
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim PRINTFORM As New frmPrint
+        rpt = New rptAccounts1
         On Error Resume Next
 
         If RadioButton1.Checked = True Then
