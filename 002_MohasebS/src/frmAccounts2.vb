@@ -259,6 +259,7 @@ Public Class frmAccounts2
         ' طباعة قيد اليومية
         On Error Resume Next
         Dim HASB1 As New frmPrint
+        rpt = New rptAccounts2
         ' لطباعه قيد يومى واحد
         Dim thisText9 As CrystalDecisions.CrystalReports.Engine.TextObject
         Dim sDate1 As String
