@@ -90,6 +90,7 @@ Public Class frmAccounts3
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim FORMPRINT As New frmPrint
+        rpt = New rptAccounts4
         GETSERVERNAMEANDDATABASENAME(rpt, "RALLANIA", "", "")
         FORMPRINT.CrystalReportViewer1.ReportSource = rpt
         FORMPRINT.CrystalReportViewer1.Zoom(95)
