@@ -78,6 +78,7 @@ LoadError:
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim newf As New frmPrint
+        rpt = New rptAccounts5
         Call GETSERVERNAMEANDDATABASENAME(rpt, "RALLANIA", "", "")
         newf.CrystalReportViewer1.ReportSource = rpt
         newf.CrystalReportViewer1.Zoom(95)
