@@ -129,6 +129,7 @@ Public Class frmAssets
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim frm As New frmPrint
+        rpt = New rptAssets
         Dim textobject As CrystalDecisions.CrystalReports.Engine.TextObject
         ' These formats build the argument lists for Crystal's DateTime(y, m, d, h, m, s), with
         ' the time fixed at zero. The from date comes from DateTimePicker3 and the to date from
