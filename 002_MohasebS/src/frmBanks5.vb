@@ -235,6 +235,7 @@ Public Class frmBanks5
 
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim FRM1 As New frmPrint
+        rpt = New rptBanks20
         Dim LASTDATE, STARTDATE As String
         STARTDATE = Format(DateTimePicker3.Value, "yyy, MM, dd, 00, 00, 000")
         LASTDATE = Format(DateTimePicker4.Value, "yyy, MM, dd, 00, 00, 00")
