@@ -8,8 +8,8 @@ Public Class frmCall2
 
     Private WithEvents BS As New BindingSource
     ''' <summary>
-    ''' One report object serves every print. Each branch overwrites RecordSelectionFormula, so an
-    ''' earlier filter never carries over.
+    ''' Each print replaces the report object with a new one, so an open viewer keeps its own. Each
+    ''' branch sets RecordSelectionFormula, so an earlier filter never carries over.
     ''' </summary>
     Dim rpt As New rptCall
     Dim flag As Boolean = False
@@ -97,6 +97,7 @@ Public Class frmCall2
 
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim frm As New frmPrint
+        rpt = New rptCall
         On Error Resume Next
         If RadioButton1.Checked Then
             ' Only an empty box is rejected. Spaces alone pass and search for that literal text.
