@@ -217,6 +217,7 @@ Public Class frmCustomers2
 #Region "   SHOW PRINT FORM FOR REPORT "
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim frm As New frmPrint
+        rpt = New rptCustomers12
         Dim tx1 As TextObject
         Dim p1 As String = Format(DateTimePicker3.Value, "yyy, MM, dd, 00, 00, 000")
         Dim p2 As String = Format(DateTimePicker4.Value, "yyy, MM, dd, 00, 00, 00")
