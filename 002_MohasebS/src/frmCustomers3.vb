@@ -10,8 +10,8 @@ Public Class frmCustomers3
 	Private WithEvents BS As New BindingSource
 	Private writeFailed As Boolean
 	''' <summary>
-	''' One report object serves the whole form. Each print sets RecordSelectionFormula again, so no
-	''' earlier filter carries over.
+	''' Each print replaces the report object with a new one, so an open viewer keeps its own. Each
+	''' print sets RecordSelectionFormula again, so no earlier filter carries over.
 	''' </summary>
 	Dim rpt As rptCustomers7 = New rptCustomers7
 
@@ -147,6 +147,7 @@ Public Class frmCustomers3
 	Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
 		On Error Resume Next
 		Dim frmprt As frmPrint = New frmPrint()
+		rpt = New rptCustomers7
 		On Error Resume Next
 		If RadioButton1.Checked = True Then
 			If Len(Me.ComboBox2.Text) = 0 Then
