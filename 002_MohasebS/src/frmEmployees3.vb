@@ -59,6 +59,7 @@ Public Class frmEmployees3
     ''' </summary>
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim frm As New frmPrint
+        rpt = New rptEmployees14
         On Error Resume Next
         If Len(COMBOMONTHSEARCH.Text) = 0 Then
             MessageBox.Show("من فضلك ادخل اسم الشهر", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
