@@ -136,6 +136,7 @@ Public Class frmSupplies1
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim X As New frmPrint
+        rpt = New rptSupplies24
         On Error Resume Next
         If RadioButton1.Checked = True Then
             If Len(ComboBox2.Text) = 0 Then
