@@ -199,6 +199,7 @@ Public Class frmSupplies4
 
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim frm As New frmPrint
+        rpt = New rptSupplies28
         ' This yields the year, month and day with zeroed time parts, the argument list of a
         ' Crystal DateTime literal. Both ends of the range fall at midnight.
         Dim str1 As String = Format(Me.DateTimePicker3.Value, "yyy, MM, dd, 00, 00, 000")
