@@ -141,6 +141,7 @@ Public Class SEARCHSCREEN
         Dim frm As New frmPrint
         On Error Resume Next
         If NONAME() Then Exit Sub
+        rpt = Activator.CreateInstance(rpt.GetType())
         GETSERVERNAMEANDDATABASENAME(rpt, "RALLANIA", "", "")
         rpt.RecordSelectionFormula = "{" & TABLE & "." & COLUMN & "} like '" & Replace(ComboBox1.Text, "'", "''") & "'"
         frm.CrystalReportViewer1.ReportSource = rpt
