@@ -178,6 +178,7 @@ SaveFailed:
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim rptview As New frmPrint
+        rpt = New rptAssets
 
         rpt.Database.Tables.Item(0).Location = System.Windows.Forms.Application.StartupPath & "\MOHASEB.mdb"
 
