@@ -206,6 +206,7 @@ Public Class frmAccounts1
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim frm As New MohasebA.frmPrint
+        rpt = New rptAccounts1
 
         ' Both report tables are pointed at MOHASEB.mdb in the program folder before the report is
         ' refreshed.
