@@ -121,6 +121,7 @@ Public Class frmAccounts2
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim FRM As New frmPrint
+        rpt = New rptAccounts3
         ' The report reads MOHASEB.mdb from the startup folder, not the form's connection string.
         rpt.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
         rpt.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
