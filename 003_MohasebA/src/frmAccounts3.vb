@@ -113,6 +113,7 @@ Public Class frmAccounts3
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim frmreport As frmPrint = New frmPrint
+        rpt = New rptIAccounts4
         ' The report reads MOHASEB.mdb beside the executable, not the form's connection.
         rpt.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
         rpt.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
