@@ -224,6 +224,7 @@ Public Class frmBanks3
 
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim FRMR5 As New frmPrint
+        rpt = New rptBanks2
         Dim REPORTTITLE As CrystalDecisions.CrystalReports.Engine.TextObject
         ' Both report tables read MOHASEB.mdb from the program's folder.
         rpt.Database.Tables(0).Location = Application.StartupPath + "\MOHASEB.mdb"
