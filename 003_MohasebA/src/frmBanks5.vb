@@ -21,8 +21,8 @@ Public Class frmBanks5
     ''' </summary>
     Dim con As OleDbConnection = New OleDbConnection(constring)
     ''' <summary>
-    ''' The three reports are created once per form and reused on every click. rpt2 serves the bank,
-    ''' supplier and date-only searches, so each branch must reset its selection formula and
+    ''' Each click replaces the three reports with new ones, so an open viewer keeps its own. rpt2
+    ''' serves the bank, supplier and date-only searches; each branch sets its selection formula and
     ''' caption.
     ''' </summary>
     Dim rpt1 As New rptBanks4
@@ -157,6 +157,9 @@ Public Class frmBanks5
     ''' </summary>
     Private Sub SEARCHANDPRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SEARCHANDPRINTBUTTON.Click
         Dim FRM As New frmPrint
+        rpt1 = New rptBanks4
+        rpt2 = New rptBanks5
+        rpt3 = New rptBanks3
         Dim myText As CrystalDecisions.CrystalReports.Engine.TextObject
         Dim strDate1 As String = Format(DateTimePicker1.Value, "yyy, MM, dd, 00, 00, 000")
         Dim strDate2 As String = Format(DateTimePicker2.Value, "yyy, MM, dd, 00, 00, 00")
