@@ -212,6 +212,7 @@ Public Class frmCustomers2
 
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim frmPrint1 As New frmPrint
+        rpt = New rptCustomers2
         rpt.Database.Tables(0).Location = Application.StartupPath + "\MOHASEB.mdb"
 
         ' Crystal's DateTime(y, m, d, h, m, s) takes a comma-separated list. Both bounds are built
