@@ -157,6 +157,7 @@ Public Class frmCustomers4
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim FRM As New frmPrint
+        rpt = New rptCustomers4
         ' The report reads MOHASEB.mdb beside the executable, not the form's connection string.
         rpt.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
         rpt.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
