@@ -149,6 +149,7 @@ Public Class frmEmployees3
     Private Sub PRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim print As New frmPrint
+        rpt = New rptEmployees2
         rpt.Database.Tables(0).Location = System.Windows.Forms.Application.StartupPath & "\MOHASEB.mdb"
 
         On Error Resume Next
