@@ -318,6 +318,7 @@ Partial Public Class frmMain
     Private Sub mnuBALANCE_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBALANCE.Click
         On Error Resume Next
         Dim frm As New frmPrint
+        rpt = New rptAccounts2
         ' This repoints the report's first three tables to the program-folder database instead of
         ' whatever location is stored in the report. The report must have at least three tables.
         rpt.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
