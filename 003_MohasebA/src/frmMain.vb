@@ -239,8 +239,8 @@ Partial Public Class frmMain
 #Region " Variables "
 
     ''' <summary>
-    ''' The report is created once with the form and kept for the form's whole life. Each use works
-    ''' on this same instance rather than on a new one.
+    ''' The balance print replaces the report with a new one on each click, so an open viewer keeps
+    ''' its own.
     ''' </summary>
     Private rpt As New rptAccounts2
 
