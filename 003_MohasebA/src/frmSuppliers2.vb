@@ -4,8 +4,9 @@ Public Class frmSuppliers2
     Dim con As New OleDbConnection(constring)
     Dim DS As New DataSet
     ''' <summary>
-    ''' One report instance per form. rpt1 serves both the invoice and order-number searches, and
-    ''' rpt2 serves both the supplier and all-purchases searches.
+    ''' Each click replaces the reports with new ones, so an open viewer keeps its own. rpt1 serves
+    ''' both the invoice and order-number searches, and rpt2 serves both the supplier and
+    ''' all-purchases searches.
     ''' </summary>
     Dim rpt1 As New rptSuppliers1
     Dim rpt2 As New rptSuppliers3
@@ -132,6 +133,9 @@ Public Class frmSuppliers2
     Private Sub SEARCHANDPRINTBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SEARCHANDPRINTBUTTON.Click
         ' Every click opens a separate viewer window.
         Dim frmprint As New frmPrint
+        rpt1 = New rptSuppliers1
+        rpt2 = New rptSuppliers3
+        rpt3 = New rptSuppliers2
         Dim txtExpression1 As String
         Dim txtExpression2 As String
         ' Builds the comma list that Crystal's DateTime(year, month, day, hour, minute, second)
