@@ -147,6 +147,7 @@ Public Class frmSuppliers3
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         On Error Resume Next
         Dim prt As New frmPrint
+        rpt = New rptSuppliers4
         ' Points both report tables at the database file beside the executable.
         rpt.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
         rpt.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
