@@ -233,6 +233,7 @@ Public Class frmSuppliers4
 
     Private Sub PRINTBUTTON_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PRINTBUTTON.Click
         Dim x As New frmPrint
+        rpt = New rptSuppliers5
 
         ' Produces comma-separated year, month, day and zero time fields for Crystal's DateTime();
         ' both bounds are at midnight, so a DOCDATE later than midnight on the end day falls
