@@ -219,7 +219,8 @@ Public Class frmSuppliers2
             End If
         End If
         If Me.RadioButton4.Checked = True Then
-            If Len(ComboBox4.Text) = 0 Then
+            Dim ordNum As Decimal
+            If Len(ComboBox4.Text) = 0 OrElse Not Decimal.TryParse(ComboBox4.Text, ordNum) Then
                 MessageBox.Show("من فضلك حدد رقم الأذن  ", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
                 ComboBox4.Focus()
                 Exit Sub
@@ -228,9 +229,9 @@ Public Class frmSuppliers2
                 rpt1.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
                 rpt1.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
                 rpt1.Database.Tables(2).Location = Application.StartupPath & "\MOHASEB.mdb"
-                ' The order number goes in unquoted, so the text must be numeric for the selection
-                ' formula to parse.
-                rpt1.RecordSelectionFormula = "{PURCHASES.ORDERNUMBER} = " & ComboBox4.Text
+                ' The text is parsed as a number and written in invariant form, so the formula
+                ' compares it as a number.
+                rpt1.RecordSelectionFormula = "{PURCHASES.ORDERNUMBER} = " & ordNum.ToString(System.Globalization.CultureInfo.InvariantCulture)
                 frmprint.CrystalReportViewer1.ReportSource = rpt1
                 frmprint.CrystalReportViewer1.RefreshReport()
                 frmprint.Show()
