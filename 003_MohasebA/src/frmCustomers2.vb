@@ -237,7 +237,7 @@ Public Class frmCustomers2
                 Exit Sub
             Else
                 rpt.RecordSelectionFormula = "{TRANSACTIONCUSTOMERS.DOCDATE} in DateTime (" & bby & ") to DateTime (" & uby & ")" & _
-                "AND {TRANSACTIONCUSTOMERS.CUSTOMERNAME} like '" & Me.ComboBox1.Text & "'"
+                "AND {TRANSACTIONCUSTOMERS.CUSTOMERNAME} like '" & Me.ComboBox1.Text.Replace("'", "''") & "'"
             End If
         ElseIf RadioButton2.Checked = True Then
             If (DateTimePicker1.Checked = False And DateTimePicker2.Checked = False) Then
