@@ -257,7 +257,7 @@ Public Class frmSuppliers4
 
             End If
             rpt.RecordSelectionFormula = "{TRANSACTIONVENDERS.DOCDATE} in DateTime (" & datefrom & ") to DateTime (" & dateto & ")" & _
-               "AND {TRANSACTIONVENDERS.VENDERNAME} like '" & ComboBox1.Text & "'"
+               "AND {TRANSACTIONVENDERS.VENDERNAME} like '" & ComboBox1.Text.Replace("'", "''") & "'"
         ElseIf RadioButton2.Checked Then
             If DateTimePicker1.Checked = False And DateTimePicker2.Checked = False Then
                 MessageBox.Show("من فضلك ادخل التاريخ  فى خانة من - الى", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
