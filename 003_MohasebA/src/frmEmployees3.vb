@@ -165,7 +165,7 @@ Public Class frmEmployees3
                 Exit Sub
             End If
             ' The first option filters the report by both month and employee name.
-            rpt.RecordSelectionFormula = "{EXTRAWORK.OFFICERMONTH} like '" & COMBOMONTHSEARCH.Text & "'" & "AND {EXTRAWORK.OFFICERNAME} like '" & ComboBox1.Text & "'"
+            rpt.RecordSelectionFormula = "{EXTRAWORK.OFFICERMONTH} like '" & COMBOMONTHSEARCH.Text.Replace("'", "''") & "'" & "AND {EXTRAWORK.OFFICERNAME} like '" & ComboBox1.Text.Replace("'", "''") & "'"
         ElseIf RadioButton2.Checked Then
             If Len(COMBOMONTHSEARCH.Text) = 0 Then
                 MessageBox.Show("من فضلك ادخل اسم الشهر  الذى تبحث عنه", "بحث وطباعه", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
@@ -173,7 +173,7 @@ Public Class frmEmployees3
                 Exit Sub
             End If
             ' The second option filters by month only, for all employees.
-            rpt.RecordSelectionFormula = "{EXTRAWORK.OFFICERMONTH} like '" & COMBOMONTHSEARCH.Text & "'"
+            rpt.RecordSelectionFormula = "{EXTRAWORK.OFFICERMONTH} like '" & COMBOMONTHSEARCH.Text.Replace("'", "''") & "'"
 
         End If
 
