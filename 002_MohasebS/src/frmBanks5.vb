@@ -153,7 +153,7 @@ Public Class frmBanks5
         With SQLCOMMAND
             .CommandType = CommandType.Text
             .Connection = SqlConnection1
-            If SqlConnection1.State = 1 Then SqlConnection1.Close()
+            If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
             SqlConnection1.Open()
             .CommandText = INSERTCOMMAND
             MAXCODE = .ExecuteScalar()
@@ -200,7 +200,7 @@ Public Class frmBanks5
             ProgressBar1.Value = (i)
             ' UPDATERECORD opens the connection itself, so any connection left open is closed
             ' first.
-            If SqlConnection1.State = 1 Then SqlConnection1.Close()
+            If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
             GETBANKNOWBALANCE()
             EDITBUTTON_Click(sender, e)
             If COMMANDFAILED Then Exit For
@@ -309,7 +309,7 @@ Public Class frmBanks5
             .Parameters.Add("@CSH15", SqlDbType.NVarChar).Value = ""
             .CommandText = INSERTCOMMAND
         End With
-        If SqlConnection1.State = 1 Then SqlConnection1.Close()
+        If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
         If Err.Number <> 0 Then COMMANDFAILED = True : MessageBox.Show(Err.Description)
@@ -384,7 +384,7 @@ Public Class frmBanks5
             .Parameters.Add("@CSH15", SqlDbType.NVarChar).Value = TEXT10.Text.Trim
             .CommandText = UPDATECOMMAND
         End With
-        If SqlConnection1.State = 1 Then SqlConnection1.Close()
+        If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
 
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
