@@ -131,13 +131,13 @@ LoadFailed:
             OleDbConnection1.Close()
         End If
         OleDbConnection1.Open()
-        Dim foo As New EgyDataset1
+        Dim changes As New EgyDataset1
         bmp.EndCurrentEdit()
         ' Only added, changed and deleted rows are sent to the adapter.
-        foo = EgyDataset1.GetChanges
-        If Not foo Is Nothing Then
-            OleDbDataAdapter1.Update(foo)
-            EgyDataset1.Merge(foo)
+        changes = EgyDataset1.GetChanges
+        If Not changes Is Nothing Then
+            OleDbDataAdapter1.Update(changes)
+            EgyDataset1.Merge(changes)
         End If
         ' Rows are marked unchanged so the next save does not send them again.
         EgyDataset1.AcceptChanges()

@@ -217,8 +217,8 @@ Public Class frmCustomers2
 
         ' Crystal's DateTime(y, m, d, h, m, s) takes a comma-separated list. Both bounds are built
         ' at midnight.
-        Dim bby As String = Format(DateTimePicker1.Value, "yyy" & ", " & "MM" & ", " & "dd" & ", " & "00" & ", " & "00" & ", " & "000")
-        Dim uby As String = Format(DateTimePicker2.Value, "yyy" & ", " & "MM" & ", " & "dd" & ", " & "00" & ", " & "00" & ", " & "00")
+        Dim datefrom As String = Format(DateTimePicker1.Value, "yyy" & ", " & "MM" & ", " & "dd" & ", " & "00" & ", " & "00" & ", " & "000")
+        Dim dateto As String = Format(DateTimePicker2.Value, "yyy" & ", " & "MM" & ", " & "dd" & ", " & "00" & ", " & "00" & ", " & "00")
         Dim pt As CrystalDecisions.CrystalReports.Engine.TextObject
         On Error Resume Next
         If RadioButton1.Checked = True Then
@@ -236,7 +236,7 @@ Public Class frmCustomers2
              MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
                 Exit Sub
             Else
-                rpt.RecordSelectionFormula = "{TRANSACTIONCUSTOMERS.DOCDATE} in DateTime (" & bby & ") to DateTime (" & uby & ")" & _
+                rpt.RecordSelectionFormula = "{TRANSACTIONCUSTOMERS.DOCDATE} in DateTime (" & datefrom & ") to DateTime (" & dateto & ")" & _
                 "AND {TRANSACTIONCUSTOMERS.CUSTOMERNAME} like '" & Me.ComboBox1.Text.Replace("'", "''") & "'"
             End If
         ElseIf RadioButton2.Checked = True Then
@@ -247,7 +247,7 @@ Public Class frmCustomers2
              MessageBoxDefaultButton.Button1, MessageBoxOptions.RtlReading)
                 Exit Sub
             Else
-                rpt.RecordSelectionFormula = "{TRANSACTIONCUSTOMERS.DOCDATE} in DateTime (" & bby & ") to DateTime (" & uby & ")"
+                rpt.RecordSelectionFormula = "{TRANSACTIONCUSTOMERS.DOCDATE} in DateTime (" & datefrom & ") to DateTime (" & dateto & ")"
             End If
         End If
 
@@ -393,19 +393,19 @@ Public Class frmCustomers2
         ' first.
         If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
         OleDbConnection1.Open()
-        Dim dshhh As New EgyDataset1
+        Dim changes As New EgyDataset1
         bmp.EndCurrentEdit()
-            dshhh = EgyDataset1.GetChanges()
-            If dshhh IsNot Nothing Then
+            changes = EgyDataset1.GetChanges()
+            If changes IsNot Nothing Then
                 Err.Clear()
-                Me.OleDbDataAdapter1.Update(dshhh)
+                Me.OleDbDataAdapter1.Update(changes)
                 If Err.Number <> 0 Then
                     MessageBox.Show(Err.Description)
                     OleDbConnection1.Close()
                     Exit Sub
                 End If
             End If
-            EgyDataset1.Merge(dshhh)
+            EgyDataset1.Merge(changes)
             EgyDataset1.AcceptChanges()
         OleDbConnection1.Close()
         Call UPDATENOWBALANCECUSTOMERS()

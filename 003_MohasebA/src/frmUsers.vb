@@ -90,13 +90,13 @@ LoadFailed:
 
         If OleDbConnection1.State = ConnectionState.Open Then OleDbConnection1.Close()
         OleDbConnection1.Open()
-        Dim cngTanesh As New EgyDataset1
+        Dim changes As New EgyDataset1
 
         bmp.EndCurrentEdit()
-        cngTanesh = Me.EgyDataset1.GetChanges
-        If Not cngTanesh Is Nothing Then
-            OleDbDataAdapter1.Update(cngTanesh)
-            EgyDataset1.Merge(cngTanesh)
+        changes = Me.EgyDataset1.GetChanges
+        If Not changes Is Nothing Then
+            OleDbDataAdapter1.Update(changes)
+            EgyDataset1.Merge(changes)
         End If
         EgyDataset1.AcceptChanges()
 
