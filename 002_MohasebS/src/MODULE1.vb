@@ -93,7 +93,7 @@ Module Module1
         SQLCNNT3.Dispose()
     End Function
 
-    Public Sub ATTACHDATABASENAME(ByVal MYDBNAME As String, ByVal f1lepathprimary As String, ByVal f1lepathlog As String)
+    Public Sub ATTACHDATABASENAME(ByVal MYDBNAME As String, ByVal filepathprimary As String, ByVal filepathlog As String)
         Dim SQLCOMM As SqlCommand = Nothing
         Dim SQLCONNT As SqlConnection = Nothing
         Try
@@ -109,8 +109,8 @@ Module Module1
             ' readable on the machine running SQLEXPRESS.
             SQLCOMM.CommandText = "EXEC sp_attach_db @dbname, @filename1, @filename2"
             SQLCOMM.Parameters.AddWithValue("@dbname", MYDBNAME)
-            SQLCOMM.Parameters.AddWithValue("@filename1", f1lepathprimary)
-            SQLCOMM.Parameters.AddWithValue("@filename2", f1lepathlog)
+            SQLCOMM.Parameters.AddWithValue("@filename1", filepathprimary)
+            SQLCOMM.Parameters.AddWithValue("@filename2", filepathlog)
             SQLCOMM.ExecuteNonQuery()
             SQLCONNT.Dispose()
             Call MessageBox.Show("تم انشاء اتصال  قاعدة البيانات 'RALLANIA' بالسرفر ", "ATTCH DATABASE", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
