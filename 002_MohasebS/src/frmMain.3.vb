@@ -206,12 +206,12 @@ Partial Public Class frmMain
     Private Sub MENU1007_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MENU1007.Click
         On Error Resume Next
 
-        Dim USA As Integer
+        Dim ANSWER As Integer
         ' The backup runs before the answer is checked, so a backup file is written even when the
         ' user chooses No.
-        USA = MessageBox.Show("سيتم انشاء نسخه احتياطية من قاعدة البيانات الحالية" + vbCrLf + vbCrLf + "و مسح جميع بيانات الجداول الموجودة بالقاعده موافق؟", "ملف جديد", MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
+        ANSWER = MessageBox.Show("سيتم انشاء نسخه احتياطية من قاعدة البيانات الحالية" + vbCrLf + vbCrLf + "و مسح جميع بيانات الجداول الموجودة بالقاعده موافق؟", "ملف جديد", MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, MessageBoxOptions.RtlReading)
         Me.MENU1006_Click(sender, e)
-        If USA = DialogResult.Yes And BACKUPOK Then
+        If ANSWER = DialogResult.Yes And BACKUPOK Then
             Me.Cursor = Cursors.WaitCursor
 
             ' Each table is cleared on its own connection and failures are only noted, so a failed
