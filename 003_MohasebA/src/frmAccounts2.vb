@@ -47,10 +47,10 @@ Public Class frmAccounts2
     End Sub
 
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim NORECH As Double
-        NORECH = bmp.Count
+        Dim RECCOUNT As Double
+        RECCOUNT = bmp.Count
         ' Only one balance-sheet row may exist.
-        If NORECH >= 1 Then
+        If RECCOUNT >= 1 Then
             Dim RES As Integer = _
             MessageBox.Show("لايمكن اضافة اكثر من سجل ", _
                             "تحذير", _

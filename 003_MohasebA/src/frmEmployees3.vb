@@ -243,12 +243,12 @@ Public Class frmEmployees3
 
     Private Sub CALCULATOR()
         On Error Resume Next
-        Dim somT As Double
+        Dim HOURS As Double
         ' Hours between clock-in and clock-out, minus base hours, to two decimals. For 08:00 AM to
         ' 04:30 PM that is 510 minutes, 8.5 hours; with 8 base hours the overtime shown is 0.50.
         ' An empty base-hours box counts as 0.
-        somT = DateDiff(DateInterval.Minute, DateTimePicker1.Value, DateTimePicker2.Value) / 60
-        TextBox1.Text = Format(somT - Val(editWORKDAY.Text), "Fixed")
+        HOURS = DateDiff(DateInterval.Minute, DateTimePicker1.Value, DateTimePicker2.Value) / 60
+        TextBox1.Text = Format(HOURS - Val(editWORKDAY.Text), "Fixed")
     End Sub
 
     Private Sub FILLCOMBO1()
