@@ -3,6 +3,7 @@ Imports System.Data.SqlClient
 Public Class frmSupplies1
     Dim WithEvents BS As New BindingSource
     Dim rpt As New rptSupplies24
+    Dim writeFailed As Boolean
     Private Sub frmSupplies1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         SqlConnection1.ConnectionString = constring
@@ -196,12 +197,8 @@ Public Class frmSupplies1
         X = BS.Count
         ' A name that is already saved stops the save before any insert.
         If SEARCHUSERS() Then Exit Sub
-        Err.Clear()
         Call SAVERECORD()
-        If Err.Number <> 0 Then
-            MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If writeFailed Then Exit Sub
         Call frmSupplies1_Load(sender, e)
 
         BS.Position = X + 1
@@ -240,12 +237,9 @@ Public Class frmSupplies1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
 
         SqlConnection1.Open() : CMD.ExecuteNonQuery()
-        Dim saveError As Exception = Err.GetException()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         SqlConnection1.Close()
-        If saveError IsNot Nothing Then
-            On Error GoTo 0
-            Throw saveError
-        End If
 
     End Sub
     ''' <summary>
@@ -306,12 +300,8 @@ Public Class frmSupplies1
         ' The reload resets the position, so it is saved here and restored afterwards.
         Static Ps As Integer
         Ps = BS.Position
-        Err.Clear()
         Call UPDATERECORD()
-        If Err.Number <> 0 Then
-            MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If writeFailed Then Exit Sub
         Call frmSupplies1_Load(sender, e)
         BS.Position = Ps
         RecordCount()
@@ -346,12 +336,9 @@ Public Class frmSupplies1
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         CMD.ExecuteNonQuery()
-        Dim updateError As Exception = Err.GetException()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MessageBox.Show(Err.Description, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         SqlConnection1.Close()
-        If updateError IsNot Nothing Then
-            On Error GoTo 0
-            Throw updateError
-        End If
     End Sub
 
     Private Sub LISTBOX_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LISTBOX.Click

@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Public Class frmSupplies4
     Private WithEvents BS As New BindingSource
     Private rpt As New rptSupplies28
+    Private writeFailed As Boolean
 
     Private Sub frmSupplies4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
@@ -340,10 +341,7 @@ Public Class frmSupplies4
         On Error Resume Next
         nextrecord = BS.Count
         SAVERECORD()
-        If Err.Number <> 0 Then
-            MessageBox.Show(Err.Description)
-            Exit Sub
-        End If
+        If writeFailed Then Exit Sub
         frmSupplies4_Load(sender, e)
         ' Position is clamped to the last row, which is where the reload leaves the user after
         ' saving.
@@ -387,13 +385,10 @@ Public Class frmSupplies4
         SqlConnection1.Close()
         SqlConnection1.Open()
         mycom.ExecuteNonQuery()
-        If Err.Number <> 0 Then
-            Dim saveError As Exception = Err.GetException()
-            SqlConnection1.Close()
-            On Error GoTo 0
-            Throw saveError
-        End If
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MessageBox.Show(Err.Description)
         SqlConnection1.Close()
+        If writeFailed Then Exit Sub
 
         UPDATENOWBALANCEVENDERS()
 
