@@ -3,7 +3,7 @@ Imports CrystalDecisions.CrystalReports
 Public Class frmBanks5
     Private WithEvents BS As New BindingSource
     Dim rpt As New rptBanks20
-    Dim COMMANDFAILED As Boolean
+    Dim writeFailed As Boolean
 
     ''' <summary>
     ''' Constraints are off while the table is refilled and back on afterwards. Save, edit and
@@ -203,7 +203,7 @@ Public Class frmBanks5
             If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
             GETBANKNOWBALANCE()
             EDITBUTTON_Click(sender, e)
-            If COMMANDFAILED Then Exit For
+            If writeFailed Then Exit For
         Next
         ProgressBar1.Visible = (False)
         BS.Position = (0)
@@ -270,9 +270,8 @@ Public Class frmBanks5
         Static X As Integer
         X = BS.Count
 
-        COMMANDFAILED = False
         SAVERECORD()
-        If COMMANDFAILED Then Exit Sub
+        If writeFailed Then Exit Sub
         Call frmBanks5_Load(sender, e)
 
         BS.Position = X + 1
@@ -312,7 +311,8 @@ Public Class frmBanks5
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
-        If Err.Number <> 0 Then COMMANDFAILED = True : MessageBox.Show(Err.Description)
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MessageBox.Show(Err.Description)
         SqlConnection1.Close()
     End Sub
 
@@ -345,9 +345,8 @@ Public Class frmBanks5
         Static X As Integer
         X = BS.Position 'your position you want to keep
 
-        COMMANDFAILED = False
         UPDATERECORD()
-        If COMMANDFAILED Then Exit Sub
+        If writeFailed Then Exit Sub
         Call frmBanks5_Load(sender, e)
 
         BS.Position = X
@@ -388,7 +387,8 @@ Public Class frmBanks5
 
         SqlConnection1.Open()
         SQLCOMMAND.ExecuteNonQuery()
-        If Err.Number <> 0 Then COMMANDFAILED = True : MessageBox.Show(Err.Description)
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MessageBox.Show(Err.Description)
         SqlConnection1.Close()
 
     End Sub
