@@ -110,9 +110,8 @@ LoadFailed:
         ' e.g. a highest code of 5 gives code 6.
         Dim CO As Double = 0
         On Error Resume Next
-        Dim CodeField As String = editCODE.DataBindings("Text").BindingMemberInfo.BindingField
         For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
-            If Val(RowView(CodeField) & "") > CO Then CO = Val(RowView(CodeField) & "")
+            CO = Math.Max(CO, Val(RowView("CODE").ToString()))
         Next
         bmp.EndCurrentEdit()
         bmp.AddNew()

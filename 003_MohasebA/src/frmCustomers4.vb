@@ -77,11 +77,9 @@ Public Class frmCustomers4
         Dim RecordCount As Double = bmp.Count
         On Error Resume Next
         bmp.EndCurrentEdit()
-        Dim CodeField As String = editCODE.DataBindings("Text").BindingMemberInfo.BindingField
         Dim MaxCode As Double = 0
-        Dim I As Integer
-        For I = 0 To bmp.Count - 1
-            MaxCode = Math.Max(MaxCode, Val(CType(CType(bmp, CurrencyManager).List(I), DataRowView)(CodeField).ToString()))
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            MaxCode = Math.Max(MaxCode, Val(RowView("CODE").ToString()))
         Next
         bmp.AddNew()
         If RecordCount = 0 Then
