@@ -433,6 +433,17 @@ Public Class MohasebSTests
         Assert.Equal("ثلاثمائة وسبعون جنيها فقط لاغير", f.TEXT20.Text.TrimEnd())
         Assert.Equal(3, f.DataGridView1.Rows.Count)
         Assert.Equal({"370", "370.00", "ثلاثمائة وسبعون جنيها فقط لاغير"}, {Stored("SELECT SLS6 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS21 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS22 FROM SALES WHERE SLS2 = @p0", number)})
+        ' leaving the number box of a stored invoice keeps what was typed
+        f.TEXT3.Text = "فاتورة معدلة"
+        EnterNumber(f.TEXT2, number, f.TEXT3)
+        Assert.Equal("فاتورة معدلة", f.TEXT3.Text)
+        ' an invoice added after an earlier one was deleted takes a serial of its own
+        f.ADDBUTTON.PerformClick()
+        EnterNumber(f.TEXT2, number + 1, f.TEXT3)
+        f.PREVIOUSBUTTON.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
+        f.ADDBUTTON.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(SLS1) FROM SALES")) + 1, CInt(f.TEXT1.Text))
     End Sub
 
     <Fact>
@@ -451,6 +462,10 @@ Public Class MohasebSTests
         Assert.Equal(100.0, Stored("SELECT BITM5 * BITM6 FROM BUYSITEMS WHERE BUY2 = @p0", number))
         Assert.Equal("90.00", f.TEXT19.Text)
         Assert.Equal("تسعون جنيها فقط لاغير", Stored("SELECT BUY22 FROM BUYS WHERE BUY2 = @p0", number))
+        ' leaving the number box of a stored invoice keeps what was typed
+        f.TEXT3.Text = "فاتورة معدلة"
+        EnterNumber(f.TEXT2, number, f.TEXT3)
+        Assert.Equal("فاتورة معدلة", f.TEXT3.Text)
         Dim s = Open(Of frmSupplies3)(main.MENU1018)
         s.ComboBox1.Text = ""
         Assert.Equal({"من فضلك  حدد المورد  الذى تبحث عنه"}, Screens.Messages(Sub() s.SEARCHBUTTON.PerformClick()))
@@ -460,6 +475,13 @@ Public Class MohasebSTests
         s.SEARCHBUTTON.PerformClick()
         Dim found = CType(s.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Single()
         Assert.Equal({CObj(number), "100", "90.00"}, {found(1), found(4), found(5)})
+        ' an invoice added after an earlier one was deleted takes a serial of its own
+        f.ADDBUTTON.PerformClick()
+        EnterNumber(f.TEXT2, number + 1, f.TEXT3)
+        f.PREVIOUSBUTTON.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
+        f.ADDBUTTON.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(BUY1) FROM BUYS")) + 1, CInt(f.TEXT1.Text))
     End Sub
 
     <Fact>
@@ -478,10 +500,26 @@ Public Class MohasebSTests
         Assert.Equal("100", f.TEXT7.Text)
         Assert.Equal("60", f.TEXT8.Text)
         Assert.Equal({"قيد", "100"}, {Stored("SELECT MOV4 FROM MOVES WHERE MOV2 = @p0", number), Stored("SELECT MOV8 FROM MOVES WHERE MOV2 = @p0", number)})
+        ' leaving the number box of a stored entry keeps what was typed
+        f.TEXT3.Text = "قيد معدل"
+        EnterNumber(f.TEXT2, number, f.TEXT3)
+        Assert.Equal("قيد معدل", f.TEXT3.Text)
         Dim shown = Screens.Messages(Sub() f.EDITBUTTON.PerformClick())
         Assert.Equal({"اجمالى الطرف المدين لايساوى اجمالى الطرف الدائن"}, shown)
+        ' a header that can't be stored is shown, and what was typed stays
+        f.ADDBUTTON.PerformClick()
+        f.TEXT1.Text = "" : f.TEXT3.Text = "قيد"
+        Assert.Single(Screens.Messages(Sub() EnterNumber(f.TEXT2, number + 1, f.TEXT3)))
+        Assert.Equal("قيد", f.TEXT3.Text)
+        ' an entry added after an earlier one was deleted takes a serial of its own
+        f.ADDBUTTON.PerformClick()
+        EnterNumber(f.TEXT2, number + 1, f.TEXT3)
+        f.PREVIOUSBUTTON.PerformClick()
+        Assert.Equal(CStr(number), f.TEXT2.Text)
         Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
         Assert.Equal(0, Stored("SELECT COUNT(*) FROM MOVESDATA WHERE MOV2 = @p0", number))
+        f.ADDBUTTON.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(MOV1) FROM MOVES")) + 1, CInt(f.TEXT1.Text))
     End Sub
 
     <Fact>

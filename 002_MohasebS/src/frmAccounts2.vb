@@ -135,6 +135,8 @@ Public Class frmAccounts2
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         cmdInsertMOVES.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
@@ -185,15 +187,17 @@ Public Class frmAccounts2
     End Sub
 
     ''' <summary>
-    ''' Every time the entry number loses focus the header is saved and the form reloads, so the
-    ''' position is kept and restored around the reload.
+    ''' When the entry number of an entry not yet stored loses focus the header is saved and the
+    ''' form reloads, so the position is kept and restored around the reload.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         ' حفظ القيد عند تغيير رقم القيد
         On Error Resume Next
+        If ds1.Tables("MOVES").Select("MOV1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         Dim rMOVES As Integer
         rMOVES = BS.Position
         SaveMOVES()
+        If writeFailed Then Exit Sub
         frmAccounts2_Load(sender, e)
         BS.Position = rMOVES
     End Sub
@@ -209,17 +213,16 @@ Public Class frmAccounts2
 
     ' اضافة سجل جديد عند الضغط على زر اضافه
     Private Sub ADDBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADDBUTTON.Click
-        ' The count is taken before AddNew so it excludes the new row: with 4 loaded entries the
-        ' new serial is 5, and it comes from the count, not from existing MOV1 values.
-        Dim RECCOUNT As Double = BS.Count
+        ' The highest MOV1 is read before AddNew: with a highest MOV1 of 4 the new serial is 5.
         On Error Resume Next
+        Dim ID As Double = Val(ds1.Tables("MOVES").Compute("MAX(MOV1)", "").ToString)
         BS.EndEdit()
         BS.AddNew()
         CLEARDATA1(Me)
-        If RECCOUNT = 0 Then
+        If ID = 0 Then
             TEXT1.Text = 1
         Else
-            TEXT1.Text = Val(RECCOUNT) + 1
+            TEXT1.Text = Val(ID) + 1
         End If
         TEXT1.Focus()
         TEXT7.Text = "0"

@@ -228,20 +228,19 @@ Public Class frmCustomers5
 
     Private Sub ADDBUTTON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles ADDBUTTON.Click
-        ' The count is read before AddNew, so the new row is not included.
-        Dim count As Double = BS.Count
-
         On Error Resume Next
+        ' The highest SLS1 is read before AddNew, so the new row is not included.
+        Dim ID As Double = Val(ds2.Tables("SALES").Compute("MAX(SLS1)", "").ToString)
+
         BS.EndEdit()
         BS.AddNew()
         CLEARDATA1(Me)
 
-        ' The new SLS1 is the invoice count plus one, e.g. 5 invoices give 6. It is not read from
-        ' the largest stored SLS1.
-        If count = 0.0 Then
+        ' The new SLS1 is the largest stored SLS1 plus one, e.g. a largest SLS1 of 5 gives 6.
+        If ID = 0.0 Then
             TEXT1.Text = 1
         Else
-            TEXT1.Text = Val(count) + 1.0
+            TEXT1.Text = Val(ID) + 1.0
         End If
         TEXT1.Focus()
     End Sub
@@ -331,6 +330,8 @@ Public Class frmCustomers5
         End If
         SqlConnection1.Open()
         mysqlcmd.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
 
@@ -643,13 +644,15 @@ Public Class frmCustomers5
     Dim LOSTFOCUS As Integer
 
     ''' <summary>
-    ''' Writes the header as soon as the invoice number is left, then reloads so that REL1 has a
-    ''' parent row for the items entered next.
+    ''' Writes the header of an invoice not yet stored as soon as its number is left, then reloads
+    ''' so that REL1 has a parent row for the items entered next.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         On Error Resume Next
+        If ds2.Tables("SALES").Select("SLS1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         LOSTFOCUS = BS.Position
         SaveSALES()
+        If writeFailed Then Exit Sub
         frmCustomers5_Load(sender, e)
         BS.Position = LOSTFOCUS
     End Sub

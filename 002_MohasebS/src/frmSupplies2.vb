@@ -1,8 +1,8 @@
 ''' <summary>
 ''' Purchase invoice form. The BUYS table holds one row per invoice header, and BUYSITEMS holds its
 ''' item lines, linked by the invoice number BUY2. Every handler uses On Error Resume Next, so a
-''' failing step is skipped silently and the steps after it still run; only a failed header update
-''' is shown, and it stops the save, edit or review.
+''' failing step is skipped silently and the steps after it still run; only a failed header write
+''' is shown, and it stops the save, edit or review, or the reload after the number is left.
 ''' </summary>
 Public Class frmSupplies2
 
@@ -226,6 +226,8 @@ Public Class frmSupplies2
         If SqlConnection1.State = ConnectionState.Open Then SqlConnection1.Close()
         SqlConnection1.Open()
         ISCOMMAND1.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
 
     End Sub
@@ -285,16 +287,19 @@ Public Class frmSupplies2
     End Sub
 
     ''' <summary>
-    ''' Writes the header as soon as the invoice number is left. The reload then picks the header
-    ''' up, so new lines can relate to it. The position is saved first because the reload resets it.
+    ''' Writes the header of an invoice not yet stored as soon as its number is left. The reload then
+    ''' picks the header up, so new lines can relate to it. The position is saved first because the
+    ''' reload resets it.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         On Error Resume Next
 
         Static MYPOSITION As Integer
 
+        If ds.Tables("BUYS").Select("BUY1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         MYPOSITION = BS.Position
         SaveBUYS()
+        If writeFailed Then Exit Sub
         frmSupplies2_Load(sender, e)
         BS.Position = MYPOSITION
     End Sub
@@ -316,11 +321,11 @@ Public Class frmSupplies2
     Private Sub ADDBUTTON_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ADDBUTTON.Click
         Dim X As Double
 
-        ' The count is taken before AddNew, so the new serial is count + 1. For example, 7
-        ' invoices give 8.
-        X = BS.Count
-
         On Error Resume Next
+
+        ' The highest BUY1 is read before AddNew, so the new serial is that + 1. For example, a
+        ' highest BUY1 of 7 gives 8.
+        X = Val(ds.Tables("BUYS").Compute("MAX(BUY1)", "").ToString)
 
         BS.EndEdit()
         BS.AddNew()
