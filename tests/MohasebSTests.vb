@@ -295,6 +295,7 @@ Public Class MohasebSTests
         Dim f = Open(Of frmBanks1)(main.MENU1020)
         Dim account = Unique("ح")
         f.ADDBUTTON.PerformClick()
+        Dim first = f.TEXT1.Text
         f.ComboBox1.Text = "ايداع" : f.ComboBox3.Text = account : f.ComboBox4.Text = "بنك مصر"
         f.TEXT5.Text = "100"
         Assert.Equal("100.00", f.TEXT6.Text)
@@ -308,6 +309,10 @@ Public Class MohasebSTests
         Assert.Equal("70.00", f.TEXT6.Text)
         f.SAVEBUTTON.PerformClick()
         Assert.Equal("70.00", Stored("SELECT BNK10 FROM BANKS WHERE BNK1 = @p0", serial))
+        ' the account's first move has nothing before it
+        f.TEXT1.Text = first
+        Pick(f.ComboBox3, account)
+        Assert.Equal("0", f.TEXT3.Text)
     End Sub
 
     <Fact>

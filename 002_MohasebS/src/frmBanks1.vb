@@ -98,7 +98,7 @@ Public Class frmBanks1
             ' Previous balance is credit total minus debit total, taken only from this bank's rows
             ' that come before the current BNK1. Item(1) is SumCREDIT and Item(0) is SumDEBIT, so
             ' swapping the column order in the query flips the sign.
-            TEXT3.Text = (Val((dataset.Tables(0).Rows(0).Item(1)))) - (Val((dataset.Tables(0).Rows(0).Item(0))))
+            TEXT3.Text = (Val((dataset.Tables(0).Rows(0).Item(1).ToString))) - (Val((dataset.Tables(0).Rows(0).Item(0).ToString)))
         Else
             TEXT3.Text = "0"
         End If
