@@ -179,6 +179,13 @@ Public Class MohasebSTests
         s.SEARCHBUTTON.PerformClick()
         Assert.Equal(1, s.ListView1.Items.Count)
         Assert.Equal(name, s.ListView1.Items(0).SubItems(4).Text)
+        ' after a new file the screen shows no deleted number and goes on saving
+        Answered(DialogResult.Yes, Sub() f.NEWFILEBUTTON.PerformClick())
+        Assert.Empty(f.TreeView1.Nodes)
+        f.ADDBUTTON.PerformClick()
+        f.TEXT2.Text = name
+        Assert.Empty(Screens.Messages(Sub() f.SAVEBUTTON.PerformClick()))
+        Assert.Equal(name, Stored("SELECT TEL2 FROM TELEPHONE WHERE TEL1 = @p0", f.TEXT1.Text))
     End Sub
 
     <Fact>

@@ -587,6 +587,7 @@ Public Class frmCall1
             Dim frmuser As New frmUsers
             frmuser.Show()
             SqlConnection1.Dispose()
+            frmCall1_Load(sender, e)
 
             Me.Cursor = Cursors.Default
         Else
