@@ -248,6 +248,19 @@ Public Class MohasebATests2
         f.btnUpdate.PerformClick()
         Assert.Equal(2.5, Stored("SELECT EXTRAHOURS FROM EXTRAWORK WHERE CODE = @p0", code))
         Assert.Equal(name, Stored("SELECT OFFICERNAME FROM EXTRAWORK WHERE CODE = @p0", code))
+        ' an edit of the stored record reaches the file, and its times keep their hours
+        f.DateTimePicker2.Value = f.DateTimePicker2.Value.AddHours(1)
+        Assert.Empty(Screens.Messages(Sub() f.btnUpdate.PerformClick()))
+        Assert.Equal(3.5, Stored("SELECT EXTRAHOURS FROM EXTRAWORK WHERE CODE = @p0", code))
+        Assert.Equal(f.DateTimePicker2.Value.ToString("HH:mm"), CDate(Stored("SELECT OFFICERTIMEOUT FROM EXTRAWORK WHERE CODE = @p0", code)).ToString("HH:mm"))
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.ComboBox2.Text = name : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Assert.Equal(code, f.editCODE.Text)
+        Assert.Empty(Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick()).Skip(1))
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM EXTRAWORK")) + 1, CInt(f.editCODE.Text))
     End Sub
 
     <Fact>

@@ -62,11 +62,13 @@ Public Class frmEmployees3
 
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim id As Double
-        ' Read the count before AddNew, which adds one row. With 5 rows loaded the new record gets
-        ' code 6.
-        id = bmp.Count
-
         On Error Resume Next
+        ' Read the highest code before AddNew, which adds one row. With a highest code of 5 the new
+        ' record gets code 6.
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            id = Math.Max(id, Val(RowView("CODE").ToString()))
+        Next
+
         bmp.EndCurrentEdit()
         bmp.AddNew()
 
