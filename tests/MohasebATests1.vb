@@ -325,6 +325,12 @@ Public Class MohasebATests1
         s.Show()
         Assert.Contains("LC-1", s.ComboBox3.Items.Cast(Of Object).Select(Function(i) CStr(i)))
         Assert.Contains("Steel", s.ComboBox4.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+        ' the search by item keeps to the period its heading names
+        s.RadioButton4.Checked = True : s.ComboBox4.Text = "Steel"
+        s.DateTimePicker1.Value = New Date(2026, 9, 1) : s.DateTimePicker2.Value = New Date(2026, 9, 30)
+        s.SEARCHANDPRINTBUTTON.PerformClick()
+        Dim shown = Application.OpenForms.OfType(Of MohasebA.frmPrint).Last().CrystalReportViewer1.ShownText
+        Assert.Contains("{LETTEROFCREDITS.LOCDATE} in DateTime (2026, 09, 01, 00, 00, 000) to DateTime (2026, 09, 30, 00, 00, 00)AND {LETTEROFCREDITSCATEGORIES.CATEGORYNAME} Like'Steel'", shown)
         s.Dispose()
     End Sub
 

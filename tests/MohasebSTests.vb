@@ -565,6 +565,12 @@ Public Class MohasebSTests
         Assert.Equal("202.00", Stored("SELECT LOC24 FROM LETTEROFCREDITS WHERE LOC2 = @p0", number))
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))
+        ' the search by item keeps to the period its heading names
+        s.RadioButton4.Checked = True : s.ComboBox4.Text = "1"
+        s.DateTimePicker1.Value = New Date(2026, 9, 1) : s.DateTimePicker2.Value = New Date(2026, 9, 30)
+        s.SEARCHPRINTBUTTON.PerformClick()
+        Dim shown = Application.OpenForms.OfType(Of frmPrint).Last().CrystalReportViewer1.ShownText
+        Assert.Contains("{LETTEROFCREDITS.LOC3} in DateTime (2026, 09, 01, 00, 00, 000) to DateTime (2026, 09, 30, 00, 00, 00)AND {LETTEROFCREDITSITEMS.LITM3} Like'1'", shown)
         ' a letter added after an earlier one was deleted takes a serial of its own
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number + 1, f.TEXT3)

@@ -211,7 +211,7 @@ LoadError:
                             ComboBox4.Focus()
                         Else
                             GETSERVERNAMEANDDATABASENAME(rpt3, "RALLANIA", "", "")
-                            rpt3.RecordSelectionFormula = "{LETTEROFCREDITSITEMS.LITM3} Like'" & Replace(ComboBox4.Text, "'", "''") & "'"
+                            rpt3.RecordSelectionFormula = "{LETTEROFCREDITS.LOC3} in DateTime (" & datepar1 & ") to DateTime (" & datepar2 & ")AND {LETTEROFCREDITSITEMS.LITM3} Like'" & Replace(ComboBox4.Text, "'", "''") & "'"
                             MYFRM.CrystalReportViewer1.ReportSource = rpt3
                             T1 = rpt3.Section1.ReportObjects("Text8")
                             T1.Text = "خلال الفترة من" & Format(DateTimePicker1.Value, "dd - MM - yyyy") & " الى " & Format(DateTimePicker2.Value, "dd - MM - yyyy")

@@ -257,9 +257,8 @@ Public Class frmBanks5
             rpt3.Database.Tables(0).Location = Application.StartupPath & "\MOHASEB.mdb"
             rpt3.Database.Tables(1).Location = Application.StartupPath & "\MOHASEB.mdb"
             rpt3.Database.Tables(2).Location = Application.StartupPath & "\MOHASEB.mdb"
-            ' Only the category name is filtered here. The period caption below still shows the
-            ' picked dates.
-            rpt3.RecordSelectionFormula = "{LETTEROFCREDITSCATEGORIES.CATEGORYNAME} Like'" & Replace(ComboBox4.Text, "'", "''") & "'"
+            ' The date range and the category name are both applied, as the caption below says.
+            rpt3.RecordSelectionFormula = "{LETTEROFCREDITS.LOCDATE} in DateTime (" & strDate1 & ") to DateTime (" & strDate2 & ")" & "AND {LETTEROFCREDITSCATEGORIES.CATEGORYNAME} Like'" & Replace(ComboBox4.Text, "'", "''") & "'"
             '----------------
             FRM.CrystalReportViewer1.ReportSource = rpt3
             '----------------
