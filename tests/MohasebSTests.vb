@@ -520,7 +520,7 @@ Public Class MohasebSTests
         Assert.Equal({"اجمالى الطرف المدين لايساوى اجمالى الطرف الدائن"}, shown)
         ' a header that can't be stored is shown, and what was typed stays
         f.ADDBUTTON.PerformClick()
-        f.TEXT1.Text = "" : f.TEXT3.Text = "قيد"
+        f.TEXT1.Text = "a" : f.TEXT3.Text = "قيد"
         Assert.Single(Screens.Messages(Sub() EnterNumber(f.TEXT2, number + 1, f.TEXT3)))
         Assert.Equal("قيد", f.TEXT3.Text)
         ' an entry added after an earlier one was deleted takes a serial of its own

@@ -187,13 +187,13 @@ Public Class frmAccounts2
     End Sub
 
     ''' <summary>
-    ''' When the entry number of an entry not yet stored loses focus the header is saved and the
-    ''' form reloads, so the position is kept and restored around the reload.
+    ''' When the entry number of a new entry (its serial set and not yet stored) loses focus the
+    ''' header is saved and the form reloads, so the position is kept and restored around the reload.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         ' حفظ القيد عند تغيير رقم القيد
         On Error Resume Next
-        If ds1.Tables("MOVES").Select("MOV1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
+        If TEXT1.Text.Trim = "" Or ds1.Tables("MOVES").Select("MOV1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         Dim rMOVES As Integer
         rMOVES = BS.Position
         SaveMOVES()

@@ -644,12 +644,12 @@ Public Class frmCustomers5
     Dim LOSTFOCUS As Integer
 
     ''' <summary>
-    ''' Writes the header of an invoice not yet stored as soon as its number is left, then reloads
-    ''' so that REL1 has a parent row for the items entered next.
+    ''' Writes the header of a new invoice (its serial set and not yet stored) as soon as its number
+    ''' is left, then reloads so that REL1 has a parent row for the items entered next.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         On Error Resume Next
-        If ds2.Tables("SALES").Select("SLS1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
+        If TEXT1.Text.Trim = "" Or ds2.Tables("SALES").Select("SLS1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         LOSTFOCUS = BS.Position
         SaveSALES()
         If writeFailed Then Exit Sub

@@ -287,16 +287,16 @@ Public Class frmSupplies2
     End Sub
 
     ''' <summary>
-    ''' Writes the header of an invoice not yet stored as soon as its number is left. The reload then
-    ''' picks the header up, so new lines can relate to it. The position is saved first because the
-    ''' reload resets it.
+    ''' Writes the header of a new invoice (its serial set and not yet stored) as soon as its number
+    ''' is left. The reload then picks the header up, so new lines can relate to it. The position is
+    ''' saved first because the reload resets it.
     ''' </summary>
     Private Sub TEXT2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TEXT2.LostFocus
         On Error Resume Next
 
         Static MYPOSITION As Integer
 
-        If ds.Tables("BUYS").Select("BUY1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
+        If TEXT1.Text.Trim = "" Or ds.Tables("BUYS").Select("BUY1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         MYPOSITION = BS.Position
         SaveBUYS()
         If writeFailed Then Exit Sub
