@@ -253,9 +253,12 @@ Public Class MohasebATests2
         Assert.Empty(Screens.Messages(Sub() f.btnUpdate.PerformClick()))
         Assert.Equal(3.5, Stored("SELECT EXTRAHOURS FROM EXTRAWORK WHERE CODE = @p0", code))
         Assert.Equal(f.DateTimePicker2.Value.ToString("HH:mm"), CDate(Stored("SELECT OFFICERTIMEOUT FROM EXTRAWORK WHERE CODE = @p0", code)).ToString("HH:mm"))
-        ' a record added after an earlier one was deleted takes a code of its own
+        ' one saved without a month can be edited, and a record added after an earlier one was
+        ' deleted takes a code of its own
         f.btnAdd.PerformClick()
-        f.ComboBox2.Text = name : f.btnUpdate.PerformClick()
+        f.ComboBox2.Text = name : f.editWORKDAY.Text = "8" : f.btnUpdate.PerformClick()
+        f.editWORKDAY.Text = "7"
+        Assert.Empty(Screens.Messages(Sub() f.btnUpdate.PerformClick()))
         f.btnNavPrev.PerformClick()
         Assert.Equal(code, f.editCODE.Text)
         Assert.Empty(Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick()).Skip(1))

@@ -292,8 +292,10 @@ Public Class frmEmployees3
         Cmd.Parameters.Add("OFFICERTIMEIN", OleDbType.[Date]).Value = DateTimePicker1.Value
         Cmd.Parameters.Add("OFFICERTIMEOUT", OleDbType.[Date]).Value = DateTimePicker2.Value
         Cmd.Parameters.Add("CODE", OleDbType.VarChar).Value = editCODE.Text
-        Cmd.Parameters.Add("OFFICERNAME", OleDbType.VarChar).Value = ComboBox2.Text
-        Cmd.Parameters.Add("OFFICERMONTH", OleDbType.VarChar).Value = COMBOMONTH.Text
+        ' Name and month go in as the bound row holds them (an empty box as Null or as empty text),
+        ' so the next edit still finds the row.
+        Cmd.Parameters.Add("OFFICERNAME", OleDbType.VarChar).Value = CType(bmp.Current, DataRowView)("OFFICERNAME")
+        Cmd.Parameters.Add("OFFICERMONTH", OleDbType.VarChar).Value = CType(bmp.Current, DataRowView)("OFFICERMONTH")
         Cmd.Parameters.Add("WORKHOURS", OleDbType.Double).Value = editWORKDAY.Text
         ' OLE DB binds ? by position, so parameters must be added in placeholder order, with the
         ' WHERE code last.
