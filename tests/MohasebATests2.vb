@@ -78,8 +78,14 @@ Public Class MohasebATests2
         g.editNOTES.Text = "تعديل"
         g.btnUpdate.PerformClick()
         Assert.Equal("تعديل", Stored("SELECT NOTES FROM ACCOUNTTREE WHERE ACCOUNTNUMBER = @p0", CDbl(number)))
+        ' a record added after an earlier one was deleted takes a code of its own
+        g.btnAdd.PerformClick()
+        g.editACCOUNTNUMBER.Text = Unique("9") : g.ComboBox1.Text = Unique("حساب") : g.btnUpdate.PerformClick()
+        g.btnNavPrev.PerformClick()
         Answered(DialogResult.Yes, Sub() g.btnDelete.PerformClick())
         Assert.Equal(0L, Stored("SELECT COUNT(*) FROM ACCOUNTTREE WHERE ACCOUNTNUMBER = @p0", CDbl(number)))
+        g.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM ACCOUNTTREE")) + 1, CInt(g.editCODE.Text))
     End Sub
 
     <Fact>
@@ -213,6 +219,15 @@ Public Class MohasebATests2
         f.btnCancel.PerformClick()
         f.editITEMCODE.Text = Unique("7")
         Assert.Equal(f.EgyDataset1.Tables("STOCKSITEMS").Rows.Count, f.ListBox1.Items.Count)
+        ' a record added after an earlier one was deleted takes a code of its own (the add button
+        ' takes the focus from the item code box, as a click does)
+        f.btnAdd.Focus() : f.btnAdd.PerformClick()
+        f.editITEMNAME.Text = name : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Assert.Equal(code, f.editCODE.Text)
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM STOCKSITEMS")) + 1, CInt(f.editCODE.Text))
     End Sub
 
     <Fact>
@@ -230,8 +245,14 @@ Public Class MohasebATests2
         s.SEARCHBUTTON.PerformClick()
         Assert.Equal("الحسابات", CType(s.DataGridView1.DataSource, DataTable).Rows(0)("الادارة"))
         f.btnLast.PerformClick()
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.FIELDS(1).Text = name : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
         Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
         Assert.Equal(0L, Stored("SELECT COUNT(*) FROM EMPLOYEES WHERE OFFICERCODE = @p0", code))
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(OFFICERCODE AS INTEGER)) FROM EMPLOYEES")) + 1, CInt(f.FIELDS(0).Text))
     End Sub
 
     <Fact>
@@ -285,6 +306,14 @@ Public Class MohasebATests2
         s.ComboBox1.Text = name
         s.SEARCHBUTTON.PerformClick()
         Assert.Equal(2031.9, CType(s.DataGridView1.DataSource, DataTable).Rows(0)("صافى المرتب"))
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.COMBOBOX1.Text = name : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Assert.Equal(code, f.editCODE.Text)
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM SALARIES")) + 1, CInt(f.editCODE.Text))
     End Sub
 
     <Fact>
@@ -477,5 +506,13 @@ Public Class MohasebATests2
         Dim a = Open(Of frmASSETS)(main.mnuASSETS)
         Assert.True(a.btnAdd.Enabled)
         Assert.False(a.btnUpdate.Enabled)
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.TextBox2.Text = Unique("u") : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Assert.Equal(name, f.TextBox2.Text)
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(MOHASEBCODE AS INTEGER)) FROM USERS")) + 1, CInt(f.TextBox1.Text))
     End Sub
 End Class

@@ -182,9 +182,13 @@ Public Class RECORDSSCREEN
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' Read before AddNew, which adds the new row to the count. With 7 rows the new code is 8.
-        Dim count As Double = bmp.Count
+        ' The highest code, in the column FIELDS(0) is bound to, is read before AddNew adds the new
+        ' row. With a highest code of 7 the new code is 8.
+        Dim count As Double
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            count = Math.Max(count, Val(RowView(FIELDS(0).DataBindings("Text").BindingMemberInfo.BindingField).ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         FIELDS(0).Text = count + 1

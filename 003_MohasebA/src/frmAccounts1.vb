@@ -127,9 +127,12 @@ Public Class frmAccounts1
 
     End Sub
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' The count is read before AddNew, so with 7 rows the new CODE is 8.
-        Dim i As Double = bmp.Count
+        ' The highest CODE is read before AddNew, so with a highest CODE of 7 the new CODE is 8.
+        Dim i As Double
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            i = Math.Max(i, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If i = 0 Then

@@ -115,10 +115,12 @@ Public Class frmEmployees4
     End Sub
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim i As Double
-        ' The count is read before AddNew, so the new code is the number of existing rows plus
-        ' one; 5 rows give code 6.
-        i = bmp.Count
+        ' The highest code is read before AddNew, so the new code is the highest existing code
+        ' plus one; a highest code of 5 gives code 6.
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            i = Math.Max(i, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If i = 0 Then

@@ -37,10 +37,13 @@ Public Class frmStocks2
     '-----------------------------
 
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' The count is read before AddNew, which adds the new row to it. With 7 rows the new CODE
-        ' is 8.
-        Dim MyCount As Double = bmp.Count
+        ' The highest CODE is read before AddNew adds the new row. With a highest CODE of 7 the new
+        ' CODE is 8.
+        Dim MyCount As Double
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            MyCount = Math.Max(MyCount, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If MyCount = 0 Then editCODE.Text = 1 Else editCODE.Text = Val(MyCount) + 1

@@ -72,8 +72,10 @@ LoadFailed:
 
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim x As Double
-        x = bmp.Count
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            x = Math.Max(x, Val(RowView("MOHASEBCODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If x = 0 Then
