@@ -20,6 +20,14 @@ Public Class MohasebATests1
         combo.DroppedDown = False
     End Sub
 
+    ''' <summary>Runs SQL on the tests' MOHASEB.mdb and returns the first value.</summary>
+    Private Shared Function Stored(ByVal sql As String) As Object
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MOHASEB.mdb")), cmd As New Mono.Data.Sqlite.SqliteCommand(sql, c)
+            c.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
     ''' <summary>Steps on with the screen's next button until found() holds or the records end.</summary>
     Private Shared Function Seek(ByVal nextButton As Control, ByVal found As Func(Of Boolean)) As Boolean
         Do Until found()
@@ -252,6 +260,13 @@ Public Class MohasebATests1
         f.Show()
         Assert.True(Seek(f.btnNavNext, Function() f.ComboBox4.Text = "A-100" AndAlso f.ComboBox3.Text = "صرف"))
         Assert.Equal({"Bank A", "300", "700", "2024/03/02"}, {f.ComboBox1.Text, f.editDEBIT.Text, f.editNOWBALANCE.Text, f.editOPERATIONDATE.Text})
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.ComboBox1.Text = "Bank A" : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM BANKS")) + 1, CInt(f.editCODE.Text))
         f.Dispose()
     End Sub
 
@@ -292,6 +307,13 @@ Public Class MohasebATests1
         f.btnLast.PerformClick()
         Assert.Equal({"صرف", "30"}, {f.ComboBox3.Text, f.editCREDIT.Text})
         Assert.Equal({140.0, 110.0}, {Val(f.editPREVIOUSBALANCE.Text) - start, Val(f.editNOWBALANCE.Text) - start})
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        Pick(f.ComboBox3, "ايداع") : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM CASHIER")) + 1, CInt(f.editCODE.Text))
         f.Dispose()
     End Sub
 
@@ -352,6 +374,14 @@ Public Class MohasebATests1
         lines.EndCurrentEdit()
         f.btnUpdate.PerformClick()
         Assert.Equal("Wire", f.grdLETTEROFCREDITSCATEGORIES(0, 1))
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.editLOCNUMBER.Text = "LC-00" : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Assert.Equal("LC-0", f.editLOCNUMBER.Text)
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM LETTEROFCREDITS")) + 1, CInt(f.editCODE.Text))
         f.Dispose()
     End Sub
 End Class

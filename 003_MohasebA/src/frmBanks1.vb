@@ -144,10 +144,12 @@ Partial Public Class frmBanks1
     End Sub
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim i As Double
-        ' The count is read before AddNew so the new row is not counted. With 5 records, the new
-        ' code is 6, and an empty table starts at 1.
-        i = bmp.Count
+        ' The highest code is read before AddNew so the new row is left out. With a highest code
+        ' of 5, the new code is 6, and an empty table starts at 1.
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            i = Math.Max(i, Val(RowView("CODE").ToString()))
+        Next
         Me.bmp.EndCurrentEdit()
         bmp.AddNew()
 

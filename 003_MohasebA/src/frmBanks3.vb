@@ -112,9 +112,12 @@ Public Class frmBanks3
         Dim CurentRecord As Integer
         Dim LastRecored As Double
 
-        ' Count is taken before AddNew, so with 5 rows the new entry gets code 6.
-        CurentRecord = bmp.Count
+        ' The highest code is taken before AddNew, so with a highest code of 5 the new entry gets
+        ' code 6; 0 means an empty table.
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            CurentRecord = Math.Max(CurentRecord, Val(RowView("CODE").ToString()))
+        Next
         ' Moving to the last row first makes the bound balance box show the latest balance, which
         ' becomes the new row's previous balance.
         bmp.Position = bmp.Count - 1

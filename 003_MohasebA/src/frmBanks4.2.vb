@@ -196,10 +196,12 @@ Partial Public Class frmBanks4
 
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim c As Double
-        ' The count is read before AddNew, so the new row is not included. Seven records give the
-        ' new row code 8.
-        c = bmp.Count
+        ' The highest code is read before AddNew, so the new row is not included. A highest code
+        ' of 7 gives the new row code 8.
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            c = Math.Max(c, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
 
