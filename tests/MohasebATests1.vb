@@ -122,6 +122,12 @@ Public Class MohasebATests1
             moves += 1
         Loop While Val(f.editCODE.Text) < 11
         Assert.Equal({moves - 1, moves}, shown)
+        ' a record added after an earlier one was deleted takes a code of its own
+        AddMove(f, "Cust D1", "1", "0")
+        f.btnNavPrev.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM TRANSACTIONCUSTOMERS")) + 1, CInt(f.editCODE.Text))
         f.Dispose()
     End Sub
 
@@ -168,6 +174,13 @@ Public Class MohasebATests1
         f.Show()
         Assert.True(Seek(f.btnNavNext, Function() f.editVENDERNAME.Text = "Vend A1"))
         Assert.Equal("0", f.editNOTES.Text)
+        ' a record added after an earlier one was deleted takes a code of its own
+        f.btnAdd.PerformClick()
+        f.editVENDERNAME.Text = "Vend A2" : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM VENDERS")) + 1, CInt(f.editCODE.Text))
         f.Dispose()
     End Sub
 
@@ -195,6 +208,16 @@ Public Class MohasebATests1
         Seek(v.btnNavNext, Function() v.editVENDERNAME.Text = "Vend B1")
         Assert.Equal(300.0, Val(v.editNOTES.Text))
         v.Dispose()
+        ' a record added after an earlier one was deleted takes a code of its own
+        f = New MohasebA.frmSuppliers4
+        f.Show()
+        f.btnAdd.PerformClick()
+        Pick(f.ComboBox2, "Vend B1") : f.btnUpdate.PerformClick()
+        f.btnNavPrev.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.btnDelete.PerformClick())
+        f.btnAdd.PerformClick()
+        Assert.Equal(CInt(Stored("SELECT MAX(CAST(CODE AS INTEGER)) FROM TRANSACTIONVENDERS")) + 1, CInt(f.editCODE.Text))
+        f.Dispose()
     End Sub
 
     <Fact>

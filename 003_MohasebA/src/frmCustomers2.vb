@@ -146,12 +146,15 @@ Public Class frmCustomers2
     End Sub
 
     ''' <summary>
-    ''' The count is read before AddNew, so it excludes the new row. With 12 records, the new CODE
-    ''' is 13.
+    ''' The highest CODE is read before AddNew, so it excludes the new row. With a highest CODE of
+    ''' 12, the new CODE is 13.
     ''' </summary>
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        Dim intRecordCount As Double = bmp.Count
+        Dim intRecordCount As Double
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            intRecordCount = Math.Max(intRecordCount, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
             If intRecordCount = 0 Then

@@ -73,9 +73,12 @@ Public Class frmSuppliers3
     End Sub
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim count As Double
-        ' Read before AddNew, which adds the new row to the count. With 7 rows the new code is 8.
-        count = bmp.Count
+        ' The highest code is read before AddNew adds the new row. With a highest code of 7 the new
+        ' code is 8.
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            count = Math.Max(count, Val(RowView("CODE").ToString()))
+        Next
 
         bmp.EndCurrentEdit()
         bmp.AddNew()

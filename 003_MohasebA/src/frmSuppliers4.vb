@@ -169,11 +169,13 @@ Public Class frmSuppliers4
     Private Sub btnAdd_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim code As Double
 
-        ' Taken before AddNew, so it counts the existing rows only: with 7 rows the new CODE is 8.
-        code = bmp.Count
-
+        ' Taken before AddNew, so it reads the existing rows only: with a highest CODE of 7 the new
+        ' CODE is 8.
 
         On Error Resume Next
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            code = Math.Max(code, Val(RowView("CODE").ToString()))
+        Next
         bmp.EndCurrentEdit()
         bmp.AddNew()
         If code = 0 Then
