@@ -74,7 +74,6 @@ Public Class frmCustomers4
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' Codes are read before AddNew, so the new code is one more than the highest existing
         ' code: with codes 1, 2 and 5 the new record gets code 6.
-        Dim RecordCount As Double = bmp.Count
         On Error Resume Next
         bmp.EndCurrentEdit()
         Dim MaxCode As Double = 0
@@ -82,7 +81,7 @@ Public Class frmCustomers4
             MaxCode = Math.Max(MaxCode, Val(RowView("CODE").ToString()))
         Next
         bmp.AddNew()
-        If RecordCount = 0 Then
+        If MaxCode = 0 Then
             editCODE.Text = 1
         Else
             editCODE.Text = MaxCode + 1
