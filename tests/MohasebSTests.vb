@@ -65,6 +65,12 @@ Public Class MohasebSTests
         grid.CurrentCell = grid(0, grid.NewRowIndex)
     End Sub
 
+    ''' <summary>Removes a line of a lines grid as the Delete key does on its selected row.</summary>
+    Private Shared Sub RemoveLine(ByVal grid As MonoForms.RelatedGrid, ByVal index As Integer)
+        grid.Rows(index).Selected = True
+        grid.GetType().GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
+    End Sub
+
     ''' <summary>
     ''' Each test's windows go with it (frmMain disposed, not closed: its closing ends the process),
     ''' and so does the culture frmMain's clock set.
@@ -445,6 +451,10 @@ Public Class MohasebSTests
         Assert.Equal("ثلاثمائة وسبعون جنيها فقط لاغير", f.TEXT20.Text.TrimEnd())
         Assert.Equal(3, f.DataGridView1.Rows.Count)
         Assert.Equal({"370", "370.00", "ثلاثمائة وسبعون جنيها فقط لاغير"}, {Stored("SELECT SLS6 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS21 FROM SALES WHERE SLS2 = @p0", number), Stored("SELECT SLS22 FROM SALES WHERE SLS2 = @p0", number)})
+        ' a line removed leaves the file with Save
+        RemoveLine(f.DataGridView1, 1)
+        f.SAVEBUTTON.PerformClick()
+        Assert.Equal(1, Stored("SELECT COUNT(*) FROM SALESITEMS WHERE SLS2 = @p0", number))
         ' leaving the number box of a stored invoice keeps what was typed
         f.TEXT3.Text = "فاتورة معدلة"
         EnterNumber(f.TEXT2, number, f.TEXT3)
@@ -474,6 +484,13 @@ Public Class MohasebSTests
         Assert.Equal(100.0, Stored("SELECT BITM5 * BITM6 FROM BUYSITEMS WHERE BUY2 = @p0", number))
         Assert.Equal("90.00", f.TEXT19.Text)
         Assert.Equal("تسعون جنيها فقط لاغير", Stored("SELECT BUY22 FROM BUYS WHERE BUY2 = @p0", number))
+        ' a line's quantity edited reaches the file with Save
+        f.DataGridView1.CurrentCell = f.DataGridView1(4, 0)
+        f.DataGridView1.BeginEdit(True)
+        f.DataGridView1.EditingControl.Text = "6"
+        f.DataGridView1.CurrentCell = f.DataGridView1(0, f.DataGridView1.NewRowIndex)
+        f.SAVEBUTTON.PerformClick()
+        Assert.Equal(120.0, Stored("SELECT BITM5 * BITM6 FROM BUYSITEMS WHERE BUY2 = @p0", number))
         ' leaving the number box of a stored invoice keeps what was typed
         f.TEXT3.Text = "فاتورة معدلة"
         EnterNumber(f.TEXT2, number, f.TEXT3)
@@ -486,7 +503,7 @@ Public Class MohasebSTests
         s.DateTimePicker1.Value = New Date(2024, 9, 1) : s.DateTimePicker2.Value = New Date(2024, 9, 10)
         s.SEARCHBUTTON.PerformClick()
         Dim found = CType(s.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow).Single()
-        Assert.Equal({CObj(number), "100", "90.00"}, {found(1), found(4), found(5)})
+        Assert.Equal({CObj(number), "120", "108.00"}, {found(1), found(4), found(5)})
         ' an invoice added after an earlier one was deleted takes a serial of its own
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number + 1, f.TEXT3)
@@ -516,8 +533,12 @@ Public Class MohasebSTests
         f.TEXT3.Text = "قيد معدل"
         EnterNumber(f.TEXT2, number, f.TEXT3)
         Assert.Equal("قيد معدل", f.TEXT3.Text)
+        ' a line added and one removed reach the file with Edit
+        TypeLine(f.DataGridView1, "0", "3", "2", "301", "3", "0", "4", "10")
+        RemoveLine(f.DataGridView1, 0)
         Dim shown = Screens.Messages(Sub() f.EDITBUTTON.PerformClick())
         Assert.Equal({"اجمالى الطرف المدين لايساوى اجمالى الطرف الدائن"}, shown)
+        Assert.Equal({2, 70}, {CInt(Stored("SELECT COUNT(*) FROM MOVESDATA WHERE MOV2 = @p0", number)), CInt(Stored("SELECT SUM(MOVD6) FROM MOVESDATA WHERE MOV2 = @p0", number))})
         ' a header that can't be stored is shown, and what was typed stays
         f.ADDBUTTON.PerformClick()
         f.TEXT1.Text = "a" : f.TEXT3.Text = "قيد"
@@ -563,6 +584,10 @@ Public Class MohasebSTests
         Assert.Equal("202.00", f.TEXT20.Text)
         Assert.Equal(1, Stored("SELECT COUNT(*) FROM LETTEROFCREDITSITEMS WHERE LOC2 = @p0", number))
         Assert.Equal("202.00", Stored("SELECT LOC24 FROM LETTEROFCREDITS WHERE LOC2 = @p0", number))
+        ' a line added reaches the file with Edit
+        TypeLine(f.DataGridView1, "0", "2", "3", "10", "4", "1", "5", "0")
+        f.EDITBUTTON.PerformClick()
+        Assert.Equal(2, Stored("SELECT COUNT(*) FROM LETTEROFCREDITSITEMS WHERE LOC2 = @p0", number))
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))
         ' the search by item keeps to the period its heading names

@@ -167,6 +167,9 @@ Public Class frmAccounts2
         SqlConnection1.Open()
         SqlDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "MOVESDATA", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("MOVD1", "MOVD1"), New System.Data.Common.DataColumnMapping("MOVD2", "MOVD2"), New System.Data.Common.DataColumnMapping("MOVD3", "MOVD3"), New System.Data.Common.DataColumnMapping("MOVD4", "MOVD4"), New System.Data.Common.DataColumnMapping("MOVD5", "MOVD5"), New System.Data.Common.DataColumnMapping("MOVD6", "MOVD6"), New System.Data.Common.DataColumnMapping("MOVD7", "MOVD7"), New System.Data.Common.DataColumnMapping("MOV2", "MOV2")})})
         SqlDataAdapter2.InsertCommand = cmdInsertMOVESDATA
+        ' Lines removed from the grid are deleted by MOVD1.
+        SqlDataAdapter2.DeleteCommand = New SqlCommand("DELETE FROM MOVESDATA WHERE MOVD1 = @MOVD1", SqlConnection1)
+        SqlDataAdapter2.DeleteCommand.Parameters.Add("@MOVD1", SqlDbType.Int, 4, "MOVD1").SourceVersion = DataRowVersion.Original
         ' Only the lines in ds1 are sent, so they must still hold their pending changes; a reload
         ' before this call leaves nothing to send.
         SqlDataAdapter2.Update(ds1, "MOVESDATA")
@@ -239,6 +242,7 @@ Public Class frmAccounts2
         SumAmount()
         UPDATEMOVES()
         If writeFailed Then Exit Sub
+        UPDATEMOVESDATA()
         SaveMOVESDATA()
         RecordCount()
         frmAccounts2_Load(sender, e)
@@ -375,6 +379,7 @@ Public Class frmAccounts2
         UPDATEMOVES()
         If writeFailed Then Exit Sub
         UPDATEMOVESDATA()
+        SaveMOVESDATA()
         RecordCount()
         frmAccounts2_Load(sender, e)
         BS.Position = rMOVES
@@ -442,7 +447,7 @@ Public Class frmAccounts2
         ' Only modified rows get this UPDATE, matched on MOVD1, which the grid carries in the
         ' hidden Column1.
         SqlDataAdapter2.UpdateCommand = cmdUpdateMOVESDATA
-        SqlDataAdapter2.Update(ds1, "MOVESDATA")
+        SqlDataAdapter2.Update(ds1.Tables("MOVESDATA").Select("", "", DataViewRowState.ModifiedCurrent))
         SqlConnection1.Close()
     End Sub
 

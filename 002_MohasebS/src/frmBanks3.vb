@@ -314,6 +314,7 @@ Public Class frmBanks3
         z = BS.Position
         UPDATELETTEROFCREDITS()
         UPDATELETTEROFCREDITSITEMS()
+        SaveLETTEROFCREDITSITEMS()
         RecordCount()
         frmBanks3_Load(sender, e)
         BS.Position = z

@@ -261,6 +261,7 @@ Public Class frmCustomers5
         SumAmount()
         UPDATESALES()
         If writeFailed Then Exit Sub
+        UPDATESALESITEMS()
         SaveSALESITEMS()
 
         RecordCount()
@@ -392,8 +393,10 @@ Public Class frmCustomers5
                                New System.Data.Common.DataColumnMapping _
                                         ("SLS2", "SLS2")})})
         SqlDataAdapter2.InsertCommand = mysqlcmd
-        ' Update sends only rows in the Added state and accepts them afterwards. Rows loaded by
-        ' Fill are Unchanged and are not sent again.
+        SqlDataAdapter2.DeleteCommand = New SqlClient.SqlCommand("DELETE FROM SALESITEMS WHERE SITM1 = @SITM1", SqlConnection1)
+        SqlDataAdapter2.DeleteCommand.Parameters.Add("@SITM1", SqlDbType.Int, 4, "SITM1").SourceVersion = DataRowVersion.Original
+        ' Update sends only rows in the Added or Deleted state and accepts them afterwards. Rows
+        ' loaded by Fill are Unchanged and are not sent again.
         SqlDataAdapter2.Update(ds2, "SALESITEMS")
 
         SqlConnection1.Close()
@@ -469,6 +472,7 @@ Public Class frmCustomers5
         If writeFailed Then Exit Sub
         ' Sends only Modified rows, matched on the hidden SITM1 column.
         UPDATESALESITEMS()
+        SaveSALESITEMS()
         RecordCount()
         frmCustomers5_Load(sender, e)
         BS.Position = EDITPOSITION
@@ -634,7 +638,7 @@ Public Class frmCustomers5
                                 New System.Data.Common.DataColumnMapping _
                                          ("SLS2", "SLS2")})})
         SqlDataAdapter2.UpdateCommand = mysqlcmd
-        SqlDataAdapter2.Update(ds2, "SALESITEMS")
+        SqlDataAdapter2.Update(ds2.Tables("SALESITEMS").Select("", "", DataViewRowState.ModifiedCurrent))
 
 
         SqlConnection1.Close()

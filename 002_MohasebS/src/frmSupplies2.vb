@@ -233,8 +233,8 @@ Public Class frmSupplies2
     End Sub
 
     ''' <summary>
-    ''' Inserts only BUYSITEMS rows in the Added state. Each parameter takes its value from the
-    ''' same-named column of each row, and BITM1 and BITM8 are not written.
+    ''' Inserts the BUYSITEMS rows in the Added state and deletes those removed. Each parameter takes
+    ''' its value from the same-named column of each row, and BITM1 and BITM8 are not written.
     ''' </summary>
     Private Sub SaveBUYSITEMS()
 
@@ -269,6 +269,8 @@ Public Class frmSupplies2
         SqlDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "BUYSITEMS", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("BITM1", "BITM1"), New System.Data.Common.DataColumnMapping("BITM2", "BITM2"), New System.Data.Common.DataColumnMapping("BITM3", "BITM3"), New System.Data.Common.DataColumnMapping("BITM4", "BITM4"), New System.Data.Common.DataColumnMapping("BITM5", "BITM5"), New System.Data.Common.DataColumnMapping("BITM6", "BITM6"), New System.Data.Common.DataColumnMapping("BITM7", "BITM7"), New System.Data.Common.DataColumnMapping("BITM8", "BITM8"), New System.Data.Common.DataColumnMapping("BUY2", "BUY2")})})
 
         SqlDataAdapter2.InsertCommand = ISCOMMAND2
+        SqlDataAdapter2.DeleteCommand = New SqlClient.SqlCommand("DELETE FROM BUYSITEMS WHERE BITM1 = @BITM1", SqlConnection1)
+        SqlDataAdapter2.DeleteCommand.Parameters.Add("@BITM1", SqlDbType.Int, 4, "BITM1").SourceVersion = DataRowVersion.Original
         SqlDataAdapter2.Update(ds, "BUYSITEMS")
         SqlConnection1.Close()
 
@@ -352,6 +354,7 @@ Public Class frmSupplies2
         SumAmount()
         UPDATEBUYS()
         If writeFailed Then Exit Sub
+        UPDATEBUYSITEMS()
         SaveBUYSITEMS()
         RecordCount()
         ' The reload resets the position, so it is restored from MYPOSITION5 afterwards.
@@ -423,8 +426,8 @@ Public Class frmSupplies2
     End Sub
 
     ''' <summary>
-    ''' Writes the header and changed lines in place. Lines are matched by BITM1, and only rows in
-    ''' the Modified state are sent.
+    ''' Writes the header and changed lines in place, matched by BITM1, then the added and removed
+    ''' lines.
     ''' </summary>
     Private Sub EDITBUTTON_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EDITBUTTON.Click
 
@@ -438,6 +441,7 @@ Public Class frmSupplies2
         UPDATEBUYS()
         If writeFailed Then Exit Sub
         UPDATEBUYSITEMS()
+        SaveBUYSITEMS()
         RecordCount()
         frmSupplies2_Load(sender, e)
         BS.Position = POSITION_EDIT
@@ -534,7 +538,7 @@ Public Class frmSupplies2
         SqlDataAdapter2.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "BUYSITEMS", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("BITM1", "BITM1"), New System.Data.Common.DataColumnMapping("BITM2", "BITM2"), New System.Data.Common.DataColumnMapping("BITM3", "BITM3"), New System.Data.Common.DataColumnMapping("BITM4", "BITM4"), New System.Data.Common.DataColumnMapping("BITM5", "BITM5"), New System.Data.Common.DataColumnMapping("BITM6", "BITM6"), New System.Data.Common.DataColumnMapping("BITM7", "BITM7"), New System.Data.Common.DataColumnMapping("BITM8", "BITM8"), New System.Data.Common.DataColumnMapping("BUY2", "BUY2")})})
 
         SqlDataAdapter2.UpdateCommand = UpdateCommand2
-        SqlDataAdapter2.Update(ds, "BUYSITEMS")
+        SqlDataAdapter2.Update(ds.Tables("BUYSITEMS").Select("", "", DataViewRowState.ModifiedCurrent))
         SqlConnection1.Close()
 
     End Sub
