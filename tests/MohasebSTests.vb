@@ -185,6 +185,17 @@ Public Class MohasebSTests
         s.SEARCHBUTTON.PerformClick()
         Assert.Equal(1, s.ListView1.Items.Count)
         Assert.Equal(name, s.ListView1.Items(0).SubItems(4).Text)
+        ' a name picked in the tree after an earlier record was deleted shows that record
+        Dim names = {name & "1", name & "2", name & "3"}
+        For Each added In names
+            f.ADDBUTTON.PerformClick()
+            f.TEXT2.Text = added
+            f.SAVEBUTTON.PerformClick()
+        Next
+        f.LASTBUTTON.PerformClick() : f.PREVIOUSBUTTON.PerformClick() : f.PREVIOUSBUTTON.PerformClick()
+        Answered(DialogResult.Yes, Sub() f.DELETEBUTTON.PerformClick())
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = names(1))
+        Assert.Equal(names(1), f.TEXT2.Text)
         ' after a new file the screen shows no deleted number and goes on saving
         Answered(DialogResult.Yes, Sub() f.NEWFILEBUTTON.PerformClick())
         Assert.Empty(f.TreeView1.Nodes)

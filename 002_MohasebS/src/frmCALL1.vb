@@ -504,9 +504,8 @@ Public Class frmCall1
         myad.Fill(myds)
 
         If myds.Tables(0).Rows.Count > 0 Then
-            ' TEL1 is turned into a position by subtracting one, so TEL1 7 goes to position 6.
-            ' This lands on the right row only while serials run 1, 2, 3... in row order.
-            BS.Position = Val(myds.Tables(0).Rows(0).Item(0)) - 1
+            ' The position is the one of the row with that TEL1.
+            BS.Position = BS.Find("TEL1", myds.Tables(0).Rows(0).Item(0))
         End If
 
         myad.Dispose()
