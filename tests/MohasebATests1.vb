@@ -144,6 +144,8 @@ Public Class MohasebATests1
         Assert.True(Seek(f.btnNavNext, Function() f.ComboBox2.Text = "Cust E1"))
         f.editDEBIT.Text = "10"
         f.btnUpdate.PerformClick()
+        ' the earlier move saved, the customer keeps the balance of the latest one until the review
+        Assert.Equal(300.0, CDbl(Stored("SELECT CUSTOMERNOWBALANCE FROM CUSTOMERS WHERE CUSTOMERNAME = 'Cust E1'")))
         f.REVIEWBUTTON.PerformClick()
         f.Dispose()
         f = New MohasebA.frmCustomers2
@@ -208,6 +210,14 @@ Public Class MohasebATests1
         Seek(v.btnNavNext, Function() v.editVENDERNAME.Text = "Vend B1")
         Assert.Equal(300.0, Val(v.editNOTES.Text))
         v.Dispose()
+        ' the earlier move saved again, the vender keeps the balance of the latest one
+        f = New MohasebA.frmSuppliers4
+        f.Show()
+        Assert.True(Seek(f.btnNavNext, Function() f.ComboBox2.Text = "Vend B1" AndAlso f.editCREDIT.Text = "500"))
+        f.editCREDIT.Text = "600"
+        f.btnUpdate.PerformClick()
+        Assert.Equal(300.0, CDbl(Stored("SELECT VENDARNOWBALANCE FROM VENDERS WHERE VENDERNAME = 'Vend B1'")))
+        f.Dispose()
         ' a record added after an earlier one was deleted takes a code of its own
         f = New MohasebA.frmSuppliers4
         f.Show()

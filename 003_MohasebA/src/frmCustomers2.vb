@@ -299,6 +299,10 @@ Public Class frmCustomers2
 
 
         On Error Resume Next
+        ' Only the customer's latest move (highest CODE) holds the customer's current balance.
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            If RowView("CUSTOMERNAME").ToString = ComboBox2.Text And Val(RowView("CODE").ToString) > Val(editCODE.Text) Then Exit Sub
+        Next
         Dim str As String
         Dim UPDATECUSTOMER As System.Data.OleDb.OleDbCommand
         str = "UPDATE CUSTOMERS SET CUSTOMERNOWBALANCE = ? WHERE CUSTOMERNAME=?"
@@ -388,7 +392,7 @@ Public Class frmCustomers2
     ''' <summary>
     ''' Ends the pending edit and sends only the changed rows through the adapter. It then merges
     ''' them back and accepts them, so the next save does not send them again. Afterwards it copies
-    ''' the current balance to the customer master row.
+    ''' the current balance to the customer master row when this is the customer's latest move.
     ''' </summary>
     Private Sub SAVERECORD()
         On Error Resume Next

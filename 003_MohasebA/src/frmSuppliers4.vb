@@ -313,6 +313,10 @@ Public Class frmSuppliers4
 
     Private Sub UPDATENOWBALANCEVENDERS()
         On Error Resume Next
+        ' Only the vender's latest move (highest CODE) holds the vender's current balance.
+        For Each RowView As DataRowView In CType(bmp, CurrencyManager).List
+            If RowView("VENDERNAME").ToString = ComboBox2.Text And Val(RowView("CODE").ToString) > Val(editCODE.Text) Then Exit Sub
+        Next
         ' OLE DB parameters are positional, so they must be added in placeholder order: balance
         ' first, then name.
         Dim strSQL As String = "UPDATE VENDERS SET VENDARNOWBALANCE = ? WHERE VENDERNAME=?"
@@ -412,7 +416,7 @@ Public Class frmSuppliers4
         ' Marks rows unchanged so the next save does not resend them.
         EgyDataset1.AcceptChanges()
         OleDbConnection1.Close()
-        ' Copies TextBox1 into VENDERS for the supplier in ComboBox2 after every save.
+        ' Copies TextBox1 into VENDERS for the supplier in ComboBox2 when this is its latest move.
         Call UPDATENOWBALANCEVENDERS()
         Call RecordCount()
     End Sub
