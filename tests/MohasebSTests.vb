@@ -599,6 +599,10 @@ Public Class MohasebSTests
         TypeLine(f.DataGridView1, "0", "2", "3", "10", "4", "1", "5", "0")
         f.EDITBUTTON.PerformClick()
         Assert.Equal(2, Stored("SELECT COUNT(*) FROM LETTEROFCREDITSITEMS WHERE LOC2 = @p0", number))
+        ' leaving the number box of a stored letter keeps what was typed
+        f.TEXT3.Text = "اعتماد معدل"
+        EnterNumber(f.TEXT2, number, f.TEXT3)
+        Assert.Equal("اعتماد معدل", f.TEXT3.Text)
         Dim s = Open(Of frmBanks4)(main.MENU1023)
         Assert.NotEqual(-1, s.ComboBox1.FindStringExact(CStr(number)))
         ' the search by item keeps to the period its heading names
@@ -607,6 +611,10 @@ Public Class MohasebSTests
         s.SEARCHPRINTBUTTON.PerformClick()
         Dim shown = Application.OpenForms.OfType(Of frmPrint).Last().CrystalReportViewer1.ShownText
         Assert.Contains("{LETTEROFCREDITS.LOC3} in DateTime (2026, 09, 01, 00, 00, 000) to DateTime (2026, 09, 30, 00, 00, 00)AND {LETTEROFCREDITSITEMS.LITM3} Like'1'", shown)
+        ' a letter that can't be stored is shown
+        f.ADDBUTTON.PerformClick()
+        f.TEXT1.Text = "a"
+        Assert.Single(Screens.Messages(Sub() EnterNumber(f.TEXT2, number + 1, f.TEXT3)))
         ' a letter added after an earlier one was deleted takes a serial of its own
         f.ADDBUTTON.PerformClick()
         EnterNumber(f.TEXT2, number + 1, f.TEXT3)

@@ -2,6 +2,7 @@ Public Class frmBanks3
     Private WithEvents BS As New BindingSource
     Dim rpt As New rptBanks17
     Dim ds3 As New DataSet
+    Private writeFailed As Boolean
 
     Private Sub frmBanks3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
@@ -171,6 +172,7 @@ Public Class frmBanks3
         y = BS.Position
         SumAmount()
         UPDATELETTEROFCREDITS()
+        If writeFailed Then Exit Sub
         UPDATELETTEROFCREDITSITEMS()
         SaveLETTEROFCREDITSITEMS()
         RecordCount()
@@ -226,6 +228,8 @@ Public Class frmBanks3
         If (SqlConnection1.State = ConnectionState.Open) Then SqlConnection1.Close()
         SqlConnection1.Open()
         SqlCommand1.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
     Private Sub SaveLETTEROFCREDITSITEMS()
@@ -271,6 +275,7 @@ Public Class frmBanks3
         ' yyyy/MM/dd.
         TEXT23.Text = Format(Now.Date, "dd-MM-yyyy")
         UPDATELETTEROFCREDITS()
+        If writeFailed Then Exit Sub
         frmBanks3_Load(sender, e)
         BS.Position = x
         RecordCount()
@@ -303,8 +308,10 @@ Public Class frmBanks3
         ' The position is kept because the reload rebinds BS to the first row.
         Static w As Integer
         On Error Resume Next
+        If TEXT1.Text.Trim = "" Or ds3.Tables("LETTEROFCREDITS").Select("LOC1 = " & Val(TEXT1.Text.Trim)).Length > 0 Then Exit Sub
         w = BS.Position
         SaveLETTEROFCREDITS()
+        If writeFailed Then Exit Sub
         frmBanks3_Load(sender, e)
         BS.Position = w
     End Sub
@@ -313,6 +320,7 @@ Public Class frmBanks3
         On Error Resume Next
         z = BS.Position
         UPDATELETTEROFCREDITS()
+        If writeFailed Then Exit Sub
         UPDATELETTEROFCREDITSITEMS()
         SaveLETTEROFCREDITSITEMS()
         RecordCount()
@@ -359,6 +367,8 @@ Public Class frmBanks3
         If (SqlConnection1.State = ConnectionState.Open) Then SqlConnection1.Close()
         SqlConnection1.Open()
         SqlCommand1.ExecuteNonQuery()
+        writeFailed = (Err.Number <> 0)
+        If writeFailed Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         SqlConnection1.Close()
     End Sub
     Private Sub UPDATELETTEROFCREDITSITEMS()
